@@ -5,7 +5,7 @@ Partial Public Class DataRub
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableANA_APT = CType(MyBase.Tables("ANA_APT"),ANA_APTDataTable)
         If (initTable = true) Then
             If (Not (Me.tableANA_APT) Is Nothing) Then

@@ -21,6 +21,7 @@ Module ModGen
     End Enum
 
     Enum enSubTypePRJ As Integer
+        nD = 0
         Alfanumerico = 1
         Numerico = 2
     End Enum
