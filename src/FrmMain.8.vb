@@ -410,7 +410,7 @@ Partial Public Class FrmMain
     ''' NULL. Pass ID_APT to leave that apartment out when editing it. A result of 0 means the
     ''' combination is free.
     ''' </summary>
-    Private Function ValidateBPA(ByVal Block As String, ByVal Floor As String, ByVal Apt As String, ByVal ID_APT) As Integer
+    Private Function ValidateBPA(ByVal Block As String, ByVal Floor As String, ByVal Apt As String, ByVal ID_APT As Object) As Integer
         Dim myON As Object = New OleDbCommand
         Dim SqlCommand As String
         Dim oldstate As ConnectionState

@@ -178,10 +178,10 @@ Partial Public Class FrmMain
         If Not IsNothing(grdView.RootTable) AndAlso Not IsNothing(grdView.RootTable.FilterCondition) Then grdView.RootTable.FilterCondition = Nothing
 
         Try
-            ' The current view decides the match. Badge views filter on the apartment SYSADDR, and
-            ' the member views filter on the ID_MEMBER that owns the badge.
+            ' The current view decides the match. Apartment views filter on the apartment SYSADDR,
+            ' and the member views filter on the ID_MEMBER that owns the badge.
             Select Case lcCurView
-                Case CurView.vBadge, CurView.vInsBadgerADD, CurView.vBadge4Schedule, CurView.vSearchBadge
+                Case CurView.vAPP_SYSADDRESS, CurView.vAPP_CARD, CurView.vAPP_BLOCCO
                     ' The badge is resolved to its apartment address, and the grid is then
                     ' narrowed to that address.
                     sysaddr = ANA_APTTableAdapter.GetSysAddrFromID_BADGE(ID_BADGE)
@@ -196,7 +196,7 @@ Partial Public Class FrmMain
                     FilterEditor1.Visible = False
                     Return True
 
-                Case CurView.vFullView
+                Case CurView.vMEMBER_ALFABETICO, CurView.vMEMBER_GROUP_APT
                     ' The badge is resolved to its member, and only that member's rows remain
                     ' visible.
                     MemberID = AsS_MEMBER_BADGETableAdapter.GetMemberFromBadge(ID_BADGE)
@@ -215,7 +215,7 @@ Partial Public Class FrmMain
 
                     Return True
 
-                Case CurView.vListMember
+                Case CurView.vAPP_ALFABETICO
                     MemberID = AsS_MEMBER_BADGETableAdapter.GetMemberFromBadge(ID_BADGE)
 
                     Dim CurColumnMember As GridEXColumn = grdView.RootTable.Columns("ID_MEMBER")

@@ -11,7 +11,7 @@ Partial Public Class FrmMain
     Private lcFLLoad As Boolean
 
     ''' <summary>
-    ''' Defaults to Tree, value 0, until assigned.
+    ''' Holds 0, which is no view, until assigned.
     ''' </summary>
     Private lcCurView As CurView
     Private lcCurPrj As String
@@ -19,14 +19,6 @@ Partial Public Class FrmMain
 #End Region
 
 #Region " Enumerations "
-    Enum CurView
-        Tree = 0
-        List = 1
-        Report = 2
-        DateView = 3
-
-    End Enum
-
     ''' <summary>
     ''' Numbering starts at 1, so an unset DetailView holds 0, which matches no member.
     ''' </summary>
