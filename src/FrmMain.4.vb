@@ -317,7 +317,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub grdView_RecordsDeleted(sender As Object, e As System.EventArgs)
+    Private Sub grdView_RecordsDeleted(sender As Object, e As System.EventArgs) Handles grdView.RecordsDeleted
         CommitChangeView()
     End Sub
 
