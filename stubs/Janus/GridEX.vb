@@ -1,0 +1,800 @@
+' Stand-in for the commercial Janus GridEX control (Janus.Windows.GridEX.GridEX), built on the
+' WinForms DataGridView. It shows the table named by DataSource/DataMember through a DataView that
+' carries RootTable.FilterCondition (as its row filter) and the order of Groups then SortKeys.
+' RootTable.Columns are GridEXColumn objects, each kept in step with one DataGridView column.
+Imports System.Collections.ObjectModel
+Imports System.ComponentModel
+
+Namespace Janus.Windows.GridEX
+
+    Public Class GridEX
+        Inherits DataGridView
+
+        Private _root As GridEXTable
+        Private _dv As DataView
+        Private _dataSource As Object
+        Private _dataMember As String = ""
+        Private _allowEdit, _allowAddNew, _allowDelete, _rowHeaders As InheritableBoolean
+        Private _selectionMode As SelectionMode
+        Private _cellEdited, _hasPending, _inRecord As Boolean
+        Private _pending As Object
+
+        Public Event UpdatingCell As EventHandler(Of UpdatingCellEventArgs)
+        Public Event UpdatingRecord As CancelEventHandler
+        Public Event ColumnButtonClick As EventHandler(Of ColumnActionEventArgs)
+        Public Event RecordsDeleted As EventHandler
+        ''' <summary>For a FilterEditor on this grid: the root filter or the structure changed.</summary>
+        Friend Event FilterApplied As EventHandler
+        Friend Event StructureChanged As EventHandler
+
+        Public Sub New()
+            AutoGenerateColumns = False
+            AllowUserToAddRows = False
+            AllowUserToDeleteRows = False
+            MultiSelect = False
+            MyBase.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        End Sub
+
+        ' Look-only settings.
+        Public Property CardInnerSpacing As Integer
+        Public Property CardViewGridlines As CardViewGridlines
+        Public Property DelayEditionOnClick As Boolean
+        Public ReadOnly Property GroupRowFormatStyle As New GridEXFormatStyle
+        Public ReadOnly Property HeaderFormatStyle As New GridEXFormatStyle
+        Public Property ImageList As ImageList
+        Public Property AlternatingColors As Boolean
+        Public Property View As View
+        Public Property GridLineStyle As GridLineStyle
+        Public Property GridLines As GridLines
+        Public Property GroupByBoxVisible As Boolean
+        Public Property ColumnAutoResize As Boolean
+        Public Property HideSelection As HideSelection
+        Public Property FrozenColumns As Integer
+        Public Property FilterMode As FilterMode
+        Public Property Hierarchical As Boolean
+        Public ReadOnly Property BuiltInTexts As New Dictionary(Of GridEXBuiltInText, String)
+
+        ''' <summary>WhenRowChanges: UpdatingRecord when the user leaves an edited row; CellUpdate: after each edited cell.</summary>
+        Public Property UpdateMode As UpdateMode
+
+        Public Shadows Property DataSource As Object
+            Get
+                Return _dataSource
+            End Get
+            Set(ByVal value As Object)
+                _dataSource = value
+            End Set
+        End Property
+
+        Public Shadows Property DataMember As String
+            Get
+                Return _dataMember
+            End Get
+            Set(ByVal value As String)
+                _dataMember = value
+            End Set
+        End Property
+
+        Public ReadOnly Property RootTable As GridEXTable
+            Get
+                Return _root
+            End Get
+        End Property
+
+        Friend ReadOnly Property BoundView As DataView
+            Get
+                Return _dv
+            End Get
+        End Property
+
+        Public Property AllowEdit As InheritableBoolean
+            Get
+                Return _allowEdit
+            End Get
+            Set(ByVal value As InheritableBoolean)
+                _allowEdit = value
+            End Set
+        End Property
+
+        Public Property AllowAddNew As InheritableBoolean
+            Get
+                Return _allowAddNew
+            End Get
+            Set(ByVal value As InheritableBoolean)
+                _allowAddNew = value
+                AllowUserToAddRows = (value = InheritableBoolean.True)
+            End Set
+        End Property
+
+        Public Property AllowDelete As InheritableBoolean
+            Get
+                Return _allowDelete
+            End Get
+            Set(ByVal value As InheritableBoolean)
+                _allowDelete = value
+                AllowUserToDeleteRows = (value = InheritableBoolean.True)
+            End Set
+        End Property
+
+        Public Property RowHeaders As InheritableBoolean
+            Get
+                Return _rowHeaders
+            End Get
+            Set(ByVal value As InheritableBoolean)
+                _rowHeaders = value
+                RowHeadersVisible = (value <> InheritableBoolean.False)
+            End Set
+        End Property
+
+        Public Shadows Property SelectionMode As SelectionMode
+            Get
+                Return _selectionMode
+            End Get
+            Set(ByVal value As SelectionMode)
+                _selectionMode = value
+                MultiSelect = (value = SelectionMode.MultipleSelectionSameTable)
+            End Set
+        End Property
+
+        ''' <summary>Builds RootTable from the bound table (with True, also its ChildTables from the
+        ''' table's ChildRelations, in their order) and shows the table's rows.</summary>
+        Public Sub RetrieveStructure(Optional ByVal withChildTables As Boolean = False)
+            Dim t As DataTable = Nothing
+            If TypeOf _dataSource Is DataSet Then
+                t = CType(_dataSource, DataSet).Tables(_dataMember)
+            ElseIf TypeOf _dataSource Is DataView Then
+                t = CType(_dataSource, DataView).Table
+            Else
+                t = TryCast(_dataSource, DataTable)
+            End If
+            ClearStructure()
+            If t Is Nothing Then Return
+            _dv = New DataView(t)
+            _root = New GridEXTable(Me, t, withChildTables, True)
+            MyBase.DataSource = _dv
+            RaiseEvent StructureChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Public Sub ClearStructure()
+            MyBase.DataSource = Nothing
+            MyBase.Columns.Clear()
+            _root = Nothing
+            _dv = Nothing
+            RaiseEvent StructureChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Friend Sub ApplyFilter()
+            If _dv Is Nothing Then Return
+            Dim f As GridEXFilterCondition = _root.FilterCondition
+            _dv.RowFilter = If(f Is Nothing, "", f.ToExpression(_dv.Table))
+            RaiseEvent FilterApplied(Me, EventArgs.Empty)
+        End Sub
+
+        Friend Sub ApplyOrder()
+            If _dv Is Nothing Then Return
+            Dim keys As New List(Of String)
+            Dim cols As New List(Of GridEXColumn)
+            For Each g As GridEXGroup In _root.Groups
+                cols.Add(g.Column)
+            Next
+            For Each k As GridEXSortKey In _root.SortKeys
+                cols.Add(k.Column)
+            Next
+            For Each c As GridEXColumn In cols
+                If c IsNot Nothing AndAlso c.BoundMode = ColumnBoundMode.Bound AndAlso _dv.Table.Columns.Contains(c.DataMember) Then keys.Add("[" & c.DataMember & "] ASC")
+            Next
+            _dv.Sort = String.Join(", ", keys.ToArray())
+        End Sub
+
+        ''' <summary>Rows shown (after the filter).</summary>
+        Public Shadows ReadOnly Property RowCount As Integer
+            Get
+                Return If(_dv Is Nothing, 0, _dv.Count)
+            End Get
+        End Property
+
+        Private Function Manager() As CurrencyManager
+            If _dv Is Nothing OrElse BindingContext Is Nothing Then Return Nothing
+            Return CType(BindingContext(_dv), CurrencyManager)
+        End Function
+
+        Public Shadows ReadOnly Property CurrentRow As GridEXRow
+            Get
+                If _dv Is Nothing Then Return Nothing
+                Dim r As DataGridViewRow = MyBase.CurrentRow
+                If r IsNot Nothing Then
+                    If r.IsNewRow OrElse r.Index >= _dv.Count Then Return New GridEXRow(Me, -1, r.Index)
+                    Return New GridEXRow(Me, r.Index, r.Index)
+                End If
+                Dim cm As CurrencyManager = Manager()
+                If cm Is Nothing OrElse cm.Position < 0 OrElse cm.Position >= _dv.Count Then Return Nothing
+                Return New GridEXRow(Me, cm.Position, cm.Position)
+            End Get
+        End Property
+
+        Public ReadOnly Property SelectedItems As List(Of GridEXSelectedItem)
+            Get
+                Dim rows As New SortedSet(Of Integer)
+                For Each r As DataGridViewRow In MyBase.SelectedRows
+                    rows.Add(r.Index)
+                Next
+                For Each c As DataGridViewCell In MyBase.SelectedCells
+                    rows.Add(c.RowIndex)
+                Next
+                Dim l As New List(Of GridEXSelectedItem)
+                For Each i As Integer In rows
+                    If i >= 0 AndAlso i < RowCount Then l.Add(New GridEXSelectedItem(New GridEXRow(Me, i, i)))
+                Next
+                Return l
+            End Get
+        End Property
+
+        Public Sub MoveFirst()
+            MoveToRow(0)
+        End Sub
+
+        Private Sub MoveToRow(ByVal i As Integer)
+            If _dv Is Nothing OrElse i < 0 OrElse i >= _dv.Count Then Return
+            Dim c As DataGridViewColumn = MyBase.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+            If c IsNot Nothing AndAlso i < Rows.Count Then
+                CurrentCell = Rows(i).Cells(c.Index)
+            Else
+                Dim cm As CurrencyManager = Manager()
+                If cm IsNot Nothing Then cm.Position = i
+            End If
+        End Sub
+
+        ''' <summary>Makes the first shown row that meets the condition current; False if none does.</summary>
+        Public Function Find(ByVal column As GridEXColumn, ByVal conditionOperator As ConditionOperator, ByVal value As Object) As Boolean
+            If _dv Is Nothing Then Return False
+            Dim hits As New HashSet(Of DataRow)(_dv.Table.Select(New GridEXFilterCondition(column, conditionOperator, value).ToExpression(_dv.Table)))
+            For i As Integer = 0 To _dv.Count - 1
+                If hits.Contains(_dv(i).Row) Then
+                    MoveToRow(i)
+                    Return True
+                End If
+            Next
+            Return False
+        End Function
+
+        ''' <summary>The index in RootTable.Columns of the current cell's column.</summary>
+        Public Property Col As Integer
+            Get
+                Dim c As GridEXColumn = If(CurrentCell Is Nothing, Nothing, ColumnOf(CurrentCell.ColumnIndex))
+                Return If(c Is Nothing, -1, _root.Columns.IndexOf(c))
+            End Get
+            Set(ByVal value As Integer)
+                If _root Is Nothing OrElse value < 0 OrElse value >= _root.Columns.Count OrElse CurrentCell Is Nothing Then Return
+                Dim target As DataGridViewCell = Rows(CurrentCell.RowIndex).Cells(_root.Columns(value).DgvColumn.Index)
+                ' The current cell cannot move while a row is being validated: do it right after.
+                If _inRecord Then BeginInvoke(New MethodInvoker(Sub() CurrentCell = target)) Else CurrentCell = target
+            End Set
+        End Property
+
+        ''' <summary>True while the current row holds an edit not yet written to the data.</summary>
+        Public ReadOnly Property DataChanged As Boolean
+            Get
+                If IsCurrentCellDirty Then Return True
+                Dim r As GridEXRow = CurrentRow
+                Return r IsNot Nothing AndAlso r.DataRow IsNot Nothing AndAlso (r.DataRow.IsEdit OrElse r.DataRow.IsNew)
+            End Get
+        End Property
+
+        ''' <summary>Writes the pending edit of the current cell and row to the data.</summary>
+        Public Sub UpdateData()
+            If IsCurrentCellInEditMode Then MyBase.EndEdit()
+            EndRowEdit(True)
+        End Sub
+
+        Public Sub CancelCurrentEdit()
+            If IsCurrentCellInEditMode Then MyBase.CancelEdit()
+            EndRowEdit(False)
+        End Sub
+
+        Private Sub EndRowEdit(ByVal commit As Boolean)
+            Dim r As GridEXRow = CurrentRow
+            If r Is Nothing OrElse r.DataRow Is Nothing OrElse Not (r.DataRow.IsEdit OrElse r.DataRow.IsNew) Then Return
+            Dim cm As CurrencyManager = Manager()
+            If cm IsNot Nothing AndAlso cm.Current Is r.DataRow Then
+                If commit Then cm.EndCurrentEdit() Else cm.CancelCurrentEdit()
+            ElseIf commit Then
+                r.DataRow.EndEdit()
+            Else
+                r.DataRow.CancelEdit()
+            End If
+        End Sub
+
+        Friend Function ColumnOf(ByVal dgvIndex As Integer) As GridEXColumn
+            If _root Is Nothing OrElse dgvIndex < 0 Then Return Nothing
+            For Each c As GridEXColumn In _root.Columns
+                If c.DgvColumn IsNot Nothing AndAlso c.DgvColumn.Index = dgvIndex Then Return c
+            Next
+            Return Nothing
+        End Function
+
+        Private Function RecordAccepted() As Boolean
+            Dim a As New CancelEventArgs
+            _inRecord = True
+            Try
+                RaiseEvent UpdatingRecord(Me, a)
+            Finally
+                _inRecord = False
+            End Try
+            Return Not a.Cancel
+        End Function
+
+        Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
+            Dim c As GridEXColumn = ColumnOf(e.ColumnIndex)
+            If _allowEdit = InheritableBoolean.False OrElse c Is Nothing OrElse c.EditType = EditType.NoEdit OrElse c.ButtonStyle <> ButtonStyle.NoButton Then
+                e.Cancel = True
+                Return
+            End If
+            MyBase.OnCellBeginEdit(e)
+        End Sub
+
+        Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
+            MyBase.OnCellValidating(e)
+            _cellEdited = False
+            _hasPending = False
+            If e.Cancel OrElse Not IsCurrentCellInEditMode OrElse Not IsCurrentCellDirty Then Return
+            Dim c As GridEXColumn = ColumnOf(e.ColumnIndex)
+            If c Is Nothing Then Return
+            Dim cell As DataGridViewCell = Rows(e.RowIndex).Cells(e.ColumnIndex)
+            Dim v As Object
+            Try
+                v = cell.ParseFormattedValue(e.FormattedValue, cell.InheritedStyle, Nothing, Nothing)
+            Catch ex As Exception
+                Return ' left to the grid's own data error handling
+            End Try
+            Dim a As New UpdatingCellEventArgs(c, v, cell.Value)
+            RaiseEvent UpdatingCell(Me, a)
+            If a.Cancel Then
+                MyBase.CancelEdit()
+            Else
+                _cellEdited = True
+                If Not Equals(a.Value, v) Then
+                    _pending = a.Value
+                    _hasPending = True
+                End If
+            End If
+        End Sub
+
+        Protected Overrides Sub OnCellParsing(ByVal e As DataGridViewCellParsingEventArgs)
+            MyBase.OnCellParsing(e)
+            If _hasPending Then
+                e.Value = _pending
+                e.ParsingApplied = True
+                _hasPending = False
+            End If
+        End Sub
+
+        Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnCellEndEdit(e)
+            If _cellEdited AndAlso UpdateMode = UpdateMode.CellUpdate Then
+                _cellEdited = False
+                If RecordAccepted() Then EndRowEdit(True) Else EndRowEdit(False)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnRowValidating(ByVal e As DataGridViewCellCancelEventArgs)
+            MyBase.OnRowValidating(e)
+            If e.Cancel OrElse _inRecord OrElse _dv Is Nothing OrElse e.RowIndex < 0 OrElse e.RowIndex >= _dv.Count Then Return
+            Dim r As DataRowView = _dv(e.RowIndex)
+            If Not (r.IsEdit OrElse r.IsNew OrElse IsCurrentCellDirty) Then Return
+            If Not RecordAccepted() Then e.Cancel = True
+        End Sub
+
+        Protected Overrides Sub OnCellClick(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnCellClick(e)
+            Dim c As GridEXColumn = ColumnOf(e.ColumnIndex)
+            If c IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso c.ButtonStyle <> ButtonStyle.NoButton Then RaiseEvent ColumnButtonClick(Me, New ColumnActionEventArgs(c))
+        End Sub
+
+        Protected Overrides Sub OnUserDeletedRow(ByVal e As DataGridViewRowEventArgs)
+            MyBase.OnUserDeletedRow(e)
+            RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
+            ' A value the column cannot take keeps the user in the cell; no dialog.
+            MyBase.OnDataError(False, e)
+            e.ThrowException = False
+        End Sub
+    End Class
+
+    ''' <summary>The root table of a grid (its rows are shown) or one of its child tables.</summary>
+    Public Class GridEXTable
+        Friend ReadOnly IsRoot As Boolean
+        Friend ReadOnly GridEX As GridEX
+        Private _filter As GridEXFilterCondition
+        Private _rowHeight As Integer
+
+        Friend Sub New(ByVal grid As GridEX, ByVal table As DataTable, ByVal withChildTables As Boolean, ByVal isRoot As Boolean)
+            GridEX = grid
+            Me.IsRoot = isRoot
+            Columns = New GridEXColumnCollection(Me)
+            Caption = table.TableName
+            For Each dc As DataColumn In table.Columns
+                Dim c As GridEXColumn = Columns.Add()
+                c.Key = dc.ColumnName
+                c.DataMember = dc.ColumnName
+                c.Caption = dc.ColumnName
+            Next
+            If withChildTables Then
+                For Each rel As DataRelation In table.ChildRelations
+                    ChildTables.Add(New GridEXTable(grid, rel.ChildTable, True, False))
+                Next
+            End If
+            If isRoot Then
+                Groups.Changed = AddressOf grid.ApplyOrder
+                SortKeys.Changed = AddressOf grid.ApplyOrder
+            End If
+        End Sub
+
+        Public ReadOnly Property Columns As GridEXColumnCollection
+        Public ReadOnly Property ChildTables As New List(Of GridEXTable)
+        Public ReadOnly Property Groups As New GridEXCollection(Of GridEXGroup)
+        Public ReadOnly Property SortKeys As New GridEXSortKeyCollection
+        Public ReadOnly Property FormatConditions As New List(Of GridEXFormatCondition)
+        Public ReadOnly Property HeaderFormatStyle As New GridEXFormatStyle
+        Public Property Caption As String
+        Public Property AllowGroup As Boolean = True
+        ' Look-only on child tables (their rows are not shown).
+        Public Property AllowAddNew As InheritableBoolean
+        Public Property AllowEdit As InheritableBoolean
+        Public Property AllowDelete As InheritableBoolean
+
+        Public Property RowHeight As Integer
+            Get
+                Return _rowHeight
+            End Get
+            Set(ByVal value As Integer)
+                _rowHeight = value
+                If IsRoot AndAlso value > 0 Then GridEX.RowTemplate.Height = value
+            End Set
+        End Property
+
+        ''' <summary>On the root table, filters the grid's rows.</summary>
+        Public Property FilterCondition As GridEXFilterCondition
+            Get
+                Return _filter
+            End Get
+            Set(ByVal value As GridEXFilterCondition)
+                _filter = value
+                If IsRoot Then GridEX.ApplyFilter()
+            End Set
+        End Property
+    End Class
+
+    Public Class GridEXColumnCollection
+        Inherits Collection(Of GridEXColumn)
+        Private ReadOnly _table As GridEXTable
+
+        Friend Sub New(ByVal table As GridEXTable)
+            _table = table
+        End Sub
+
+        Public ReadOnly Property GridEX As GridEX
+            Get
+                Return _table.GridEX
+            End Get
+        End Property
+
+        ''' <summary>Adds a new column (bound or unbound, as its BoundMode says).</summary>
+        Public Overloads Function Add() As GridEXColumn
+            Dim c As New GridEXColumn
+            Add(c)
+            Return c
+        End Function
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As GridEXColumn)
+            item.TableRef = _table
+            MyBase.InsertItem(index, item)
+            item.Sync()
+        End Sub
+
+        ''' <summary>The column with this Key (any case), or Nothing.</summary>
+        Default Public Overloads ReadOnly Property Item(ByVal key As String) As GridEXColumn
+            Get
+                For Each c As GridEXColumn In Me
+                    If String.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase) Then Return c
+                Next
+                Return Nothing
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>A column of a GridEXTable. On the root table it keeps one DataGridView column in step:
+    ''' a text, drop-down (over ValueList), check box, image or button column as its settings ask.</summary>
+    Public Class GridEXColumn
+        Friend TableRef As GridEXTable
+        Friend DgvColumn As DataGridViewColumn
+        Private _key, _dataMember, _caption, _buttonText As String
+        Private _visible As Boolean = True
+        Private _width, _pos, _maxLength As Integer
+        Private _editType As EditType
+        Private _bound As ColumnBoundMode
+        Private _type As ColumnType
+        Private _image, _buttonImage As Image
+        Private _buttonStyle As ButtonStyle
+        Private _hasValueList As Boolean
+        Private _textAlign, _headerAlign As TextAlignment
+
+        Public Sub New()
+            ValueList.Changed = AddressOf Sync
+        End Sub
+
+        ' Look-only settings.
+        Public Property ButtonDisplayMode As CellButtonDisplayMode
+        Public ReadOnly Property CellStyle As New GridEXFormatStyle
+        Public Property AllowGroup As Boolean = True
+        Public Property AllowDrag As Boolean = True
+        Public Property UpDownMinimum As Integer
+        Public Property UpDownMaximum As Integer
+        Public Property UpDownIncrement As Integer
+
+        ''' <summary>None and NoEdit keep the column out of a FilterEditor's fields.</summary>
+        Public Property FilterEditType As FilterEditType
+        Public ReadOnly Property ValueList As New GridEXValueListItemCollection
+
+        Public ReadOnly Property Table As GridEXTable
+            Get
+                Return TableRef
+            End Get
+        End Property
+
+        ''' <summary>The column's place in its table's Columns.</summary>
+        Public ReadOnly Property Index As Integer
+            Get
+                Return If(TableRef Is Nothing, -1, TableRef.Columns.IndexOf(Me))
+            End Get
+        End Property
+
+        Public Property Key As String
+            Get
+                Return _key
+            End Get
+            Set(ByVal value As String)
+                _key = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property DataMember As String
+            Get
+                Return _dataMember
+            End Get
+            Set(ByVal value As String)
+                _dataMember = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property Caption As String
+            Get
+                Return _caption
+            End Get
+            Set(ByVal value As String)
+                _caption = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(ByVal value As Boolean)
+                _visible = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property Width As Integer
+            Get
+                Return If(DgvColumn Is Nothing, _width, DgvColumn.Width)
+            End Get
+            Set(ByVal value As Integer)
+                _width = value
+                Sync()
+            End Set
+        End Property
+
+        ''' <summary>The place among the shown columns; setting it moves the others along.</summary>
+        Public Property Position As Integer
+            Get
+                Return If(DgvColumn Is Nothing, _pos, DgvColumn.DisplayIndex)
+            End Get
+            Set(ByVal value As Integer)
+                _pos = value
+                If DgvColumn IsNot Nothing Then DgvColumn.DisplayIndex = Math.Max(0, Math.Min(value, DgvColumn.DataGridView.Columns.Count - 1))
+            End Set
+        End Property
+
+        Public Property EditType As EditType
+            Get
+                Return _editType
+            End Get
+            Set(ByVal value As EditType)
+                _editType = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property MaxLength As Integer
+            Get
+                Return _maxLength
+            End Get
+            Set(ByVal value As Integer)
+                _maxLength = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property BoundMode As ColumnBoundMode
+            Get
+                Return _bound
+            End Get
+            Set(ByVal value As ColumnBoundMode)
+                _bound = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property ColumnType As ColumnType
+            Get
+                Return _type
+            End Get
+            Set(ByVal value As ColumnType)
+                _type = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property Image As Image
+            Get
+                Return _image
+            End Get
+            Set(ByVal value As Image)
+                _image = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property ButtonStyle As ButtonStyle
+            Get
+                Return _buttonStyle
+            End Get
+            Set(ByVal value As ButtonStyle)
+                _buttonStyle = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property ButtonText As String
+            Get
+                Return _buttonText
+            End Get
+            Set(ByVal value As String)
+                _buttonText = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property ButtonImage As Image
+            Get
+                Return _buttonImage
+            End Get
+            Set(ByVal value As Image)
+                _buttonImage = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property HasValueList As Boolean
+            Get
+                Return _hasValueList
+            End Get
+            Set(ByVal value As Boolean)
+                _hasValueList = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property TextAlignment As TextAlignment
+            Get
+                Return _textAlign
+            End Get
+            Set(ByVal value As TextAlignment)
+                _textAlign = value
+                Sync()
+            End Set
+        End Property
+
+        Public Property HeaderAlignment As TextAlignment
+            Get
+                Return _headerAlign
+            End Get
+            Set(ByVal value As TextAlignment)
+                _headerAlign = value
+                Sync()
+            End Set
+        End Property
+
+        Public Sub AutoSize()
+            If DgvColumn IsNot Nothing Then Width = DgvColumn.GetPreferredWidth(DataGridViewAutoSizeColumnMode.AllCells, True)
+        End Sub
+
+        Private Shared Function Align(ByVal a As TextAlignment) As DataGridViewContentAlignment
+            Select Case a
+                Case TextAlignment.Center : Return DataGridViewContentAlignment.MiddleCenter
+                Case TextAlignment.Far : Return DataGridViewContentAlignment.MiddleRight
+            End Select
+            Return DataGridViewContentAlignment.MiddleLeft
+        End Function
+
+        ''' <summary>Makes the DataGridView column match this column's settings, replacing it by one of
+        ''' another kind when the settings ask for it.</summary>
+        Friend Sub Sync()
+            If TableRef Is Nothing OrElse Not TableRef.IsRoot Then Return
+            Dim g As GridEX = TableRef.GridEX
+            Dim t As DataTable = If(g.BoundView Is Nothing, Nothing, g.BoundView.Table)
+            Dim field As DataColumn = Nothing
+            If _bound = ColumnBoundMode.Bound AndAlso t IsNot Nothing AndAlso _dataMember <> "" AndAlso t.Columns.Contains(_dataMember) Then field = t.Columns(_dataMember)
+            Dim want As Type = GetType(DataGridViewTextBoxColumn)
+            If _buttonStyle <> ButtonStyle.NoButton Then
+                want = If(_buttonText <> "", GetType(DataGridViewButtonColumn), GetType(DataGridViewImageColumn))
+            ElseIf (_type = ColumnType.Image OrElse _type = ColumnType.ImageAndText) AndAlso _image IsNot Nothing AndAlso field Is Nothing Then
+                want = GetType(DataGridViewImageColumn)
+            ElseIf (_editType = EditType.Combo OrElse _editType = EditType.DropDownList) AndAlso ValueList.Count > 0 Then
+                want = GetType(DataGridViewComboBoxColumn)
+            ElseIf _type = ColumnType.CheckBox AndAlso field IsNot Nothing AndAlso field.DataType Is GetType(Boolean) Then
+                want = GetType(DataGridViewCheckBoxColumn)
+            End If
+            Dim old As DataGridViewColumn = DgvColumn
+            Dim dc As DataGridViewColumn = If(old IsNot Nothing AndAlso old.GetType() Is want, old, CType(Activator.CreateInstance(want), DataGridViewColumn))
+            dc.DataPropertyName = If(field Is Nothing, "", field.ColumnName)
+            dc.Name = If(_key <> "", _key, _dataMember)
+            dc.HeaderText = _caption
+            dc.Visible = _visible
+            If _width > 0 Then dc.Width = _width
+            dc.DefaultCellStyle.Alignment = Align(_textAlign)
+            dc.HeaderCell.Style.Alignment = Align(_headerAlign)
+            If TypeOf dc Is DataGridViewTextBoxColumn Then
+                CType(dc, DataGridViewTextBoxColumn).MaxInputLength = If(_maxLength > 0, _maxLength, 32767)
+            ElseIf TypeOf dc Is DataGridViewImageColumn Then
+                CType(dc, DataGridViewImageColumn).Image = If(_buttonImage, _image)
+            ElseIf TypeOf dc Is DataGridViewButtonColumn Then
+                CType(dc, DataGridViewButtonColumn).Text = _buttonText
+                CType(dc, DataGridViewButtonColumn).UseColumnTextForButtonValue = True
+            ElseIf TypeOf dc Is DataGridViewComboBoxColumn Then
+                ' The choices, with each value in the type of the bound field so cells match them.
+                Dim items As New List(Of GridEXValueListItem)
+                For Each it As GridEXValueListItem In ValueList
+                    Dim v As Object = it.Value
+                    Try
+                        If field IsNot Nothing AndAlso v IsNot Nothing AndAlso v IsNot DBNull.Value Then v = If(field.DataType Is GetType(Guid), New Guid(v.ToString()), Convert.ChangeType(v, field.DataType))
+                    Catch ex As Exception
+                    End Try
+                    items.Add(New GridEXValueListItem With {.Value = v, .Text = it.Text})
+                Next
+                Dim cb As DataGridViewComboBoxColumn = CType(dc, DataGridViewComboBoxColumn)
+                cb.DataSource = Nothing
+                cb.ValueMember = "Value"
+                cb.DisplayMember = "Text"
+                cb.DataSource = items
+            End If
+            If old Is dc Then Return
+            If old Is Nothing Then
+                g.Columns.Add(dc)
+            Else
+                Dim i As Integer = old.Index, d As Integer = old.DisplayIndex
+                g.Columns.RemoveAt(i)
+                g.Columns.Insert(i, dc)
+                dc.DisplayIndex = d
+            End If
+            DgvColumn = dc
+        End Sub
+    End Class
+
+End Namespace
