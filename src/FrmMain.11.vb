@@ -3,7 +3,7 @@ Imports Janus.Windows.GridEX
 Imports System.Xml
 Imports System.Drawing.Imaging
 Imports System.IO
-Imports System.Data.OleDb
+Imports JetOleDb
 
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,5 @@
 Imports System.Resources
-Imports System.Data.OleDb
+Imports JetOleDb
 Imports System.IO
 Imports System.Reflection
 Imports Janus.Windows.ExplorerBar

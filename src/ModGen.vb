@@ -131,7 +131,7 @@ Module ModGen
         Dim ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & fileName & _
             ";Jet OLEDB:Database Password=#password#"
         Dim jroProgId$ = "JRO.JetEngine"
-        Dim jro As Object = Activator.CreateInstance(Type.GetTypeFromProgID(jroProgId))
+        Dim jro As Object = CreateObject(jroProgId)
         Dim compactArgs(0 To 1) As Object
         compactArgs(0) = ConnectionString
         ' The compacted copy goes to fileName plus ".tmp" in Jet 4 format (Engine Type 5), with
