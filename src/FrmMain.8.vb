@@ -419,7 +419,7 @@ Partial Public Class FrmMain
 
         With myON
             .Connection = ANA_APTTableAdapter.Connection
-            .CommandType = CommandType.Text
+            .CommandType = System.Data.CommandType.Text
             sqlWhere = ""
             ' Example: Block "A", Floor "", Apt "3" and no ID_APT give WHERE (Block=?) AND (Floor
             ' IS NULL) AND (Apt=?) with the parameters A and 3.
