@@ -193,7 +193,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub SetResourceValue()
 
-        Dim resources As ComponentModel.ComponentResourceManager = New ComponentModel.ComponentResourceManager(GetType(FrmMain))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMain))
 
         resources.ApplyResources(Me.uisbMainForm, "uisbMainForm")
 

@@ -11,7 +11,6 @@ Partial Public Class FrmMain
     ''' form's resources, for the current UI culture.
     ''' </summary>
     Private Sub PresetRes()
-        Me.Icon = My.Resources.Alreria
         ExplorerBar1.BackgroundImage = My.Resources.SPALSH
         uisbMainForm.Panels("pnlDescriPrj").Text = My.Resources.PRJNAME & " " & glNAME_PRJ
         grdDetail.BuiltInTexts.Item(GridEXBuiltInText.GroupByBoxInfo) = My.Resources.GROUPBYBOXINFO
