@@ -67,7 +67,7 @@ Partial Public Class FrmMain
     Private Sub grdDetail_UpdatingRecord(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles grdDetail.UpdatingRecord
         Dim ID_MEMBER, ID_APT As Guid
         Dim ID_BADGE As String
-        Dim OldIndex, NewIndex As Object
+        Dim OldIndex, NewIndex, ID_FUNCTION As Object
         Dim MemberRow As DataRub.ANA_MEMBERRow
         Dim lcMsgErr As String = ""
 
@@ -114,10 +114,11 @@ Partial Public Class FrmMain
                     Case CurView.vMEMBER_ALFABETICO, CurView.vMEMBER_GROUP_APT
                         ' ID_FUNCTION is the only editable column of a badge; a badge has one
                         ' function, so its function row is replaced.
-                        grdDetail.UpdateData()
                         ID_BADGE = grdDetail.CurrentRow.Cells("ID_BADGE").Value
+                        ID_FUNCTION = grdDetail.CurrentRow.Cells("ID_FUNCTION").Value
+                        grdDetail.UpdateData()
                         AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
-                        AsS_BADGE_FUNCTIONTableAdapter.Insert(ID_BADGE, grdDetail.CurrentRow.Cells("ID_FUNCTION").Value)
+                        AsS_BADGE_FUNCTIONTableAdapter.Insert(ID_BADGE, ID_FUNCTION)
                 End Select
             Catch ex As Exception
                 e.Cancel = True
