@@ -43,9 +43,6 @@ Partial Public Class FrmMain
         ' Cerca Indice prima della cancellazione cosi' salva a che punto della sequenza si lavora
         Dim OldIndex As Integer = ANA_MEMBERTableAdapter.GetIndex4Member(ID_MEMBER)
 
-        '  GetCurrent and Update ID_APT
-        ID_MEMBER = grdDetail.CurrentRow.Cells(0).Value
-
         'cancella appartenenza APT
         AsS_MEMBER_APTTableAdapter.Delete4ID_MEMBER(ID_MEMBER)
 
