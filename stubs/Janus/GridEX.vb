@@ -16,8 +16,10 @@ Namespace Janus.Windows.GridEX
         Private _dataMember As String = ""
         Private _allowEdit, _allowAddNew, _allowDelete, _rowHeaders As InheritableBoolean
         Private _selectionMode As SelectionMode
-        Private _cellEdited, _hasPending, _inRecord As Boolean
-        Private _pending As Object
+        Private _hasPending, _inRecord, _validated, _moving, _adding As Boolean
+        Private _pending As Object ' the value a cell takes instead of the edited one
+        Private _targetCol As Integer
+        Private _editedRow As Integer = -1 ' the row holding accepted cell edits not yet through UpdatingRecord
 
         Public Event UpdatingCell As EventHandler(Of UpdatingCellEventArgs)
         Public Event UpdatingRecord As CancelEventHandler
@@ -149,6 +151,7 @@ Namespace Janus.Windows.GridEX
             End If
             ClearStructure()
             If t Is Nothing Then Return
+            _editedRow = -1
             _dv = New DataView(t)
             _root = New GridEXTable(Me, t, withChildTables, True)
             MyBase.DataSource = _dv
@@ -156,6 +159,7 @@ Namespace Janus.Windows.GridEX
         End Sub
 
         Public Sub ClearStructure()
+            CurrentCell = Nothing
             MyBase.DataSource = Nothing
             MyBase.Columns.Clear()
             _root = Nothing
@@ -167,6 +171,7 @@ Namespace Janus.Windows.GridEX
             If _dv Is Nothing Then Return
             Dim f As GridEXFilterCondition = _root.FilterCondition
             _dv.RowFilter = If(f Is Nothing, "", f.ToExpression(_dv.Table))
+            Rebind()
             RaiseEvent FilterApplied(Me, EventArgs.Empty)
         End Sub
 
@@ -184,6 +189,16 @@ Namespace Janus.Windows.GridEX
                 If c IsNot Nothing AndAlso c.BoundMode = ColumnBoundMode.Bound AndAlso _dv.Table.Columns.Contains(c.DataMember) Then keys.Add("[" & c.DataMember & "] ASC")
             Next
             _dv.Sort = String.Join(", ", keys.ToArray())
+            Rebind()
+        End Sub
+
+        ''' <summary>Shows the rows anew: Mono's DataGridView does not take back rows on a list reset.</summary>
+        Private Sub Rebind()
+            If IsCurrentCellInEditMode Then MyBase.EndEdit()
+            EndRowEdit(True)
+            _editedRow = -1
+            MyBase.DataSource = Nothing
+            MyBase.DataSource = _dv
         End Sub
 
         ''' <summary>Rows shown (after the filter).</summary>
@@ -274,7 +289,7 @@ Namespace Janus.Windows.GridEX
         ''' <summary>True while the current row holds an edit not yet written to the data.</summary>
         Public ReadOnly Property DataChanged As Boolean
             Get
-                If IsCurrentCellDirty Then Return True
+                If IsCurrentCellDirty OrElse _editedRow >= 0 Then Return True
                 Dim r As GridEXRow = CurrentRow
                 Return r IsNot Nothing AndAlso r.DataRow IsNot Nothing AndAlso (r.DataRow.IsEdit OrElse r.DataRow.IsNew)
             End Get
@@ -284,11 +299,13 @@ Namespace Janus.Windows.GridEX
         Public Sub UpdateData()
             If IsCurrentCellInEditMode Then MyBase.EndEdit()
             EndRowEdit(True)
+            _editedRow = -1
         End Sub
 
         Public Sub CancelCurrentEdit()
             If IsCurrentCellInEditMode Then MyBase.CancelEdit()
             EndRowEdit(False)
+            _editedRow = -1
         End Sub
 
         Private Sub EndRowEdit(ByVal commit As Boolean)
@@ -329,59 +346,125 @@ Namespace Janus.Windows.GridEX
                 e.Cancel = True
                 Return
             End If
+            _validated = False
+            ' The row holds its edits (and its place in the sorted rows) until it is written.
+            If e.RowIndex < RowCount Then _dv(e.RowIndex).BeginEdit()
             MyBase.OnCellBeginEdit(e)
         End Sub
 
         Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
             MyBase.OnCellValidating(e)
-            _cellEdited = False
+            ' Mono may validate one edit more than once: it is reported once.
+            If e.Cancel OrElse Not IsCurrentCellInEditMode OrElse _validated Then Return
             _hasPending = False
-            If e.Cancel OrElse Not IsCurrentCellInEditMode OrElse Not IsCurrentCellDirty Then Return
             Dim c As GridEXColumn = ColumnOf(e.ColumnIndex)
             If c Is Nothing Then Return
             Dim cell As DataGridViewCell = Rows(e.RowIndex).Cells(e.ColumnIndex)
             Dim v As Object
             Try
-                v = cell.ParseFormattedValue(e.FormattedValue, cell.InheritedStyle, Nothing, Nothing)
+                v = ParseValue(c, cell, e.FormattedValue)
             Catch ex As Exception
                 Return ' left to the grid's own data error handling
             End Try
+            If Equals(v, cell.Value) Then Return
+            _validated = True
             Dim a As New UpdatingCellEventArgs(c, v, cell.Value)
             RaiseEvent UpdatingCell(Me, a)
-            If a.Cancel Then
-                MyBase.CancelEdit()
-            Else
-                _cellEdited = True
-                If Not Equals(a.Value, v) Then
-                    _pending = a.Value
-                    _hasPending = True
-                End If
+            ' Cancel puts the old value back; a handler may also change the value. Either is written
+            ' once the grid has stored the edited one.
+            Dim keep As Object = If(a.Cancel, a.InitialValue, a.Value)
+            If Not Equals(keep, v) Then
+                _pending = keep
+                _hasPending = True
+            End If
+            If Not a.Cancel Then
+                _editedRow = e.RowIndex
             End If
         End Sub
 
-        Protected Overrides Sub OnCellParsing(ByVal e As DataGridViewCellParsingEventArgs)
-            MyBase.OnCellParsing(e)
-            If _hasPending Then
-                e.Value = _pending
-                e.ParsingApplied = True
-                _hasPending = False
+        ''' <summary>The value an edited text stands for: the value-list item it names, DBNull for
+        ''' nothing, else the text in the type of the bound field.</summary>
+        Private Function ParseValue(ByVal c As GridEXColumn, ByVal cell As DataGridViewCell, ByVal formatted As Object) As Object
+            If Not TypeOf formatted Is String Then Return formatted
+            Dim s As String = CStr(formatted)
+            Dim cb As DataGridViewComboBoxColumn = TryCast(c.DgvColumn, DataGridViewComboBoxColumn)
+            If cb IsNot Nothing Then
+                For Each it As GridEXValueListItem In CType(cb.DataSource, List(Of GridEXValueListItem))
+                    If it.Text = s Then Return it.Value
+                Next
             End If
-        End Sub
+            If s = "" Then Return DBNull.Value
+            Dim t As Type = cell.ValueType
+            If c.BoundMode = ColumnBoundMode.Bound AndAlso _dv.Table.Columns.Contains(c.DataMember) Then t = _dv.Table.Columns(c.DataMember).DataType
+            If t Is Nothing OrElse t Is GetType(Object) OrElse t Is GetType(String) Then Return s
+            If t Is GetType(Guid) Then Return New Guid(s)
+            Return Convert.ChangeType(s, t)
+        End Function
 
         Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
-            MyBase.OnCellEndEdit(e)
-            If _cellEdited AndAlso UpdateMode = UpdateMode.CellUpdate Then
-                _cellEdited = False
-                If RecordAccepted() Then EndRowEdit(True) Else EndRowEdit(False)
+            If _hasPending Then
+                _hasPending = False
+                Rows(e.RowIndex).Cells(e.ColumnIndex).Value = _pending
             End If
+            If e.RowIndex <> _editedRow AndAlso e.RowIndex < RowCount AndAlso _dv(e.RowIndex).IsEdit Then _dv(e.RowIndex).CancelEdit()
+            MyBase.OnCellEndEdit(e)
         End Sub
 
-        Protected Overrides Sub OnRowValidating(ByVal e As DataGridViewCellCancelEventArgs)
-            MyBase.OnRowValidating(e)
-            If e.Cancel OrElse _inRecord OrElse _dv Is Nothing OrElse e.RowIndex < 0 OrElse e.RowIndex >= _dv.Count Then Return
-            Dim r As DataRowView = _dv(e.RowIndex)
-            If Not (r.IsEdit OrElse r.IsNew OrElse IsCurrentCellDirty) Then Return
-            If Not RecordAccepted() Then e.Cancel = True
+        ''' <summary>Leaving a row with accepted edits (in CellUpdate mode, leaving an edited cell)
+        ''' raises UpdatingRecord while that row is still current; Cancel keeps the user on it,
+        ''' otherwise the row is written to the data.</summary>
+        Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+            If Not _inRecord AndAlso Not _moving AndAlso CurrentCell IsNot Nothing AndAlso (rowIndex <> CurrentCell.RowIndex OrElse UpdateMode = UpdateMode.CellUpdate) Then
+                _moving = True
+                Try
+                    If IsCurrentCellInEditMode AndAlso Not MyBase.EndEdit() Then Return False
+                    If _editedRow = CurrentCell.RowIndex Then
+                        If Not RecordAccepted() Then Return False
+                        _editedRow = -1
+                        EndRowEdit(True)
+                    End If
+                Finally
+                    _moving = False
+                End Try
+            End If
+            ' While Mono adds the new row it moves onto it again: to the column the user chose.
+            If Not _adding Then
+                _targetCol = columnIndex
+            ElseIf columnIndex >= 0 AndAlso rowIndex >= 0 Then
+                columnIndex = _targetCol
+            End If
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
+
+        ''' <summary>Mono adds the data row for the new-row line here and, moving onto it, comes back
+        ''' here once more: that second call would end the first row unfinished and add another.</summary>
+        Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
+            If _adding Then Return
+            _adding = True
+            Try
+                MyBase.OnUserAddedRow(e)
+            Finally
+                _adding = False
+            End Try
+        End Sub
+
+        ''' <summary>Image columns show their image; drop-down columns show the text of the value's item.</summary>
+        Protected Overrides Sub OnCellFormatting(ByVal e As DataGridViewCellFormattingEventArgs)
+            MyBase.OnCellFormatting(e)
+            Dim c As GridEXColumn = ColumnOf(e.ColumnIndex)
+            If c Is Nothing Then Return
+            If TypeOf c.DgvColumn Is DataGridViewImageColumn AndAlso (e.Value Is Nothing OrElse e.Value Is DBNull.Value) Then
+                e.Value = CType(c.DgvColumn, DataGridViewImageColumn).Image
+                e.FormattingApplied = True
+            ElseIf TypeOf c.DgvColumn Is DataGridViewComboBoxColumn Then
+                For Each it As GridEXValueListItem In CType(CType(c.DgvColumn, DataGridViewComboBoxColumn).DataSource, List(Of GridEXValueListItem))
+                    If Equals(it.Value, e.Value) Then
+                        e.Value = it.Text
+                        e.FormattingApplied = True
+                        Exit For
+                    End If
+                Next
+            End If
         End Sub
 
         Protected Overrides Sub OnCellClick(ByVal e As DataGridViewCellEventArgs)
@@ -390,10 +473,13 @@ Namespace Janus.Windows.GridEX
             If c IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso c.ButtonStyle <> ButtonStyle.NoButton Then RaiseEvent ColumnButtonClick(Me, New ColumnActionEventArgs(c))
         End Sub
 
-        Protected Overrides Sub OnUserDeletedRow(ByVal e As DataGridViewRowEventArgs)
-            MyBase.OnUserDeletedRow(e)
-            RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
-        End Sub
+        ''' <summary>RecordsDeleted follows the Delete key when it removed rows.</summary>
+        Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+            Dim before As Integer = RowCount
+            Dim done As Boolean = MyBase.ProcessDataGridViewKey(e)
+            If e.KeyCode = Keys.Delete AndAlso RowCount < before Then RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
+            Return done
+        End Function
 
         Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
             ' A value the column cannot take keeps the user in the cell; no dialog.
@@ -432,6 +518,15 @@ Namespace Janus.Windows.GridEX
         End Sub
 
         Public ReadOnly Property Columns As GridEXColumnCollection
+        ''' <summary>The columns in the order they are shown (their Position).</summary>
+        Friend ReadOnly Shown As New List(Of GridEXColumn)
+
+        Friend Sub ApplyPositions()
+            For i As Integer = 0 To Shown.Count - 1
+                If Shown(i).DgvColumn IsNot Nothing Then Shown(i).DgvColumn.DisplayIndex = i
+            Next
+        End Sub
+
         Public ReadOnly Property ChildTables As New List(Of GridEXTable)
         Public ReadOnly Property Groups As New GridEXCollection(Of GridEXGroup)
         Public ReadOnly Property SortKeys As New GridEXSortKeyCollection
@@ -490,6 +585,7 @@ Namespace Janus.Windows.GridEX
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As GridEXColumn)
             item.TableRef = _table
             MyBase.InsertItem(index, item)
+            _table.Shown.Add(item)
             item.Sync()
         End Sub
 
@@ -504,6 +600,18 @@ Namespace Janus.Windows.GridEX
         End Property
     End Class
 
+    ''' <summary>A drop-down cell whose chosen text is stored as its item's value (Mono's own cell
+    ''' would try to convert the text itself).</summary>
+    Friend Class ValueListCell
+        Inherits DataGridViewComboBoxCell
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
+            For Each it As GridEXValueListItem In CType(CType(OwningColumn, DataGridViewComboBoxColumn).DataSource, List(Of GridEXValueListItem))
+                If Equals(it.Text, formattedValue) Then Return it.Value
+            Next
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+    End Class
+
     ''' <summary>A column of a GridEXTable. On the root table it keeps one DataGridView column in step:
     ''' a text, drop-down (over ValueList), check box, image or button column as its settings ask.</summary>
     Public Class GridEXColumn
@@ -511,7 +619,7 @@ Namespace Janus.Windows.GridEX
         Friend DgvColumn As DataGridViewColumn
         Private _key, _dataMember, _caption, _buttonText As String
         Private _visible As Boolean = True
-        Private _width, _pos, _maxLength As Integer
+        Private _width, _maxLength As Integer
         Private _editType As EditType
         Private _bound As ColumnBoundMode
         Private _type As ColumnType
@@ -603,11 +711,13 @@ Namespace Janus.Windows.GridEX
         ''' <summary>The place among the shown columns; setting it moves the others along.</summary>
         Public Property Position As Integer
             Get
-                Return If(DgvColumn Is Nothing, _pos, DgvColumn.DisplayIndex)
+                Return If(TableRef Is Nothing, -1, TableRef.Shown.IndexOf(Me))
             End Get
             Set(ByVal value As Integer)
-                _pos = value
-                If DgvColumn IsNot Nothing Then DgvColumn.DisplayIndex = Math.Max(0, Math.Min(value, DgvColumn.DataGridView.Columns.Count - 1))
+                If TableRef Is Nothing Then Return
+                TableRef.Shown.Remove(Me)
+                TableRef.Shown.Insert(Math.Max(0, Math.Min(value, TableRef.Shown.Count)), Me)
+                TableRef.ApplyPositions()
             End Set
         End Property
 
@@ -779,6 +889,7 @@ Namespace Janus.Windows.GridEX
                     items.Add(New GridEXValueListItem With {.Value = v, .Text = it.Text})
                 Next
                 Dim cb As DataGridViewComboBoxColumn = CType(dc, DataGridViewComboBoxColumn)
+                If Not TypeOf cb.CellTemplate Is ValueListCell Then cb.CellTemplate = New ValueListCell
                 cb.DataSource = Nothing
                 cb.ValueMember = "Value"
                 cb.DisplayMember = "Text"
@@ -788,12 +899,12 @@ Namespace Janus.Windows.GridEX
             If old Is Nothing Then
                 g.Columns.Add(dc)
             Else
-                Dim i As Integer = old.Index, d As Integer = old.DisplayIndex
+                Dim i As Integer = old.Index
                 g.Columns.RemoveAt(i)
                 g.Columns.Insert(i, dc)
-                dc.DisplayIndex = d
             End If
             DgvColumn = dc
+            If old IsNot Nothing Then TableRef.ApplyPositions()
         End Sub
     End Class
 
