@@ -16,7 +16,7 @@ Namespace Janus.Windows.GridEX
         Private _dataMember As String = ""
         Private _allowEdit, _allowAddNew, _allowDelete, _rowHeaders As InheritableBoolean
         Private _selectionMode As SelectionMode
-        Private _hasPending, _inRecord, _validated, _moving, _adding As Boolean
+        Private _hasPending, _inRecord, _validated, _moving, _adding, _byUser, _binding As Boolean
         Private _pending As Object ' the value a cell takes instead of the edited one
         Private _targetCol As Integer
         Private _editedRow As Integer = -1 ' the row holding accepted cell edits not yet through UpdatingRecord
@@ -154,13 +154,13 @@ Namespace Janus.Windows.GridEX
             _editedRow = -1
             _dv = New DataView(t)
             _root = New GridEXTable(Me, t, withChildTables, True)
-            MyBase.DataSource = _dv
+            Bind(_dv)
             RaiseEvent StructureChanged(Me, EventArgs.Empty)
         End Sub
 
         Public Sub ClearStructure()
             CurrentCell = Nothing
-            MyBase.DataSource = Nothing
+            Bind(Nothing)
             MyBase.Columns.Clear()
             _root = Nothing
             _dv = Nothing
@@ -197,8 +197,17 @@ Namespace Janus.Windows.GridEX
             If IsCurrentCellInEditMode Then MyBase.EndEdit()
             EndRowEdit(True)
             _editedRow = -1
-            MyBase.DataSource = Nothing
-            MyBase.DataSource = _dv
+            Bind(Nothing)
+            Bind(_dv)
+        End Sub
+
+        Private Sub Bind(ByVal list As DataView)
+            _binding = True
+            Try
+                MyBase.DataSource = list
+            Finally
+                _binding = False
+            End Try
         End Sub
 
         ''' <summary>Rows shown (after the filter).</summary>
@@ -427,6 +436,9 @@ Namespace Janus.Windows.GridEX
                     _moving = False
                 End Try
             End If
+            ' Only the user (or binding) moves onto the new-row line: Mono also does when the bound
+            ' table is refilled, and adds a row there.
+            If Not _byUser AndAlso Not _binding AndAlso rowIndex >= 0 AndAlso rowIndex = NewRowIndex Then Return False
             ' While Mono adds the new row it moves onto it again: to the column the user chose.
             If Not _adding Then
                 _targetCol = columnIndex
@@ -453,7 +465,7 @@ Namespace Janus.Windows.GridEX
             MyBase.OnCellFormatting(e)
             Dim c As GridEXColumn = ColumnOf(e.ColumnIndex)
             If c Is Nothing Then Return
-            If TypeOf c.DgvColumn Is DataGridViewImageColumn AndAlso (e.Value Is Nothing OrElse e.Value Is DBNull.Value) Then
+            If TypeOf c.DgvColumn Is DataGridViewImageColumn AndAlso (Not TypeOf e.Value Is Image OrElse e.RowIndex = NewRowIndex) Then
                 e.Value = CType(c.DgvColumn, DataGridViewImageColumn).Image
                 e.FormattingApplied = True
             ElseIf TypeOf c.DgvColumn Is DataGridViewComboBoxColumn Then
@@ -476,10 +488,23 @@ Namespace Janus.Windows.GridEX
         ''' <summary>RecordsDeleted follows the Delete key when it removed rows.</summary>
         Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
             Dim before As Integer = RowCount
-            Dim done As Boolean = MyBase.ProcessDataGridViewKey(e)
+            _byUser = True
+            Try
+                ProcessDataGridViewKey = MyBase.ProcessDataGridViewKey(e)
+            Finally
+                _byUser = False
+            End Try
             If e.KeyCode = Keys.Delete AndAlso RowCount < before Then RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
-            Return done
         End Function
+
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            _byUser = True
+            Try
+                MyBase.OnMouseDown(e)
+            Finally
+                _byUser = False
+            End Try
+        End Sub
 
         Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
             ' A value the column cannot take keeps the user in the cell; no dialog.
@@ -854,7 +879,7 @@ Namespace Janus.Windows.GridEX
             Dim want As Type = GetType(DataGridViewTextBoxColumn)
             If _buttonStyle <> ButtonStyle.NoButton Then
                 want = If(_buttonText <> "", GetType(DataGridViewButtonColumn), GetType(DataGridViewImageColumn))
-            ElseIf (_type = ColumnType.Image OrElse _type = ColumnType.ImageAndText) AndAlso _image IsNot Nothing AndAlso field Is Nothing Then
+            ElseIf (_type = ColumnType.Image OrElse _type = ColumnType.ImageAndText) AndAlso _image IsNot Nothing Then
                 want = GetType(DataGridViewImageColumn)
             ElseIf (_editType = EditType.Combo OrElse _editType = EditType.DropDownList) AndAlso ValueList.Count > 0 Then
                 want = GetType(DataGridViewComboBoxColumn)
@@ -863,7 +888,8 @@ Namespace Janus.Windows.GridEX
             End If
             Dim old As DataGridViewColumn = DgvColumn
             Dim dc As DataGridViewColumn = If(old IsNot Nothing AndAlso old.GetType() Is want, old, CType(Activator.CreateInstance(want), DataGridViewColumn))
-            dc.DataPropertyName = If(field Is Nothing, "", field.ColumnName)
+            ' Image and button cells show the column's image or text, not the field.
+            dc.DataPropertyName = If(field Is Nothing OrElse TypeOf dc Is DataGridViewImageColumn OrElse TypeOf dc Is DataGridViewButtonColumn, "", field.ColumnName)
             dc.Name = If(_key <> "", _key, _dataMember)
             dc.HeaderText = _caption
             dc.Visible = _visible
