@@ -12,9 +12,7 @@ Namespace Janus.Windows.GridEX
 
         Private _root As GridEXTable
         Private _dv As DataView
-        Private _dataSource As Object
-        Private _dataMember As String = ""
-        Private _allowEdit, _allowAddNew, _allowDelete, _rowHeaders As InheritableBoolean
+        Private _allowAddNew, _allowDelete, _rowHeaders As InheritableBoolean
         Private _selectionMode As SelectionMode
         Private _hasPending, _inRecord, _validated, _moving, _adding, _byUser, _binding As Boolean
         Private _pending As Object ' the value a cell takes instead of the edited one
@@ -59,23 +57,9 @@ Namespace Janus.Windows.GridEX
         ''' <summary>WhenRowChanges: UpdatingRecord when the user leaves an edited row; CellUpdate: after each edited cell.</summary>
         Public Property UpdateMode As UpdateMode
 
+        ''' <summary>A DataSet (with DataMember naming its table), DataTable or DataView; shown by RetrieveStructure.</summary>
         Public Shadows Property DataSource As Object
-            Get
-                Return _dataSource
-            End Get
-            Set(ByVal value As Object)
-                _dataSource = value
-            End Set
-        End Property
-
-        Public Shadows Property DataMember As String
-            Get
-                Return _dataMember
-            End Get
-            Set(ByVal value As String)
-                _dataMember = value
-            End Set
-        End Property
+        Public Shadows Property DataMember As String = ""
 
         Public ReadOnly Property RootTable As GridEXTable
             Get
@@ -90,13 +74,6 @@ Namespace Janus.Windows.GridEX
         End Property
 
         Public Property AllowEdit As InheritableBoolean
-            Get
-                Return _allowEdit
-            End Get
-            Set(ByVal value As InheritableBoolean)
-                _allowEdit = value
-            End Set
-        End Property
 
         Public Property AllowAddNew As InheritableBoolean
             Get
@@ -142,12 +119,12 @@ Namespace Janus.Windows.GridEX
         ''' table's ChildRelations, in their order) and shows the table's rows.</summary>
         Public Sub RetrieveStructure(Optional ByVal withChildTables As Boolean = False)
             Dim t As DataTable = Nothing
-            If TypeOf _dataSource Is DataSet Then
-                t = CType(_dataSource, DataSet).Tables(_dataMember)
-            ElseIf TypeOf _dataSource Is DataView Then
-                t = CType(_dataSource, DataView).Table
+            If TypeOf DataSource Is DataSet Then
+                t = CType(DataSource, DataSet).Tables(DataMember)
+            ElseIf TypeOf DataSource Is DataView Then
+                t = CType(DataSource, DataView).Table
             Else
-                t = TryCast(_dataSource, DataTable)
+                t = TryCast(DataSource, DataTable)
             End If
             ClearStructure()
             If t Is Nothing Then Return
@@ -290,6 +267,7 @@ Namespace Janus.Windows.GridEX
             Set(ByVal value As Integer)
                 If _root Is Nothing OrElse value < 0 OrElse value >= _root.Columns.Count OrElse CurrentCell Is Nothing Then Return
                 Dim target As DataGridViewCell = Rows(CurrentCell.RowIndex).Cells(_root.Columns(value).DgvColumn.Index)
+                If Not target.Visible Then Return
                 ' The current cell cannot move while a row is being validated: do it right after.
                 If _inRecord Then BeginInvoke(New MethodInvoker(Sub() CurrentCell = target)) Else CurrentCell = target
             End Set
@@ -351,7 +329,7 @@ Namespace Janus.Windows.GridEX
 
         Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
             Dim c As GridEXColumn = ColumnOf(e.ColumnIndex)
-            If _allowEdit = InheritableBoolean.False OrElse c Is Nothing OrElse c.EditType = EditType.NoEdit OrElse c.ButtonStyle <> ButtonStyle.NoButton Then
+            If AllowEdit = InheritableBoolean.False OrElse c Is Nothing OrElse c.EditType = EditType.NoEdit OrElse c.ButtonStyle <> ButtonStyle.NoButton Then
                 e.Cancel = True
                 Return
             End If
