@@ -76,10 +76,10 @@ Public Class frmReadBadge
       Dim ch As Char()
       Dim FoundAll As Boolean
 
-      'Leggo eventuali dati residui
-      lcStr = COMM1.ReadExisting
+      'Scarto eventuali dati residui
+      COMM1.DiscardInBuffer()
 
-      ' The leftover bytes read above are thrown away so they cannot be taken as the reply to this
+      ' The leftover bytes are thrown away above so they cannot be taken as the reply to this
       ' command.
       lcStr = ""
       STRDAREP = ""
@@ -222,8 +222,7 @@ Public Class frmReadBadge
       COMM1.StopBits = IO.Ports.StopBits.One
       COMM1.Handshake = IO.Ports.Handshake.None
       COMM1.Parity = IO.Ports.Parity.None
-      COMM1.DiscardNull = False
-      COMM1.ParityReplace = 0
+      ' DiscardNull is False by default and ParityReplace acts only with parity: Mono implements neither.
       COMM1.PortName = "COM" & glComPort
 
 
@@ -612,7 +611,7 @@ Public Class frmReadBadge
          ' A card is awaited for up to 15 seconds, and each pass re-sends the find command.
          Do While Microsoft.VisualBasic.DateAndTime.Timer < TimerStart + 15
 
-            lcStr = COMM1.ReadExisting
+            COMM1.DiscardInBuffer()
 
             lcStr = ""
             lcComm = BuildFindLettore(lcNumLett)
