@@ -97,10 +97,9 @@ Partial Public Class FrmMain
                     cmd.Text = StrConv(culture.NativeName.ToString, VbStrConv.ProperCase)
                     cmd.Tag = dir.Name
 
-                    ' Only an exact, case-insensitive match between the culture string and the
-                    ' folder name is checked, so a folder "it" is not checked when the culture is
-                    ' "it-IT".
-                    If UCase(My.Application.UICulture.ToString) = UCase(dir.Name) Then
+                    ' The folder names the culture or its neutral parent, case ignored: Mono's
+                    ' ChangeUICulture("it") gives "it-IT".
+                    If UCase(My.Application.UICulture.ToString) = UCase(dir.Name) Or UCase(My.Application.UICulture.Parent.ToString) = UCase(dir.Name) Then
                         cmd.Checked = Janus.Windows.UI.InheritableBoolean.True
                     End If
 
