@@ -159,6 +159,10 @@ Namespace Janus.Windows.UI.Dock
             Return PanelCaptionStyle.Light
         End Function
 
+        Friend Overridable Function CaptionText() As String
+            Return Text
+        End Function
+
         Private Function CaptionFont() As Font
             Dim m As UIPanelManager = Manager()
             Dim f As Font = Nothing
@@ -212,7 +216,7 @@ Namespace Janus.Windows.UI.Dock
             Using b As New SolidBrush(If(dark, Color.FromArgb(59, 97, 156), Color.FromArgb(196, 218, 250)))
                 e.Graphics.FillRectangle(b, r)
             End Using
-            TextRenderer.DrawText(e.Graphics, Text, CaptionFont, New Rectangle(4, 0, r.Width - 4, h), If(dark, Color.White, Color.Black), TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or TextFormatFlags.SingleLine)
+            TextRenderer.DrawText(e.Graphics, CaptionText, CaptionFont, New Rectangle(4, 0, r.Width - 4, h), If(dark, Color.White, Color.Black), TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or TextFormatFlags.SingleLine)
         End Sub
 
         Private Function OnEdge(ByVal x As Integer) As Boolean
@@ -343,6 +347,12 @@ Namespace Janus.Windows.UI.Dock
 
         Friend Overrides Function ShowsCaption() As Boolean
             Return CaptionVisible = InheritableBoolean.True
+        End Function
+
+        ''' <summary>A tabbed group's caption names the panel whose tab is selected.</summary>
+        Friend Overrides Function CaptionText() As String
+            If _style = PanelGroupStyle.TabbedFlat AndAlso _selected IsNot Nothing Then Return _selected.Text
+            Return Text
         End Function
 
         Private Function TabHeight() As Integer
