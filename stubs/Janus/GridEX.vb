@@ -329,7 +329,9 @@ Namespace Janus.Windows.GridEX
 
         Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
             Dim c As GridEXColumn = ColumnOf(e.ColumnIndex)
-            If AllowEdit = InheritableBoolean.False OrElse c Is Nothing OrElse c.EditType = EditType.NoEdit OrElse c.ButtonStyle <> ButtonStyle.NoButton Then
+            ' A NoEdit column takes its value once, in a record being added.
+            Dim adding As Boolean = e.RowIndex = NewRowIndex OrElse (e.RowIndex < RowCount AndAlso _dv(e.RowIndex).IsNew)
+            If AllowEdit = InheritableBoolean.False OrElse c Is Nothing OrElse (c.EditType = EditType.NoEdit AndAlso Not adding) OrElse c.ButtonStyle <> ButtonStyle.NoButton Then
                 e.Cancel = True
                 Return
             End If
