@@ -4,6 +4,8 @@
 set -o pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/AlreRia.Tests/AlreRia.Tests.vbproj -nologo -v q || exit 1
+# The kernel32 stand-in lies beside the program; the tests run the program's code from their own folder.
+cp src/bin/Debug/net48/libkernel32.so tests/AlreRia.Tests/bin/Debug/net48/
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
 out=$(mktemp)
 # The badge reader stand-in for BadgeReaderTests (COM1 link in the tests' folder, no card yet);
