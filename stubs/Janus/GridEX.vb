@@ -14,9 +14,8 @@ Namespace Janus.Windows.GridEX
         Private _dv As DataView
         Private _allowAddNew, _allowDelete, _rowHeaders As InheritableBoolean
         Private _selectionMode As SelectionMode
-        Private _hasPending, _inRecord, _validated, _moving, _adding, _byUser, _binding As Boolean
+        Private _hasPending, _inRecord, _validated, _moving, _byUser, _binding As Boolean
         Private _pending As Object ' the value a cell takes instead of the edited one
-        Private _targetCol As Integer
         Private _editedRow As Integer = -1 ' the row holding accepted cell edits not yet through UpdatingRecord
 
         Public Event UpdatingCell As EventHandler(Of UpdatingCellEventArgs)
@@ -285,19 +284,20 @@ Namespace Janus.Windows.GridEX
         ''' <summary>Writes the pending edit of the current cell and row to the data.</summary>
         Public Sub UpdateData()
             If IsCurrentCellInEditMode Then MyBase.EndEdit()
-            EndRowEdit(True)
             _editedRow = -1
+            EndRowEdit(True)
         End Sub
 
         Public Sub CancelCurrentEdit()
             If IsCurrentCellInEditMode Then MyBase.CancelEdit()
-            EndRowEdit(False)
             _editedRow = -1
+            EndRowEdit(False)
         End Sub
 
         Private Sub EndRowEdit(ByVal commit As Boolean)
             Dim r As GridEXRow = CurrentRow
             If r Is Nothing OrElse r.DataRow Is Nothing OrElse Not (r.DataRow.IsEdit OrElse r.DataRow.IsNew) Then Return
+            Dim added As Boolean = r.DataRow.IsNew
             Dim cm As CurrencyManager = Manager()
             If cm IsNot Nothing AndAlso cm.Current Is r.DataRow Then
                 If commit Then cm.EndCurrentEdit() Else cm.CancelCurrentEdit()
@@ -305,6 +305,12 @@ Namespace Janus.Windows.GridEX
                 r.DataRow.EndEdit()
             Else
                 r.DataRow.CancelEdit()
+            End If
+            ' Mono's grid takes the data's ItemAdded for a written added row as one row more: it goes.
+            If added Then
+                For i As Integer = Rows.Count - If(NewRowIndex < 0, 1, 2) To _dv.Count Step -1
+                    Rows.RemoveAt(i)
+                Next
             End If
         End Sub
 
@@ -333,6 +339,13 @@ Namespace Janus.Windows.GridEX
             Dim adding As Boolean = e.RowIndex = NewRowIndex OrElse (e.RowIndex < RowCount AndAlso _dv(e.RowIndex).IsNew)
             If AllowEdit = InheritableBoolean.False OrElse c Is Nothing OrElse (c.EditType = EditType.NoEdit AndAlso Not adding) OrElse c.ButtonStyle <> ButtonStyle.NoButton Then
                 e.Cancel = True
+                Return
+            End If
+            ' An edit started on the new-row line goes to a row added above the line, made current.
+            If e.RowIndex = NewRowIndex Then
+                e.Cancel = True
+                Manager().AddNew()
+                If CurrentCell.RowIndex <> NewRowIndex Then BeginEdit(True)
                 Return
             End If
             _validated = False
@@ -371,6 +384,18 @@ Namespace Janus.Windows.GridEX
             End If
         End Sub
 
+        ''' <summary>False while the cell being edited holds a text its column cannot take: Mono's
+        ''' EndEdit would then end the edit of the row's data, a row being added with it.</summary>
+        Private Function EditParses() As Boolean
+            If Not IsCurrentCellInEditMode OrElse ColumnOf(CurrentCell.ColumnIndex) Is Nothing Then Return True
+            Try
+                ParseValue(ColumnOf(CurrentCell.ColumnIndex), CurrentCell, CurrentCell.EditedFormattedValue)
+                Return True
+            Catch ex As Exception
+                Return False
+            End Try
+        End Function
+
         ''' <summary>The value an edited text stands for: the value-list item it names, DBNull for
         ''' nothing, else the text in the type of the bound field.</summary>
         Private Function ParseValue(ByVal c As GridEXColumn, ByVal cell As DataGridViewCell, ByVal formatted As Object) As Object
@@ -395,49 +420,57 @@ Namespace Janus.Windows.GridEX
                 _hasPending = False
                 Rows(e.RowIndex).Cells(e.ColumnIndex).Value = _pending
             End If
-            If e.RowIndex <> _editedRow AndAlso e.RowIndex < RowCount AndAlso _dv(e.RowIndex).IsEdit Then _dv(e.RowIndex).CancelEdit()
+            If e.RowIndex <> _editedRow AndAlso e.RowIndex < RowCount AndAlso _dv(e.RowIndex).IsEdit AndAlso Not _dv(e.RowIndex).IsNew Then _dv(e.RowIndex).CancelEdit()
             MyBase.OnCellEndEdit(e)
         End Sub
 
         ''' <summary>Leaving a row with accepted edits (in CellUpdate mode, leaving an edited cell)
         ''' raises UpdatingRecord while that row is still current; Cancel keeps the user on it,
-        ''' otherwise the row is written to the data.</summary>
+        ''' otherwise the row is written to the data. A record being added is raised only when the
+        ''' user leaves it (an untouched one is dropped then).</summary>
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
-            If Not _inRecord AndAlso Not _moving AndAlso CurrentCell IsNot Nothing AndAlso (rowIndex <> CurrentCell.RowIndex OrElse UpdateMode = UpdateMode.CellUpdate) Then
-                _moving = True
-                Try
-                    If IsCurrentCellInEditMode AndAlso Not MyBase.EndEdit() Then Return False
-                    If _editedRow = CurrentCell.RowIndex Then
-                        If Not RecordAccepted() Then Return False
-                        _editedRow = -1
-                        EndRowEdit(True)
-                    End If
-                Finally
-                    _moving = False
-                End Try
-            End If
-            ' Only the user (or binding) moves onto the new-row line: Mono also does when the bound
-            ' table is refilled, and adds a row there.
-            If Not _byUser AndAlso Not _binding AndAlso rowIndex >= 0 AndAlso rowIndex = NewRowIndex Then Return False
-            ' While Mono adds the new row it moves onto it again: to the column the user chose.
-            If Not _adding Then
-                _targetCol = columnIndex
-            ElseIf columnIndex >= 0 AndAlso rowIndex >= 0 Then
-                columnIndex = _targetCol
-            End If
-            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Dim byUser As Boolean = _byUser
+            _byUser = False ' moves made within this one are the grid's own
+            Try
+                If Not _inRecord AndAlso Not _moving AndAlso CurrentCell IsNot Nothing AndAlso (rowIndex <> CurrentCell.RowIndex OrElse UpdateMode = UpdateMode.CellUpdate) Then
+                    _moving = True
+                    Try
+                        If IsCurrentCellInEditMode AndAlso Not (EditParses() AndAlso MyBase.EndEdit()) Then Return False
+                        Dim r As Integer = CurrentCell.RowIndex
+                        Dim added As Boolean = r < RowCount AndAlso _dv(r).IsNew
+                        If _editedRow = r AndAlso (rowIndex <> r OrElse Not added) Then
+                            If Not RecordAccepted() Then Return False
+                            _editedRow = -1
+                            EndRowEdit(True)
+                        ElseIf added AndAlso rowIndex <> r Then
+                            ' Untouched, it goes (the new-row line below it takes its place).
+                            EndRowEdit(False)
+                            If rowIndex > r Then
+                                MyBase.SetCurrentCellAddressCore(columnIndex, r, setAnchorCellAddress, False, False)
+                                Return False
+                            End If
+                        End If
+                    Finally
+                        _moving = False
+                    End Try
+                End If
+                ' Only the user (or binding) moves onto the new-row line: Mono also does when the bound
+                ' table is refilled or loses the current row, which then leaves no current cell (a
+                ' removed one would break the next move).
+                If Not byUser AndAlso Not _binding AndAlso rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso (CurrentCell Is Nothing OrElse CurrentCell.RowIndex <> rowIndex) Then
+                    If CurrentCell IsNot Nothing Then MyBase.SetCurrentCellAddressCore(-1, -1, setAnchorCellAddress, False, False)
+                    Return False
+                End If
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Finally
+                _byUser = byUser
+            End Try
         End Function
 
-        ''' <summary>Mono adds the data row for the new-row line here and, moving onto it, comes back
-        ''' here once more: that second call would end the first row unfinished and add another.</summary>
+        ''' <summary>Mono adds the row for the new-row line as soon as the line is entered, and takes the
+        ''' line itself for it (which then shows none of its values, and starts yet another row when
+        ''' an edit in it ends): here the row is added when an edit starts on the line.</summary>
         Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
-            If _adding Then Return
-            _adding = True
-            Try
-                MyBase.OnUserAddedRow(e)
-            Finally
-                _adding = False
-            End Try
         End Sub
 
         ''' <summary>Image columns show their image; drop-down columns show the text of the value's item.</summary>
@@ -468,16 +501,42 @@ Namespace Janus.Windows.GridEX
         ''' <summary>RecordsDeleted follows the Delete key when it removed rows.</summary>
         Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
             Dim before As Integer = RowCount
-            _byUser = True
+            Dim editing As Boolean = IsCurrentCellInEditMode
+            ' Tab steps through the shown columns in their order (Mono's steps by index, so back to
+            ' the first shown one after a hidden column).
+            If e.KeyCode = Keys.Tab AndAlso Not e.Control AndAlso CurrentCell IsNot Nothing Then
+                Dim shown As New SortedList(Of Integer, DataGridViewColumn)
+                For Each c As DataGridViewColumn In MyBase.Columns
+                    If c.Visible Then shown.Add(c.DisplayIndex, c)
+                Next
+                Dim i As Integer = shown.IndexOfValue(MyBase.Columns(CurrentCell.ColumnIndex)) + If(e.Shift, -1, 1)
+                Dim r As Integer = CurrentCell.RowIndex + If(i < 0, -1, If(i = shown.Count, 1, 0))
+                If r < 0 OrElse r >= Rows.Count Then Return False
+                _byUser = True
+                Try
+                    CurrentCell = Rows(r).Cells(shown.Values((i + shown.Count) Mod shown.Count).Index)
+                Finally
+                    _byUser = False
+                End Try
+                Return True
+            End If
+            ' Rows the Delete key removes are no move of the user's.
+            _byUser = e.KeyCode <> Keys.Delete
             Try
                 ProcessDataGridViewKey = MyBase.ProcessDataGridViewKey(e)
             Finally
                 _byUser = False
             End Try
             If e.KeyCode = Keys.Delete AndAlso RowCount < before Then RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
+            ' Escape drops a record being added, unless it only ended the edit of a cell after others.
+            If e.KeyCode = Keys.Escape AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex < RowCount AndAlso (Not editing OrElse _editedRow <> CurrentCell.RowIndex) AndAlso _dv(CurrentCell.RowIndex).IsNew Then
+                CancelCurrentEdit()
+                Return True
+            End If
         End Function
 
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If Not EditParses() Then Return
             _byUser = True
             Try
                 MyBase.OnMouseDown(e)
