@@ -75,6 +75,16 @@ Public Class ViewTests
     End Sub
 
     <Fact>
+    Public Sub VisualStyleCommand_LeavesTheOneDefaultScheme()
+        UiHelper.OnUi(Sub()
+                          CallPrivate(F, "commandManager_CommandControlValueChanged", F.commandManager, New Janus.Windows.UI.CommandBars.CommandEventArgs(F.cmdVisualStyle))
+                          Dim scheme = F.VisualStyleManager1.ColorSchemes.Single()
+                          Assert.Equal("Default", scheme.Name)
+                          Assert.Equal(Janus.Windows.Common.VisualStyle.Office2003, scheme.VisualStyle)
+                      End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NewProject_TreeHoldsTheSectionsOfItsType()
         UiHelper.OnUi(Sub()
                           NewProject(enTypePRJ.Complesso)
