@@ -17,6 +17,7 @@ Namespace Janus.Windows.GridEX
         Private _hasPending, _inRecord, _validated, _moving, _byUser, _binding As Boolean
         Private _pending As Object ' the value a cell takes instead of the edited one
         Private _editedRow As Integer = -1 ' the row holding accepted cell edits not yet through UpdatingRecord
+        Private _refused As Boolean ' UpdatingRecord refused the row's edits, and no cell was edited since
 
         Public Event UpdatingCell As EventHandler(Of UpdatingCellEventArgs)
         Public Event UpdatingRecord As CancelEventHandler
@@ -381,6 +382,7 @@ Namespace Janus.Windows.GridEX
             End If
             If Not a.Cancel Then
                 _editedRow = e.RowIndex
+                _refused = False
             End If
         End Sub
 
@@ -438,8 +440,9 @@ Namespace Janus.Windows.GridEX
                         If IsCurrentCellInEditMode AndAlso Not (EditParses() AndAlso MyBase.EndEdit()) Then Return False
                         Dim r As Integer = CurrentCell.RowIndex
                         Dim added As Boolean = r < RowCount AndAlso _dv(r).IsNew
-                        If _editedRow = r AndAlso (rowIndex <> r OrElse Not added) Then
-                            If Not RecordAccepted() Then Return False
+                        If _editedRow = r AndAlso (rowIndex <> r OrElse Not (added OrElse _refused)) Then
+                            _refused = Not RecordAccepted()
+                            If _refused Then Return False
                             _editedRow = -1
                             EndRowEdit(True)
                         ElseIf added AndAlso rowIndex <> r Then
