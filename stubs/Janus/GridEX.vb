@@ -677,6 +677,19 @@ Namespace Janus.Windows.GridEX
             Next
             Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
         End Function
+
+        ''' <summary>The drop-down opens on the cell's own item: Mono's opens on the first one, which
+        ''' leaving the cell then stores.</summary>
+        Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
+            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+            Dim items As List(Of GridEXValueListItem) = CType(CType(OwningColumn, DataGridViewComboBoxColumn).DataSource, List(Of GridEXValueListItem))
+            Dim cb As ComboBox = CType(DataGridView.EditingControl, ComboBox)
+            cb.DataSource = Nothing
+            For Each it As GridEXValueListItem In items
+                cb.Items.Add(it.Text)
+            Next
+            cb.SelectedIndex = items.FindIndex(Function(it) Equals(it.Value, GetValue(rowIndex)))
+        End Sub
     End Class
 
     ''' <summary>A column of a GridEXTable. On the root table it keeps one DataGridView column in step:
