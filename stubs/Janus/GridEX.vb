@@ -441,12 +441,21 @@ Namespace Janus.Windows.GridEX
                         Dim r As Integer = CurrentCell.RowIndex
                         Dim added As Boolean = r < RowCount AndAlso _dv(r).IsNew
                         If _editedRow = r AndAlso (rowIndex <> r OrElse Not (added OrElse _refused)) Then
+                            Dim target As Object = If(rowIndex >= 0 AndAlso rowIndex < RowCount, _dv(rowIndex), Nothing)
                             _refused = Not RecordAccepted()
                             If _refused Then Return False
                             _editedRow = -1
                             EndRowEdit(True)
+                            ' The written row may have moved in the order: the user goes to the row he chose.
+                            Dim i As Integer = CType(_dv, IList).IndexOf(target)
+                            If i >= 0 AndAlso i <> rowIndex Then
+                                MyBase.SetCurrentCellAddressCore(columnIndex, i, setAnchorCellAddress, False, False)
+                                Return False
+                            End If
                         ElseIf added AndAlso rowIndex <> r Then
-                            ' Untouched, it goes (the new-row line below it takes its place).
+                            ' Untouched, it goes (the new-row line below it takes its place; a click on
+                            ' that line leaves it, as Mono goes on with the row clicked).
+                            If rowIndex > r AndAlso throughMouseClick Then Return False
                             EndRowEdit(False)
                             If rowIndex > r Then
                                 MyBase.SetCurrentCellAddressCore(columnIndex, r, setAnchorCellAddress, False, False)
@@ -521,6 +530,7 @@ Namespace Janus.Windows.GridEX
                 Finally
                     _byUser = False
                 End Try
+                SelectCurrentRow()
                 Return True
             End If
             ' Rows the Delete key removes are no move of the user's.
@@ -531,6 +541,7 @@ Namespace Janus.Windows.GridEX
                 _byUser = False
             End Try
             If e.KeyCode = Keys.Delete AndAlso RowCount < before Then RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
+            SelectCurrentRow()
             ' Escape drops a record being added, unless it only ended the edit of a cell after others.
             If e.KeyCode = Keys.Escape AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex < RowCount AndAlso (Not editing OrElse _editedRow <> CurrentCell.RowIndex) AndAlso _dv(CurrentCell.RowIndex).IsNew Then
                 CancelCurrentEdit()
@@ -546,6 +557,16 @@ Namespace Janus.Windows.GridEX
             Finally
                 _byUser = False
             End Try
+            SelectCurrentRow()
+        End Sub
+
+        ''' <summary>Mono selects the clicked row, or none, also when the current row stays (a refused
+        ''' record) or moves with the order: the selection follows the current row, as the Delete key
+        ''' removes the selected rows.</summary>
+        Private Sub SelectCurrentRow()
+            If MultiSelect OrElse MyBase.CurrentRow Is Nothing OrElse MyBase.CurrentRow.Selected Then Return
+            ClearSelection()
+            MyBase.CurrentRow.Selected = True
         End Sub
 
         Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
