@@ -542,7 +542,9 @@ Namespace Janus.Windows.GridEX
             End Try
             If e.KeyCode = Keys.Delete AndAlso RowCount < before Then RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
             SelectCurrentRow()
-            ' Escape drops a record being added, unless it only ended the edit of a cell after others.
+            ' Escape drops a record being added, unless it only ended the edit of a cell after others
+            ' (then the grid keeps the focus for the next Escape: Mono's CancelEdit leaves it nowhere).
+            If e.KeyCode = Keys.Escape AndAlso editing Then Focus()
             If e.KeyCode = Keys.Escape AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex < RowCount AndAlso (Not editing OrElse _editedRow <> CurrentCell.RowIndex) AndAlso _dv(CurrentCell.RowIndex).IsNew Then
                 CancelCurrentEdit()
                 Return True
