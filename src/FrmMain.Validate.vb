@@ -73,16 +73,17 @@ Partial Public Class FrmMain
     ''' none has it.
     ''' </summary>
     Private Function SysAddrUsedBy(ByVal SysAddr As Long, ByVal ID As Object) As TypeObj
-        Dim Found As New List(Of KeyValuePair(Of TypeObj, DataTable))
-        Found.Add(New KeyValuePair(Of TypeObj, DataTable)(TypeObj.typPI, New DataRub.ANA_APTDataTable))
-        Found.Add(New KeyValuePair(Of TypeObj, DataTable)(TypeObj.typCDP, New DataRub.ANA_SWITCHBOARDDataTable))
-        Found.Add(New KeyValuePair(Of TypeObj, DataTable)(TypeObj.typPE, New DataRub.ANA_EXTERNAL_UNITDataTable))
-        ANA_APTTableAdapter.Fill(Found(0).Value)
-        ANA_SWITCHBOARDTableAdapter.Fill(Found(1).Value)
-        ANA_EXTERNAL_UNITTableAdapter.Fill(Found(2).Value)
-        For Each Kind As KeyValuePair(Of TypeObj, DataTable) In Found
-            For Each dr As DataRow In Kind.Value.Select("SysAddr = " & SysAddr)
-                If Not dr(0).Equals(ID) Then Return Kind.Key
+        Dim Apt As New DataRub.ANA_APTDataTable
+        Dim Cdp As New DataRub.ANA_SWITCHBOARDDataTable
+        Dim Pe As New DataRub.ANA_EXTERNAL_UNITDataTable
+        ANA_APTTableAdapter.Fill(Apt)
+        ANA_SWITCHBOARDTableAdapter.Fill(Cdp)
+        ANA_EXTERNAL_UNITTableAdapter.Fill(Pe)
+        Dim Kinds() As TypeObj = {TypeObj.typPI, TypeObj.typCDP, TypeObj.typPE}
+        Dim Tables() As DataTable = {Apt, Cdp, Pe}
+        For i As Integer = 0 To Kinds.Length - 1
+            For Each dr As DataRow In Tables(i).Select("SysAddr = " & SysAddr)
+                If Not dr(0).Equals(ID) Then Return Kinds(i)
             Next
         Next
         Return 0
