@@ -18,6 +18,7 @@ Namespace Janus.Windows.GridEX
         Private _pending As Object ' the value a cell takes instead of the edited one
         Private _editedRow As Integer = -1 ' the row holding accepted cell edits not yet through UpdatingRecord
         Private _refused As Boolean ' UpdatingRecord refused the row's edits, and no cell was edited since
+        Private _toNewRow As Boolean ' the current cell is moving onto the new-row line
 
         Public Event UpdatingCell As EventHandler(Of UpdatingCellEventArgs)
         Public Event UpdatingRecord As CancelEventHandler
@@ -137,6 +138,10 @@ Namespace Janus.Windows.GridEX
 
         Public Sub ClearStructure()
             CurrentCell = Nothing
+            ' Mono keeps the first column shown after a horizontal scroll when the columns go, and
+            ' then fails to draw: scrolled back to the first column while they are there.
+            HorizontalScrollBar.Value = 0
+            OnResize(EventArgs.Empty)
             Bind(Nothing)
             MyBase.Columns.Clear()
             _root = Nothing
@@ -431,6 +436,9 @@ Namespace Janus.Windows.GridEX
         ''' otherwise the row is written to the data. A record being added is raised only when the
         ''' user leaves it (an untouched one is dropped then).</summary>
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+            ' Entering the new-row line sets the data's position past its last record, which Mono's
+            ' grid then follows onto that record (before it raises RowEnter): the line stays current.
+            If _toNewRow AndAlso rowIndex <> NewRowIndex Then Return False
             Dim byUser As Boolean = _byUser
             _byUser = False ' moves made within this one are the grid's own
             Try
@@ -473,11 +481,18 @@ Namespace Janus.Windows.GridEX
                     If CurrentCell IsNot Nothing Then MyBase.SetCurrentCellAddressCore(-1, -1, setAnchorCellAddress, False, False)
                     Return False
                 End If
+                _toNewRow = rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso (CurrentCell Is Nothing OrElse CurrentCell.RowIndex <> rowIndex)
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
             Finally
+                _toNewRow = False
                 _byUser = byUser
             End Try
         End Function
+
+        Protected Overrides Sub OnRowEnter(ByVal e As DataGridViewCellEventArgs)
+            _toNewRow = False
+            MyBase.OnRowEnter(e)
+        End Sub
 
         ''' <summary>Mono adds the row for the new-row line as soon as the line is entered, and takes the
         ''' line itself for it (which then shows none of its values, and starts yet another row when

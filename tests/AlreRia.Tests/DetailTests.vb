@@ -97,10 +97,10 @@ Public Class DetailTests
     End Sub
 
     ''' <summary>Clicks a cell twice and types text (or picks the drop-down item with that text).</summary>
-    Private Sub Type(row As Integer, key As String, text As String)
-        Dim g = Main.grdDetail
-        Click(row, key)
-        If Not g.IsCurrentCellInEditMode Then Click(row, key)
+    Private Sub Type(row As Integer, key As String, text As String, Optional g As DataGridView = Nothing)
+        g = If(g, Main.grdDetail)
+        Click(row, key, g)
+        If Not g.IsCurrentCellInEditMode Then Click(row, key, g)
         If TypeOf g.EditingControl Is ComboBox Then
             CType(g.EditingControl, ComboBox).SelectedIndex = CType(g.EditingControl, ComboBox).FindStringExact(text)
         Else
@@ -231,6 +231,25 @@ Public Class DetailTests
              End Sub)
 
         Assert.Equal({"B2 2 " & ids(0).ToString}, Badges())
+    End Sub
+
+    <Fact>
+    Public Sub MemberView_AClickOnTheNewRowLineFromTheFirstRow_AddsAMemberAndLeavesTheOthers()
+        Seed(True, "Bianchi", "Neri", "Rossi")
+        Show("MEMBER")
+        OnUi(Sub()
+                 Dim g = Main.grdView
+                 Click(0, "SURNAME", g)
+                 Click(g.NewRowIndex, "SURNAME", g) ' once, then a key typed starts the edit
+                 g.BeginEdit(True)
+                 g.EditingControl.Text = "Verdi"
+                 Type(g.CurrentCell.RowIndex, "NAME", "Luca", g)
+                 Click(0, "SURNAME", g) ' the new member is written on leaving it
+             End Sub)
+
+        Dim all As New DataRub.ANA_MEMBERDataTable
+        Main.ANA_MEMBERTableAdapter.Fill(all)
+        Assert.Equal({"Bianchi", "Neri", "Rossi", "Verdi"}, From r As DataRub.ANA_MEMBERRow In all Order By r.Surname Select r.Surname)
     End Sub
 
 End Class
