@@ -19,6 +19,7 @@ Namespace Janus.Windows.GridEX
         Private _editedRow As Integer = -1 ' the row holding accepted cell edits not yet through UpdatingRecord
         Private _refused As Boolean ' UpdatingRecord refused the row's edits, and no cell was edited since
         Private _toNewRow As Boolean ' the current cell is moving onto the new-row line
+        Private _rebinding As Boolean
 
         Public Event UpdatingCell As EventHandler(Of UpdatingCellEventArgs)
         Public Event UpdatingRecord As CancelEventHandler
@@ -179,9 +180,22 @@ Namespace Janus.Windows.GridEX
             If IsCurrentCellInEditMode Then MyBase.EndEdit()
             EndRowEdit(True)
             _editedRow = -1
-            Bind(Nothing)
-            Bind(_dv)
+            Dim was As DataRow = CurrentRecord()
+            _rebinding = True
+            Try
+                Bind(Nothing)
+                Bind(_dv)
+            Finally
+                _rebinding = False
+            End Try
+            If CurrentRecord() IsNot was Then OnSelectionChanged(EventArgs.Empty)
         End Sub
+
+        ''' <summary>The record of the current row; Nothing on the new-row line or with no row.</summary>
+        Private Function CurrentRecord() As DataRow
+            Dim r As GridEXRow = CurrentRow
+            Return If(r Is Nothing OrElse r.DataRow Is Nothing, Nothing, r.DataRow.Row)
+        End Function
 
         Private Sub Bind(ByVal list As DataView)
             _binding = True
@@ -241,6 +255,7 @@ Namespace Janus.Windows.GridEX
 
         Private Sub MoveToRow(ByVal i As Integer)
             If _dv Is Nothing OrElse i < 0 OrElse i >= _dv.Count Then Return
+            Dim was As DataRow = CurrentRecord()
             Dim c As DataGridViewColumn = MyBase.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
             If c IsNot Nothing AndAlso i < Rows.Count Then
                 CurrentCell = Rows(i).Cells(c.Index)
@@ -248,6 +263,7 @@ Namespace Janus.Windows.GridEX
                 Dim cm As CurrencyManager = Manager()
                 If cm IsNot Nothing Then cm.Position = i
             End If
+            If CurrentRecord() IsNot was Then OnSelectionChanged(EventArgs.Empty)
         End Sub
 
         ''' <summary>Makes the first shown row that meets the condition current; False if none does.</summary>
@@ -488,6 +504,12 @@ Namespace Janus.Windows.GridEX
                 _byUser = byUser
             End Try
         End Function
+
+        ''' <summary>Rebinding for a filter or an order passes through rows that are not the user's: the
+        ''' grid reports the record it ends on instead.</summary>
+        Protected Overrides Sub OnSelectionChanged(ByVal e As EventArgs)
+            If Not _rebinding Then MyBase.OnSelectionChanged(e)
+        End Sub
 
         Protected Overrides Sub OnRowEnter(ByVal e As DataGridViewCellEventArgs)
             _toNewRow = False

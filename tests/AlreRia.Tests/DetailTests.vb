@@ -252,4 +252,18 @@ Public Class DetailTests
         Assert.Equal({"Bianchi", "Neri", "Rossi", "Verdi"}, From r As DataRub.ANA_MEMBERRow In all Order By r.Surname Select r.Surname)
     End Sub
 
+    <Fact>
+    Public Sub MemberView_AFilterThatChangesTheCurrentMember_ShowsThatMembersBadges()
+        Dim ids = Seed(True, "Bianchi", "Neri", "Verdi")
+        AddBadges(ids(2), "0A1B2C3D")
+        Show("MEMBER")
+        OnUi(Sub()
+                 Assert.Empty(Shown("ID_BADGE")) ' Bianchi's
+                 CallPrivate(Main, "FSurname_Click", Main.FSurname, New Janus.Windows.UI.CommandBars.CommandEventArgs(Main.FSurname))
+                 CType(GetPrivate(Main.FilterEditor1, "_value"), ComboBox).Text = "Ve"
+                 Assert.Equal(1, Main.grdView.RowCount)
+                 Assert.Equal({"0A1B2C3D"}, Shown("ID_BADGE"))
+             End Sub)
+    End Sub
+
 End Class
