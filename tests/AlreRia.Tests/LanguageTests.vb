@@ -4,8 +4,8 @@ Imports Microsoft.VisualBasic.ApplicationServices
 Imports AlreRia
 
 ''' <summary>
-''' The Language menu on a main window of its own, built from the Italian satellite beside the
-''' program. Each test gives back the UI culture and the registry value it changed.
+''' The Language menu on a main window of its own, built from the Italian and English satellites
+''' beside the program. Each test gives back the UI culture and the registry value it changed.
 ''' </summary>
 Public Class LanguageTests
 
@@ -60,6 +60,28 @@ Public Class LanguageTests
                     Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.InvariantCulture
                     CallPrivate(AlreRia.My.MyProject.Application, "MyApplication_Startup", Nothing, New StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({})))
                     Assert.Equal("it", Thread.CurrentThread.CurrentUICulture.TwoLetterISOLanguageName)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingEnglishAfterItaliano_RelabelsTheWindowBack_AndTheNextStartOpensInEnglish()
+        Keeping(Sub()
+                    Dim main = AlreRia.My.MyProject.Forms.FrmMain
+                    Using f As New FrmMain
+                        f.Show()
+                        CallPrivate(f, "InitTWContact")
+                        Dim it = f.cmdLang.Commands("LANG_it"), en = f.cmdLang.Commands("LANG_en")
+                        Assert.Equal("English", en.Text)
+
+                        CallPrivate(f, "ChangeLangEvent", it, New Janus.Windows.UI.CommandBars.CommandEventArgs(it))
+                        CallPrivate(f, "ChangeLangEvent", en, New Janus.Windows.UI.CommandBars.CommandEventArgs(en))
+
+                        Assert.Equal({Janus.Windows.UI.InheritableBoolean.True, Janus.Windows.UI.InheritableBoolean.False}, {en.Checked, it.Checked})
+                        Assert.Equal({"&Language", "Views", "Contacts"}, {f.cmdLang.Text, f.uipContactFolderView.Text, f.TW.Nodes("ROOT").Text})
+                    End Using
+                    Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.InvariantCulture
+                    CallPrivate(AlreRia.My.MyProject.Application, "MyApplication_Startup", Nothing, New StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({})))
+                    Assert.Equal("en", Thread.CurrentThread.CurrentUICulture.TwoLetterISOLanguageName)
                 End Sub)
     End Sub
 
