@@ -86,6 +86,17 @@ Public Class LanguageTests
     End Sub
 
     <Fact>
+    Public Sub InItalian_TheWizardAndTheBadgeDialogShowTheirCaptionsInItalian()
+        Keeping(Sub()
+                    AlreRia.My.MyProject.Application.ChangeUICulture("it")
+                    Using w As New frmNewPrj, b As New frmReadBadge
+                        Assert.Equal({"Nuovo progetto", "Edificio", "&Annulla"}, {w.Text, w.fraBuilding.Text, w.cmdCancel.Text})
+                        Assert.Equal({"Lettore di badge", "&Interrompi"}, {b.Label1.Text, b.cmdAbort.Text})
+                    End Using
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub MakeLAngMenu_ChecksTheLanguageTheProgramStartedIn()
         Keeping(Sub()
                     AlreRia.My.MyProject.Application.ChangeUICulture("it")
