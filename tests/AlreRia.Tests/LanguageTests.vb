@@ -41,47 +41,34 @@ Public Class LanguageTests
         End Try
     End Sub
 
+    ''' <summary>Starts the program's settings anew: returns the UI culture the start chose.</summary>
+    Private Function NextStart() As String
+        Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.InvariantCulture
+        CallPrivate(AlreRia.My.MyProject.Application, "MyApplication_Startup", Nothing, New StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({})))
+        Return Thread.CurrentThread.CurrentUICulture.TwoLetterISOLanguageName
+    End Function
+
     <Fact>
-    Public Sub ChoosingItaliano_ChecksIt_RelabelsTheWindow_AndTheNextStartOpensInIt()
+    Public Sub ChoosingItalianoThenEnglish_ChecksEach_RelabelsTheWindow_AndTheNextStartOpensInTheLastChosen()
         Keeping(Sub()
                     ' The program's main window is made before the start below changes the culture.
                     Dim main = AlreRia.My.MyProject.Forms.FrmMain
                     Using f As New FrmMain
                         f.Show()
                         CallPrivate(f, "InitTWContact")
-                        Dim it = f.cmdLang.Commands("LANG_it")
-                        Assert.Equal("Italiano", it.Text)
+                        Dim it = f.cmdLang.Commands("LANG_it"), en = f.cmdLang.Commands("LANG_en")
+                        Assert.Equal({"Italiano", "English"}, {it.Text, en.Text})
 
                         CallPrivate(f, "ChangeLangEvent", it, New Janus.Windows.UI.CommandBars.CommandEventArgs(it))
-
                         Assert.Equal(Janus.Windows.UI.InheritableBoolean.True, it.Checked)
                         Assert.Equal({"&Lingua", "Viste", "Contatti"}, {f.cmdLang.Text, f.uipContactFolderView.Text, f.TW.Nodes("ROOT").Text})
-                    End Using
-                    Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.InvariantCulture
-                    CallPrivate(AlreRia.My.MyProject.Application, "MyApplication_Startup", Nothing, New StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({})))
-                    Assert.Equal("it", Thread.CurrentThread.CurrentUICulture.TwoLetterISOLanguageName)
-                End Sub)
-    End Sub
+                        Assert.Equal("it", NextStart())
 
-    <Fact>
-    Public Sub ChoosingEnglishAfterItaliano_RelabelsTheWindowBack_AndTheNextStartOpensInEnglish()
-        Keeping(Sub()
-                    Dim main = AlreRia.My.MyProject.Forms.FrmMain
-                    Using f As New FrmMain
-                        f.Show()
-                        CallPrivate(f, "InitTWContact")
-                        Dim it = f.cmdLang.Commands("LANG_it"), en = f.cmdLang.Commands("LANG_en")
-                        Assert.Equal("English", en.Text)
-
-                        CallPrivate(f, "ChangeLangEvent", it, New Janus.Windows.UI.CommandBars.CommandEventArgs(it))
                         CallPrivate(f, "ChangeLangEvent", en, New Janus.Windows.UI.CommandBars.CommandEventArgs(en))
-
                         Assert.Equal({Janus.Windows.UI.InheritableBoolean.True, Janus.Windows.UI.InheritableBoolean.False}, {en.Checked, it.Checked})
                         Assert.Equal({"&Language", "Views", "Contacts"}, {f.cmdLang.Text, f.uipContactFolderView.Text, f.TW.Nodes("ROOT").Text})
                     End Using
-                    Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.InvariantCulture
-                    CallPrivate(AlreRia.My.MyProject.Application, "MyApplication_Startup", Nothing, New StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({})))
-                    Assert.Equal("en", Thread.CurrentThread.CurrentUICulture.TwoLetterISOLanguageName)
+                    Assert.Equal("en", NextStart())
                 End Sub)
     End Sub
 
