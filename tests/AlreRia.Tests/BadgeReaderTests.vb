@@ -103,7 +103,7 @@ Public Class BadgeReaderTests
     End Sub
 
     <Fact>
-    Public Sub FindByBadge_NarrowsTheGridToTheCardsApartment_OrMember()
+    Public Sub FindByBadge_NarrowsTheGridToTheCardsApartment_OrMember_AndTheDetailFollows()
         Main.AnA_BADGE4INSERTTableAdapter.Insert("0A1B2C3D", "", 5, 1)
         Main.AsS_MEMBER_BADGETableAdapter.Insert(Rossi, "0A1B2C3D")
         OnUi(Sub() Main.SelectNodeTW("APP")) ' the apartments section, by system address
@@ -111,6 +111,7 @@ Public Class BadgeReaderTests
         OnUi(Sub()
                  Assert.Equal(1, Main.grdView.RowCount)
                  Assert.Equal(2, CInt(Main.grdView.CurrentRow.Cells("SYSADDR").Value))
+                 Assert.Equal("Rossi", Main.grdDetail.Rows(0).Cells("SURNAME").Value) ' its member in the detail
              End Sub)
 
         OnUi(Sub() Main.SelectNodeTW("MEMBER"))
@@ -118,6 +119,7 @@ Public Class BadgeReaderTests
         OnUi(Sub()
                  Assert.Equal(1, Main.grdView.RowCount)
                  Assert.Equal(Rossi, Main.grdView.CurrentRow.Cells("ID_MEMBER").Value)
+                 Assert.Equal("0A1B2C3D", Main.grdDetail.Rows(0).Cells("ID_BADGE").Value) ' the member's badge in the detail
              End Sub)
     End Sub
 
