@@ -12,23 +12,25 @@ Public Module UiHelper
     Public ReadOnly Messages As New List(Of String)
     Private WithEvents Closer As Windows.Forms.Timer
     Private Marshal As Control
+    Private UiThread As Thread
 
     ''' <summary>Runs action on the UI thread, where every form of the tests lives.</summary>
     Public Sub OnUi(action As Action)
         If Marshal Is Nothing Then
             Dim ready As New ManualResetEvent(False)
-            Dim t As New Thread(Sub()
-                                    Marshal = New Control()
-                                    Marshal.CreateControl()
-                                    Closer = New Windows.Forms.Timer With {.Interval = 50}
-                                    Closer.Start()
-                                    ready.Set()
-                                    Application.Run()
-                                End Sub)
-            t.IsBackground = True
-            t.SetApartmentState(ApartmentState.STA)
-            t.Start()
+            UiThread = New Thread(Sub()
+                                      Marshal = New Control()
+                                      Marshal.CreateControl()
+                                      Closer = New Windows.Forms.Timer With {.Interval = 50}
+                                      Closer.Start()
+                                      ready.Set()
+                                      Application.Run()
+                                  End Sub)
+            UiThread.IsBackground = True
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.Start()
             ready.WaitOne()
+            AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf EndUi
         End If
         Dim err As Exception = Nothing
         Marshal.Invoke(Sub()
@@ -39,6 +41,18 @@ Public Module UiHelper
                            End Try
                        End Sub)
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the forms and ends the UI thread before the tests' domain unloads: aborted there
+    ''' in the middle of a paint, the thread hung the unload and the runner.
+    ''' </summary>
+    Private Sub EndUi(sender As Object, e As EventArgs)
+        OnUi(Sub()
+                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList() : f.Dispose() : Next
+                 Application.ExitThread()
+             End Sub)
+        UiThread.Join(10000)
     End Sub
 
     ''' <summary>The next message boxes are answered with these results, in order (OK by default).</summary>
