@@ -88,9 +88,9 @@ Partial Public Class FrmMain
             i = MsgBox(My.Resources.SAVEPRJ, MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, My.Resources.warning)
             Select Case i
                 Case MsgBoxResult.Yes
-                    Call SaveDB()
-                    ' Yes and No both collapse to Yes, so only Cancel keeps the form open.
-                    i = MsgBoxResult.Yes
+                    ' Yes and No both collapse to Yes, so only Cancel, or a save that did not
+                    ' happen, keeps the form open.
+                    i = If(SaveDB(), MsgBoxResult.Yes, MsgBoxResult.Cancel)
                 Case MsgBoxResult.No
                     i = MsgBoxResult.Yes
                 Case MsgBoxResult.Cancel
@@ -296,15 +296,15 @@ Partial Public Class FrmMain
                 Case vbRetry
                 Case vbIgnore
                 Case vbYes
-                    SaveDB()
+                    If Not SaveDB() Then Exit Sub
                     j = vbYes
                 Case vbNo
                     j = vbYes
 
             End Select
         End If
-        ' Only Yes reaches the dialog, since Cancel has already left the method and No was turned
-        ' into Yes.
+        ' Only Yes reaches the dialog, since Cancel and a save that did not happen have already
+        ' left the method and No was turned into Yes.
         If j = MsgBoxResult.Yes Then
 
             ModGen.SetRight2Left(frmNewPrj)

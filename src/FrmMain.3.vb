@@ -25,7 +25,9 @@ Partial Public Class FrmMain
                 ' MsgBox returns 6 for Yes, 7 for No and 2 for Cancel. Yes saves before opening,
                 ' No drops unsaved changes, and Cancel leaves before the file dialog is shown.
                 Case 6 'SI
-                    SaveDB()
+                    ' A save that did not happen (Save As cancelled, or an error) stops the open,
+                    ' so the project is not lost.
+                    If Not SaveDB() Then Exit Sub
                     loopVar = 6
                 Case 7 'NO
                     loopVar = 6
@@ -89,6 +91,12 @@ Partial Public Class FrmMain
 
                     File.Copy(OpenFileDialog1.FileName, lcNewDB, True)
 
+                    ' glPrjFileName is the user's file, which Save overwrites. lcCurPrj is the
+                    ' working copy that the adapters edit. It is set as soon as the working copy
+                    ' holds that file, so a load step that fails below cannot make Save write this
+                    ' file's data over the project that was open before.
+                    glPrjFileName = OpenFileDialog1.FileName
+
                     ' The Jet 4.0 OLE DB provider only loads in a 32-bit process. The connection
                     ' always targets the working copy, never the file the user picked.
                     Dim strConn As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & lcNewDB & _
@@ -143,10 +151,6 @@ Partial Public Class FrmMain
                     cmdSaveAs.Enabled = Janus.Windows.UI.InheritableBoolean.True
                     CmdExpDB.Enabled = Janus.Windows.UI.InheritableBoolean.True
 
-                    ' glPrjFileName is the user's file, which Save overwrites. lcCurPrj is the
-                    ' working copy that the adapters edit.
-                    glPrjFileName = OpenFileDialog1.FileName
-
                 Else
                     Err.Raise(10001, , My.Resources.ERR_NOTFILE2_OPEN)
                 End If
@@ -168,9 +172,9 @@ Partial Public Class FrmMain
 
     ''' <summary>
     ''' A cancelled dialog gives an empty name, and then nothing is written. glPrjFileName changes
-    ''' only after both the copy and Compact succeed.
+    ''' only after both the copy and Compact succeed. Returns True when the project was written.
     ''' </summary>
-    Private Sub SaveAS()
+    Private Function SaveAS() As Boolean
         SaveFileDialog1.Filter = "File Contacts|*.Contacts"
         SaveFileDialog1.OverwritePrompt = True
         SaveFileDialog1.Title = My.Resources.SAVEAS
@@ -192,6 +196,7 @@ Partial Public Class FrmMain
                 System.IO.File.Copy(ANA_APTTableAdapter.Connection.DataSource, lcFileToSave, True)
                 Compact(lcFileToSave)
                 glPrjFileName = lcFileToSave
+                Return True
 
 
             Catch ex As Exception
@@ -199,7 +204,7 @@ Partial Public Class FrmMain
 
             End Try
         End If
-    End Sub
+    End Function
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles cmdSave.Click
         SaveDB()
@@ -207,13 +212,12 @@ Partial Public Class FrmMain
 
     ''' <summary>
     ''' With no file name yet, Save acts like Save As. Otherwise it uses the same rebuild, copy and
-    ''' compact steps onto the existing file.
+    ''' compact steps onto the existing file. Returns True when the project was written.
     ''' </summary>
-    Private Sub SaveDB()
+    Private Function SaveDB() As Boolean
 
         If glPrjFileName = "" Then
-            SaveAS()
-            Exit Sub
+            Return SaveAS()
         End If
         Try
             MakeDESCRI_BLOCK_FLOOR()
@@ -221,10 +225,11 @@ Partial Public Class FrmMain
             System.IO.File.Copy(ANA_APTTableAdapter.Connection.DataSource, glPrjFileName, True)
             Compact(glPrjFileName)
             glPrjFileName = glPrjFileName
+            Return True
         Catch ex As Exception
             MsgBox(My.Resources.ERR_NOTSAVEFILE & vbCr & ex.Message, MsgBoxStyle.Critical, My.Resources.warning)
         End Try
-    End Sub
+    End Function
 
 
     Public Sub ResetStatusBarInfo()

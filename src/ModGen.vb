@@ -126,8 +126,6 @@ Module ModGen
     Public Sub Compact(ByVal fileName As String)
         ' N.B. Fare sempre Backup file prima di compattare
 
-        On Error Resume Next
-
         Dim ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & fileName & _
             ";Jet OLEDB:Database Password=#password#"
         Dim jroProgId$ = "JRO.JetEngine"
@@ -139,10 +137,12 @@ Module ModGen
         compactArgs(1) = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _
           fileName & ".tmp ;Jet OLEDB:Engine Type=5;Jet OLEDB:Database Password=#password#"
         jro.GetType.InvokeMember("CompactDatabase", System.Reflection.BindingFlags.InvokeMethod, Nothing, jro, compactArgs)
-        ' The original is deleted only after the compacted copy has been written. The copy then
+        ' The original is deleted only after the compacted copy has been written: a failed
+        ' compaction, such as a leftover .tmp file, reaches the caller before it. The copy then
         ' takes the original name.
         File.Delete(fileName)
         File.Move(fileName & ".tmp", fileName)
+        On Error Resume Next
         ' Releases the JRO COM object now rather than waiting for garbage collection.
         ReleaseComObject(jro)
         jro = Nothing

@@ -140,10 +140,14 @@ Public Class frmNewPrj
          Next
       End If
       txtPrjName.Text = name
+      ' A complex and a condominium are both multi-family on the first page, so OK goes on to the
+      ' second page where their own choice is checked.
       Select Case TmpIdtype
          Case enTypePRJ.Complesso
+            OptCompoundMultiF.Checked = True
             optCompoundBig.Checked = True
          Case enTypePRJ.Condominiale
+            OptCompoundMultiF.Checked = True
             OptCompoundCondominio.Checked = True
          Case enTypePRJ.Monofaligliare
             OptCompoundMonoF.Checked = True

@@ -16,6 +16,8 @@ Public Class ProjectTests
     ' What the next wizard and the next file dialog are answered with.
     Private Shared Wizard As Action(Of frmNewPrj)
     Private Shared FileAnswer As String
+    ' How many file dialogs were shown.
+    Private Shared FileDialogs As Integer
     Private Shared WithEvents Answerer As Timer
 
     Public Sub New()
@@ -55,6 +57,7 @@ Public Class ProjectTests
             ElseIf f.GetType().Name = "DialogForm" Then
                 ' Mono's file dialog: its file name box and its Open/Save button.
                 Dim d = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                FileDialogs += 1
                 If FileAnswer Is Nothing Then f.DialogResult = DialogResult.Cancel : Continue For
                 CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d), ComboBox).Text = FileAnswer
                 FileAnswer = Nothing
@@ -78,6 +81,13 @@ Public Class ProjectTests
 
     Private Function Conn(ByVal file As String) As String
         Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & file & ";Jet OLEDB:Database Password=<DB_PASSWORD>"
+    End Function
+
+    ''' <summary>The project name stored in file's ANA_CONFIG.</summary>
+    Private Function StoredName(ByVal file As String) As String
+        Dim config As New ANA_CONFIGTableAdapter
+        config.Connection.ConnectionString = Conn(file)
+        Return config.GetData()(0).DESCRI
     End Function
 
     <Fact>
@@ -112,6 +122,40 @@ Public Class ProjectTests
     End Sub
 
     <Fact>
+    Public Sub SaveAs_WhenCompactingFails_SaysSo_AndTheFileKeepsTheProject()
+        Dim file = Path.Combine(Dir, "left.Contacts")
+        IO.File.WriteAllText(file & ".tmp", "left over by an earlier save")
+        NewProject(2, 0, "Compatto")
+        FileAnswer = file
+        Command("cmdSaveAs_Click")
+
+        Assert.StartsWith(Global.AlreRia.My.Resources.ERR_NOTSAVEFILE & vbCr, UiHelper.Messages.Last())
+        Assert.Equal("Compatto", StoredName(file))
+    End Sub
+
+    <Fact>
+    Public Sub YesToSave_ThenSaveAsCancelled_StopsOpenNewAndExit()
+        NewProject(2, 0, "Non salvato")
+        FileDialogs = 0
+        UiHelper.OnUi(Sub()
+                          ' Each asks to save the project: Yes, then the Save As dialog is cancelled.
+                          UiHelper.Answer(DialogResult.Yes)
+                          CallPrivate(F, "cmdOpen_Click1", Nothing, Nothing)
+                          Wizard = Fill(1, 0, "Nuovo")
+                          UiHelper.Answer(DialogResult.Yes)
+                          CallPrivate(F, "cmdNew_Click", Nothing, Nothing)
+                          Wizard = Nothing
+                          Dim closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
+                          UiHelper.Answer(DialogResult.Yes)
+                          CallPrivate(F, "FrmMain_FormClosing", F, closing)
+                          Assert.True(closing.Cancel)
+                      End Sub)
+
+        Assert.Equal(3, FileDialogs) ' the three Save As, no Open
+        Assert.Equal("Non salvato", glNAME_PRJ)
+    End Sub
+
+    <Fact>
     Public Sub Open_CopiesASavedProjectToTheWorkingFile_AndLoadsIt()
         Dim file = Path.Combine(Dir, "open.Contacts")
         NewProject(1, 0, "Villa")
@@ -128,6 +172,24 @@ Public Class ProjectTests
         Assert.Equal(glPathCommonApplicationData & "\temp\tirubtmp.Contacts", GetPrivate(F, "lcCurPrj"))
         Assert.Equal({"Villa", "1"}, {glNAME_PRJ, CStr(glID_TYPE_PRJ)})
         Assert.Equal(1, F.DataRub.ANA_APT.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Open_OfAProjectThatFailsToLoad_DoesNotLetSaveWriteItOverTheProjectOpenBefore()
+        Dim file = Path.Combine(Dir, "before.Contacts"), broken = Path.Combine(Dir, "broken.Contacts")
+        NewProject(2, 0, "Prima")
+        FileAnswer = file
+        Command("cmdSaveAs_Click")
+        ' A project of this program without its switchboard table: it is taken, then fails to load.
+        IO.File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "system", "tirub.bck"), broken)
+        Call New JetOleDb.OleDbCommand("DROP TABLE ANA_SWITCHBOARD", New JetOleDb.OleDbConnection(Conn(broken))).ExecuteNonQuery()
+
+        FileAnswer = broken
+        Command("cmdOpen_Click1")
+        Command("cmdSave_Click")
+
+        Assert.StartsWith(Global.AlreRia.My.Resources.IMPOSSILBEOPENFILE & vbCr, UiHelper.Messages.Last())
+        Assert.Equal("Prima", StoredName(file))
     End Sub
 
     <Fact>
@@ -167,17 +229,19 @@ Public Class ProjectTests
     End Sub
 
     <Fact>
-    Public Sub EditProject_ShowsTheStoredConfiguration()
+    Public Sub EditProject_ShowsTheStoredConfiguration_AndOKOnTheFirstPageKeepsItsType()
         NewProject(3, 1, "Parco")
         Dim shown As String = ""
         Wizard = Sub(w)
                      shown = w.txtPrjName.Text & w.optCompoundBig.Checked & w.optAlphanumeric.Checked
+                     CallPrivate(w, "cmdOk_Click", Nothing, Nothing)
                      w.DialogResult = DialogResult.Cancel
                  End Sub
 
         Command("cmdEditPrj_Click")
 
         Assert.Equal("ParcoTrueTrue", shown)
+        Assert.Equal(enTypePRJ.Complesso, glID_TYPE_PRJ)
     End Sub
 
     <Fact>
@@ -194,9 +258,7 @@ Public Class ProjectTests
 
         NewProject(2, 0, "Sul posto")
 
-        Dim config As New ANA_CONFIGTableAdapter
-        config.Connection.ConnectionString = Conn(file)
-        Assert.Equal("Sul posto", config.GetData()(0).DESCRI)
+        Assert.Equal("Sul posto", StoredName(file))
         Assert.Equal(file, F.ANA_APTTableAdapter.Connection.DataSource)
     End Sub
 
