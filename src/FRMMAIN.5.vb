@@ -27,6 +27,12 @@ Partial Public Class FrmMain
             alreadyStarted = True
         End If
 
+        ' From here on every failing statement is skipped silently, including a failure while the
+        ' previous view's changes are committed or the dataset is bound, and a column key that
+        ' does not exist in the bound table. Execution therefore always reaches the flag resets at
+        ' the end, but a wrong key only shows up as missing layout.
+        On Error Resume Next
+
         'Set Focus FLAG
         '--------------
         lcFLLoad = True
@@ -63,11 +69,6 @@ Partial Public Class FrmMain
                 grdView.RootTable.FilterCondition = Nothing
             End If
         End If
-
-        ' From here on every failing statement is skipped silently, including a column key that
-        ' does not exist in the bound table. Execution therefore always reaches the flag resets at
-        ' the end, but a wrong key only shows up as missing layout.
-        On Error Resume Next
 
         '++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
         'Variante Developer più processo Complesso
