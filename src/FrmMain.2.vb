@@ -55,13 +55,18 @@ Partial Public Class FrmMain
                 Dim ID_BADGE As String
                 i = MsgBox(My.Resources.DELETEBADGE, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.warning)
                 If i = vbYes Then
-                    On Error Resume Next
-                    ID_BADGE = grdView.CurrentRow.Cells("ID_BADGE").Value
-                    ' The badge row, its function links and its member links are all removed by
-                    ' ID_BADGE, so no link row is left pointing at the deleted badge.
-                    AnA_BADGE4INSERTTableAdapter.Delete4ID_BADGE(ID_BADGE)
-                    AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
-                    AsS_MEMBER_BADGETableAdapter.Delete4ID_BADGE(ID_BADGE)
+                    Try
+                        ID_BADGE = grdView.CurrentRow.Cells("ID_BADGE").Value
+                        ' The badge row, its function links and its member links are all removed
+                        ' by ID_BADGE, so no link row is left pointing at the deleted badge.
+                        AnA_BADGE4INSERTTableAdapter.Delete4ID_BADGE(ID_BADGE)
+                        AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
+                        AsS_MEMBER_BADGETableAdapter.Delete4ID_BADGE(ID_BADGE)
+                    Catch ex As Exception
+                        ' A failing step stops the deletes and is reported; the view is reloaded
+                        ' either way, so it shows what is left.
+                        MsgBox(My.Resources.Errore_Update_DB & vbCr & ex.Message, MsgBoxStyle.Critical, My.Resources.warning)
+                    End Try
                     LoadView(lcCurView)
                 End If
             Case Else
@@ -141,15 +146,18 @@ Partial Public Class FrmMain
             j = MsgBox(My.Resources.DELETEBADGE, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.warning)
             If j = vbYes Then
                 ' Each selected detail row is deleted from the same three tables as a single badge
-                ' delete.
-                For Each cX In grdDetail.SelectedItems
-                    On Error Resume Next
-                    gridRow = cX.GetRow()
-                    ID_BADGE = gridRow.Cells("ID_BADGE").Value
-                    AnA_BADGE4INSERTTableAdapter.Delete4ID_BADGE(ID_BADGE)
-                    AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
-                    AsS_MEMBER_BADGETableAdapter.Delete4ID_BADGE(ID_BADGE)
-                Next
+                ' delete. A failing step stops the deletes and is reported.
+                Try
+                    For Each cX In grdDetail.SelectedItems
+                        gridRow = cX.GetRow()
+                        ID_BADGE = gridRow.Cells("ID_BADGE").Value
+                        AnA_BADGE4INSERTTableAdapter.Delete4ID_BADGE(ID_BADGE)
+                        AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
+                        AsS_MEMBER_BADGETableAdapter.Delete4ID_BADGE(ID_BADGE)
+                    Next
+                Catch ex As Exception
+                    MsgBox(My.Resources.Errore_Update_DB & vbCr & ex.Message, MsgBoxStyle.Critical, My.Resources.warning)
+                End Try
 
                 ' The detail grid is reloaded for the member that is still current in the main
                 ' grid, which is taken from its first cell.

@@ -34,39 +34,40 @@ Partial Public Class FrmMain
     ''' Cancella un Membro da Permanente
     ''' </summary>
     Private Sub DeleteID_MEMBER(ID_MEMBER As Guid, ID_APT As Guid)
-        ' With On Error Resume Next a failing step does not stop the method. The remaining deletes
-        ' and the renumbering still run after any error.
-        On Error Resume Next
         Dim ID_BADGE As String
 
+        ' A failing step stops the deletes and the renumbering, and is reported.
+        Try
+            ' Cerca Indice prima della cancellazione cosi' salva a che punto della sequenza si lavora
+            Dim OldIndex As Integer = ANA_MEMBERTableAdapter.GetIndex4Member(ID_MEMBER)
 
-        ' Cerca Indice prima della cancellazione cosi' salva a che punto della sequenza si lavora
-        Dim OldIndex As Integer = ANA_MEMBERTableAdapter.GetIndex4Member(ID_MEMBER)
+            'cancella appartenenza APT
+            AsS_MEMBER_APTTableAdapter.Delete4ID_MEMBER(ID_MEMBER)
 
-        'cancella appartenenza APT
-        AsS_MEMBER_APTTableAdapter.Delete4ID_MEMBER(ID_MEMBER)
+            'GetBadge
+            Dim InsBadgeDT As DataRub.ASS_MEMBER_BADGEDataTable = AsS_MEMBER_BADGETableAdapter.GetDataByID_MEMBER(ID_MEMBER)
 
-        'GetBadge
-        Dim InsBadgeDT As DataRub.ASS_MEMBER_BADGEDataTable = AsS_MEMBER_BADGETableAdapter.GetDataByID_MEMBER(ID_MEMBER)
+            If InsBadgeDT.Rows.Count > 0 Then
+                For Each InsBadgerow As DataRow In InsBadgeDT.Rows
+                    'Update Current Badge
+                    ID_BADGE = CStr(InsBadgerow("ID_BADGE"))
+                    'Cancella accessi
 
-        If InsBadgeDT.Rows.Count > 0 Then
-            For Each InsBadgerow As DataRow In InsBadgeDT.Rows
-                'Update Current Badge
-                ID_BADGE = CStr(InsBadgerow("ID_BADGE"))
-                'Cancella accessi
+                    AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
 
-                AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
+                    ' Cancella Tessera
+                    AnA_BADGE4INSERTTableAdapter.Delete4ID_BADGE(ID_BADGE)
+                Next
+            End If
+            'Cancella Membro
+            AsS_MEMBER_BADGETableAdapter.Delete4ID_MEMBER(ID_MEMBER)
+            ANA_MEMBERTableAdapter.Delete4ID_MEMBER(ID_MEMBER)
 
-                ' Cancella Tessera
-                AnA_BADGE4INSERTTableAdapter.Delete4ID_BADGE(ID_BADGE)
-            Next
-        End If
-        'Cancella Membro
-        AsS_MEMBER_BADGETableAdapter.Delete4ID_MEMBER(ID_MEMBER)
-        ANA_MEMBERTableAdapter.Delete4ID_MEMBER(ID_MEMBER)
-
-        'ReEnum Member
-        ReEnumIndexFromDeleteMinus(ID_APT, ID_MEMBER, OldIndex)
+            'ReEnum Member
+            ReEnumIndexFromDeleteMinus(ID_APT, ID_MEMBER, OldIndex)
+        Catch ex As Exception
+            MsgBox(My.Resources.Errore_Update_DB & vbCr & ex.Message, MsgBoxStyle.Critical, My.Resources.warning)
+        End Try
 
     End Sub
 

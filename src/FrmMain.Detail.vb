@@ -19,15 +19,19 @@ Partial Public Class FrmMain
             Case "SPLIT"
                 i = MsgBox(My.Resources.SPLITMEMBER, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.warning)
                 If i = vbYes Then
-                    On Error Resume Next
-                    ID_APT = grdView.CurrentRow.Cells("ID_APT").Value
-                    ID_MEMBER = grdDetail.CurrentRow.Cells("ID_MEMBER").Value
-                    ' The member stays in ANA_MEMBER as a free member; only its link goes, and the
-                    ' members after it close the gap.
-                    OldIndex = ANA_MEMBERTableAdapter.GetIndex4Member(ID_MEMBER)
-                    AsS_MEMBER_APTTableAdapter.Delete4ID_MEMBER(ID_MEMBER)
-                    ReEnumIndexFromDeleteMinus(ID_APT, ID_MEMBER, OldIndex, True)
-                    LoadDetail(ID_APT)
+                    ' A failing step stops the change and is reported.
+                    Try
+                        ID_APT = grdView.CurrentRow.Cells("ID_APT").Value
+                        ID_MEMBER = grdDetail.CurrentRow.Cells("ID_MEMBER").Value
+                        ' The member stays in ANA_MEMBER as a free member; only its link goes,
+                        ' and the members after it close the gap.
+                        OldIndex = ANA_MEMBERTableAdapter.GetIndex4Member(ID_MEMBER)
+                        AsS_MEMBER_APTTableAdapter.Delete4ID_MEMBER(ID_MEMBER)
+                        ReEnumIndexFromDeleteMinus(ID_APT, ID_MEMBER, OldIndex, True)
+                        LoadDetail(ID_APT)
+                    Catch ex As Exception
+                        MsgBox(My.Resources.Errore_Update_DB & vbCr & ex.Message, MsgBoxStyle.Critical, My.Resources.warning)
+                    End Try
                 End If
             Case "JOIN"
                 If grdView.CurrentRow Is Nothing OrElse grdView.CurrentRow.RowIndex < 0 Then
@@ -36,25 +40,33 @@ Partial Public Class FrmMain
                 End If
                 i = MsgBox(My.Resources.JOINMEMEBER, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.warning)
                 If i = vbYes Then
-                    On Error Resume Next
-                    ID_APT = grdView.CurrentRow.Cells("ID_APT").Value
-                    ID_MEMBER = grdDetail.CurrentRow.Cells("ID_MEMBER").Value
-                    ' The joined member comes after the apartment's last member.
-                    MemberRow = DataRub.ANA_MEMBER.FindByID_MEMBER(ID_MEMBER)
-                    MemberRow.Index = CInt(ANA_MEMBERTableAdapter.GetMaxIndex(ID_APT)) + 1
-                    ANA_MEMBERTableAdapter.Update(MemberRow)
-                    AsS_MEMBER_APTTableAdapter.Insert(ID_MEMBER, ID_APT)
-                    LoadDetail(ID_APT)
+                    ' A failing step stops the change and is reported.
+                    Try
+                        ID_APT = grdView.CurrentRow.Cells("ID_APT").Value
+                        ID_MEMBER = grdDetail.CurrentRow.Cells("ID_MEMBER").Value
+                        ' The joined member comes after the apartment's last member.
+                        MemberRow = DataRub.ANA_MEMBER.FindByID_MEMBER(ID_MEMBER)
+                        MemberRow.Index = CInt(ANA_MEMBERTableAdapter.GetMaxIndex(ID_APT)) + 1
+                        ANA_MEMBERTableAdapter.Update(MemberRow)
+                        AsS_MEMBER_APTTableAdapter.Insert(ID_MEMBER, ID_APT)
+                        LoadDetail(ID_APT)
+                    Catch ex As Exception
+                        MsgBox(My.Resources.Errore_Update_DB & vbCr & ex.Message, MsgBoxStyle.Critical, My.Resources.warning)
+                    End Try
                 End If
             Case "DELETE"
                 i = MsgBox(My.Resources.DELETEBADGE, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.warning)
                 If i = vbYes Then
-                    On Error Resume Next
-                    ID_BADGE = grdDetail.CurrentRow.Cells("ID_BADGE").Value
-                    AnA_BADGE4INSERTTableAdapter.Delete4ID_BADGE(ID_BADGE)
-                    AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
-                    AsS_MEMBER_BADGETableAdapter.Delete4ID_BADGE(ID_BADGE)
-                    LoadDetail(grdView.CurrentRow.Cells(0).Value)
+                    ' A failing step stops the change and is reported.
+                    Try
+                        ID_BADGE = grdDetail.CurrentRow.Cells("ID_BADGE").Value
+                        AnA_BADGE4INSERTTableAdapter.Delete4ID_BADGE(ID_BADGE)
+                        AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
+                        AsS_MEMBER_BADGETableAdapter.Delete4ID_BADGE(ID_BADGE)
+                        LoadDetail(grdView.CurrentRow.Cells(0).Value)
+                    Catch ex As Exception
+                        MsgBox(My.Resources.Errore_Update_DB & vbCr & ex.Message, MsgBoxStyle.Critical, My.Resources.warning)
+                    End Try
                 End If
         End Select
     End Sub
