@@ -335,10 +335,11 @@ Partial Public Class FrmMain
             Try
                 Select Case lcCurView
                     Case CurView.vAPP_CARD, CurView.vAPP_SYSADDRESS, CurView.vMEMBER_ALFABETICO, CurView.vMEMBER_GROUP_APT
-                        ' Position -1 means no data row is selected. The detail grid's structure
-                        ' is then cleared, so it does not go on showing the rows of the previously
+                        ' No current row, as when a filter leaves the grid empty, or Position -1
+                        ' means no data row is selected. The detail grid's structure is then
+                        ' cleared, so it does not go on showing the rows of the previously
                         ' selected record.
-                        If grdView.CurrentRow.Position = -1 Then
+                        If grdView.CurrentRow Is Nothing OrElse grdView.CurrentRow.Position = -1 Then
                             grdDetail.Enabled = False
                             grdDetail.ClearStructure()
                             grdDetail.Enabled = True

@@ -266,4 +266,19 @@ Public Class DetailTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub MembersByApartment_AFilterThatLeavesNoMember_EmptiesTheDetail()
+        Dim ids = Seed(False, "Verdi")
+        AddBadges(ids(0), "0A1B2C3D")
+        Show("MEMBER")
+        OnUi(Sub()
+                 Main.uipContactFolderView.InnerContainer.Controls.OfType(Of RadioButton).First(Function(o) CInt(o.Tag) = 8).Checked = True ' vMEMBER_GROUP_APT: by apartment
+                 Assert.Equal({"0A1B2C3D"}, Shown("ID_BADGE"))
+                 CallPrivate(Main, "FSurname_Click", Main.FSurname, New Janus.Windows.UI.CommandBars.CommandEventArgs(Main.FSurname))
+                 CType(GetPrivate(Main.FilterEditor1, "_value"), ComboBox).Text = "Zz"
+                 Assert.Equal(0, Main.grdView.RowCount)
+                 Assert.Empty(Shown("ID_BADGE"))
+             End Sub)
+    End Sub
+
 End Class
