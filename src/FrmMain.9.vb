@@ -181,8 +181,10 @@ Partial Public Class FrmMain
             Select Case lcCurView
                 Case CurView.vAPP_SYSADDRESS, CurView.vAPP_CARD, CurView.vAPP_BLOCCO
                     ' The badge is resolved to its apartment address, and the grid is then
-                    ' narrowed to that address.
-                    sysaddr = ANA_APTTableAdapter.GetSysAddrFromID_BADGE(ID_BADGE)
+                    ' narrowed to that address. A badge of no apartment's member is not found.
+                    Dim AptSysAddr As Object = ANA_APTTableAdapter.GetSysAddrFromID_BADGE(ID_BADGE)
+                    If IsNothing(AptSysAddr) OrElse IsDBNull(AptSysAddr) Then Return False
+                    sysaddr = AptSysAddr
                     grdView.RootTable.FilterCondition = Nothing
                     Dim column As GridEXColumn = grdView.RootTable.Columns("SYSADDR")
                     Dim condition As GridEXFilterCondition = New GridEXFilterCondition(column, ConditionOperator.Equal, sysaddr)
@@ -196,8 +198,9 @@ Partial Public Class FrmMain
 
                 Case CurView.vMEMBER_ALFABETICO, CurView.vMEMBER_GROUP_APT
                     ' The badge is resolved to its member, and only that member's rows remain
-                    ' visible.
+                    ' visible. A badge of no member is not found.
                     MemberID = AsS_MEMBER_BADGETableAdapter.GetMemberFromBadge(ID_BADGE)
+                    If MemberID = Guid.Empty Then Return False
 
 
                     grdView.RootTable.FilterCondition = Nothing
@@ -215,6 +218,7 @@ Partial Public Class FrmMain
 
                 Case CurView.vAPP_ALFABETICO
                     MemberID = AsS_MEMBER_BADGETableAdapter.GetMemberFromBadge(ID_BADGE)
+                    If MemberID = Guid.Empty Then Return False
 
                     Dim CurColumnMember As GridEXColumn = grdView.RootTable.Columns("ID_MEMBER")
                     Dim CurConditionMember As GridEXFilterCondition = _

@@ -125,10 +125,10 @@ Public Class frmReadBadge
                ' A frame is '$', reader address, two length bytes (high byte first), datalen
                ' payload bytes, two checksum bytes and CR, so a whole frame is datalen + 7
                ' characters. Example: length bytes 0x00 0x03 give datalen 3 and a 10-character
-               ' frame. The length bytes are taken from positions 3 and 4 of the accumulated
-               ' buffer.
-               datalen = Asc(Mid(lcStr, 3, 1)) * 256
-               datalen = datalen + Asc(Mid(lcStr, 4, 1))
+               ' frame. The length bytes are taken two and three characters after the '$', so
+               ' stray bytes before it do not shift them.
+               datalen = Asc(Mid(lcStr, j + 2, 1)) * 256
+               datalen = datalen + Asc(Mid(lcStr, j + 3, 1))
 
 
                'se ci sono tutti allora so qual'è la lunghezza del datalen
@@ -141,9 +141,9 @@ Public Class frmReadBadge
 
                Else
 
-                  ' Characters after the frame, counted from the start of the buffer, are handed
-                  ' back to the caller rather than dropped.
-                  BufferCOMMOut = Mid(lcStr, datalen + 4 + 3 + 1)
+                  ' Characters after the frame are handed back to the caller rather than
+                  ' dropped.
+                  BufferCOMMOut = Mid(lcStr, j + datalen + 4 + 3)
 
                   BufferOut = STRDAREP
 
@@ -196,7 +196,7 @@ Public Class frmReadBadge
    End Sub
 
    'ritorna true se ha trovato un lettore
-   Function InitLettore(ByVal ERROUT As String, _
+   Function InitLettore(ByRef ERROUT As String, _
                 Optional ByVal NumLETTORE As Integer = -1) As Boolean
 
       Dim i As Integer
@@ -890,8 +890,7 @@ Public Class frmReadBadge
             Exit Function
          End If
 
-         ' Only type 3 is accepted. A value not listed here leaves VALID False and the other
-         ' myBadge fields as they were, while the function still returns True.
+         ' Only type 3 is accepted. Any other type, listed here or not, is refused as not valid.
          Select Case LCTIPOBadge
 
             Case 0
@@ -928,6 +927,9 @@ Public Class frmReadBadge
                myBadge.TIPOCARTA = LCTIPOBadge
                myBadge.SN = SNTAG
                myBadge.COLORE = LCCOLORE
+
+            Case Else
+               Err.Raise(10103, , My.Resources.BADGENOTVALID)
 
          End Select
 
@@ -1150,6 +1152,10 @@ CATCHERROR:
 
       End If
 
+      ' A failure once a card is read, such as no member row in the main grid or a refused
+      ' insert, goes to ReadFailed below, which shows it and closes the port.
+      On Error GoTo ReadFailed
+
       Do
 
          ERRNUM = 0
@@ -1253,6 +1259,12 @@ CATCHERROR:
       ' success.
       Call CLOSECOMLETTORE()
       If salvaDB Then Me.Close()
+      Exit Sub
+
+ReadFailed:
+      cmdReTry.Enabled = True
+      lblERROR.Text = Err.Description
+      Call CLOSECOMLETTORE()
 
    End Sub
 

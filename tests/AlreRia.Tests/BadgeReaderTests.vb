@@ -97,9 +97,21 @@ Public Class BadgeReaderTests
     End Sub
 
     <Fact>
+    Public Sub NewBadge_WithNoMemberShown_StopsOnAnErrorInTheDialog_AndWritesNothing()
+        OnUi(Sub()
+                 Main.uipContactFolderView.InnerContainer.Controls.OfType(Of RadioButton).First(Function(o) CInt(o.Tag) = 8).Checked = True ' vMEMBER_GROUP_APT: by apartment
+                 CallPrivate(Main, "FSurname_Click", Main.FSurname, New Janus.Windows.UI.CommandBars.CommandEventArgs(Main.FSurname))
+                 CType(GetPrivate(Main.FilterEditor1, "_value"), ComboBox).Text = "Zz"
+             End Sub)
+
+        Assert.Single(Drive("NewBadge_Click", {Card}))
+        Assert.Equal(0, Main.AnA_BADGETableAdapter.GetData().Count)
+    End Sub
+
+    <Fact>
     Public Sub NewBadge_RefusesACardWithoutTheSignatureOrOfAnotherType_AndRetryReadsAgain()
-        Assert.Equal({NOBADGEBT, BADGENOTVALID}, Drive("NewBadge_Click", {"0A1B2C3D 5 3", "0A1B2C3D 5 4 CALRAVIACA"}))
-        Assert.Equal(0, CInt(Main.AnA_BADGETableAdapter.GetNumBadgeFromID_BADGE("0A1B2C3D")))
+        Assert.Equal({NOBADGEBT, BADGENOTVALID, BADGENOTVALID}, Drive("NewBadge_Click", {"0A1B2C3D 5 3", "0A1B2C3D 5 4 CALRAVIACA", "0A1B2C3D 5 10 CALRAVIACA"}))
+        Assert.Equal(0, Main.AnA_BADGETableAdapter.GetData().Count)
     End Sub
 
     <Fact>
@@ -124,8 +136,13 @@ Public Class BadgeReaderTests
     End Sub
 
     <Fact>
-    Public Sub FindByBadge_SaysBadgeNotFound_ForACardNotInTheProject()
+    Public Sub FindByBadge_SaysBadgeNotFound_ForACardNotInTheProject_AndNotAssigned_ForOneOfNoMember()
         Assert.Equal({BADGENOTFOUND}, Drive("FBadge_Click", {Card}))
+
+        Main.AnA_BADGE4INSERTTableAdapter.Insert("0A1B2C3D", "", 5, 1)
+        Assert.Equal({BADGENOTASS}, Drive("FBadge_Click", {Card}))
+        OnUi(Sub() Main.SelectNodeTW("APP"))
+        Assert.Equal({BADGENOTASS}, Drive("FBadge_Click", {Card}))
     End Sub
 
     <Fact>
