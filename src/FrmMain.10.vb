@@ -204,9 +204,9 @@ Partial Public Class FrmMain
                             ' Each drop-down text from the DESCRI column becomes a resource key:
                             ' spaces become underscores and the result is upper-cased, so "Main
                             ' tenant" is looked up as "MAIN_TENANT". If no resource has that key,
-                            ' GetString returns Nothing and the item shows no text.
+                            ' the item keeps its description.
                             vCs = UCase(Replace(vi.Text.ToString(), " ", "_"))
-                            vi.Text = My.Resources.ResourceManager.GetString(vCs)
+                            vi.Text = If(My.Resources.ResourceManager.GetString(vCs), vi.Text)
                         Next vi
                     Catch ex As System.Exception
                     End Try
@@ -353,15 +353,15 @@ Partial Public Class FrmMain
                     vcolValueList = oColumn.ValueList
                     Try
                         ' This uses the same resource-key rule as the member types: spaces become
-                        ' underscores and the text is upper-cased, and a missing key gives an item
-                        ' with no text. Any failure is swallowed, so the column still becomes a
+                        ' underscores and the text is upper-cased, and a missing key keeps the
+                        ' description. Any failure is swallowed, so the column still becomes a
                         ' drop-down list even if it has no items.
                         vcolValueList.PopulateValueList(Me.ANA_APT_TYPETableAdapter.GetData(), "ID_APT_TYPE", "DESCRI")
                         Dim vi As GridEXValueListItem
                         For Each vi In vcolValueList
                             vCs = ""
                             vCs = UCase(Replace(vi.Text.ToString(), " ", "_"))
-                            vi.Text = My.Resources.ResourceManager.GetString(vCs)
+                            vi.Text = If(My.Resources.ResourceManager.GetString(vCs), vi.Text)
                         Next vi
                     Catch ex As System.Exception
                     End Try

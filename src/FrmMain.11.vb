@@ -217,6 +217,8 @@ Partial Public Class FrmMain
             Return True
 
         Catch Exp As Exception
+            ' The connection opened above is closed on a failure too.
+            If Not IsNothing(ConVB) Then ConVB.Close()
             MsgBox(My.Resources.ERREXPORT & vbCr & Exp.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, My.Resources.warning)
             Return False
         End Try

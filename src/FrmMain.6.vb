@@ -132,15 +132,15 @@ Partial Public Class FrmMain
             Me.grdView.CancelCurrentEdit()
             Call My.Application.ChangeUICulture(tmp)
             ' Any error raised since On Error Resume Next, including one from CancelCurrentEdit,
-            ' sends the culture back to "EN", and "EN" is also what gets stored in the registry
-            ' below.
+            ' sends the culture back to "EN", and "EN" is also what the menu checks and what gets
+            ' stored in the registry below.
             If Err.Number Then
                 tmp = "EN"
                 Call My.Application.ChangeUICulture(tmp)
             End If
 
             For Each ocmd In Me.cmdLang.Commands
-                If ocmd.Key = e.Command.Key Then
+                If UCase(ocmd.Tag) = UCase(tmp) Then
                     ocmd.Checked = Janus.Windows.UI.InheritableBoolean.True
                 Else
                     ocmd.Checked = Janus.Windows.UI.InheritableBoolean.False
