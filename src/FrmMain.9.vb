@@ -322,13 +322,13 @@ Partial Public Class FrmMain
 
                         ' Each description loaded from the database is turned into a resource key
                         ' by replacing spaces with underscores and upper-casing it. For example,
-                        ' "head of family" becomes "HEAD_OF_FAMILY". ResourceManager.GetString
-                        ' returns Nothing for a key it does not know.
+                        ' "head of family" becomes "HEAD_OF_FAMILY". For a key ResourceManager does
+                        ' not know, the item keeps its description.
                         gvlItems.PopulateValueList(ANA_MEMBER_TYPETableAdapter.GetData, "ID_MEMBER_TYPE", "DESCRI")
                         For Each itmCbo As GridEXValueListItem In gvlItems
                             CurDataMember = ""
                             CurDataMember = UCase(Replace(itmCbo.Text.ToString, " ", "_"))
-                            itmCbo.Text = My.Resources.ResourceManager.GetString(CurDataMember)
+                            itmCbo.Text = If(My.Resources.ResourceManager.GetString(CurDataMember), itmCbo.Text)
                         Next
                     Catch ex As Exception
 
@@ -467,7 +467,7 @@ Partial Public Class FrmMain
                         For Each itmCbo As GridEXValueListItem In gvlItems
                             CurDataMember = ""
                             CurDataMember = UCase(Replace(itmCbo.Text.ToString, " ", "_"))
-                            itmCbo.Text = My.Resources.ResourceManager.GetString(CurDataMember)
+                            itmCbo.Text = If(My.Resources.ResourceManager.GetString(CurDataMember), itmCbo.Text)
                         Next
                     Catch ex As Exception
 
