@@ -100,8 +100,7 @@ Public Class BadgeReaderTests
     Public Sub NewBadge_WithNoMemberShown_StopsOnAnErrorInTheDialog_AndWritesNothing()
         OnUi(Sub()
                  Main.uipContactFolderView.InnerContainer.Controls.OfType(Of RadioButton).First(Function(o) CInt(o.Tag) = 8).Checked = True ' vMEMBER_GROUP_APT: by apartment
-                 CallPrivate(Main, "FSurname_Click", Main.FSurname, New Janus.Windows.UI.CommandBars.CommandEventArgs(Main.FSurname))
-                 CType(GetPrivate(Main.FilterEditor1, "_value"), ComboBox).Text = "Zz"
+                 FilterBySurname(Main, "Zz")
              End Sub)
 
         Assert.Single(Drive("NewBadge_Click", {Card}))

@@ -259,8 +259,7 @@ Public Class DetailTests
         Show("MEMBER")
         OnUi(Sub()
                  Assert.Empty(Shown("ID_BADGE")) ' Bianchi's
-                 CallPrivate(Main, "FSurname_Click", Main.FSurname, New Janus.Windows.UI.CommandBars.CommandEventArgs(Main.FSurname))
-                 CType(GetPrivate(Main.FilterEditor1, "_value"), ComboBox).Text = "Ve"
+                 FilterBySurname(Main, "Ve")
                  Assert.Equal(1, Main.grdView.RowCount)
                  Assert.Equal({"0A1B2C3D"}, Shown("ID_BADGE"))
              End Sub)
@@ -274,8 +273,7 @@ Public Class DetailTests
         OnUi(Sub()
                  Main.uipContactFolderView.InnerContainer.Controls.OfType(Of RadioButton).First(Function(o) CInt(o.Tag) = 8).Checked = True ' vMEMBER_GROUP_APT: by apartment
                  Assert.Equal({"0A1B2C3D"}, Shown("ID_BADGE"))
-                 CallPrivate(Main, "FSurname_Click", Main.FSurname, New Janus.Windows.UI.CommandBars.CommandEventArgs(Main.FSurname))
-                 CType(GetPrivate(Main.FilterEditor1, "_value"), ComboBox).Text = "Zz"
+                 FilterBySurname(Main, "Zz")
                  Assert.Equal(0, Main.grdView.RowCount)
                  Assert.Empty(Shown("ID_BADGE"))
              End Sub)

@@ -93,6 +93,12 @@ Public Module UiHelper
         End Try
     End Function
 
+    ''' <summary>Filter by surname on main's grid, with text typed as the value (Begins with).</summary>
+    Public Sub FilterBySurname(main As AlreRia.FrmMain, text As String)
+        CallPrivate(main, "FSurname_Click", main.FSurname, New Janus.Windows.UI.CommandBars.CommandEventArgs(main.FSurname))
+        CType(GetPrivate(main.FilterEditor1, "_value"), ComboBox).Text = text
+    End Sub
+
     Public Function GetPrivate(target As Object, name As String) As Object
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(target)
     End Function
