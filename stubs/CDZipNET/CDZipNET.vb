@@ -1,5 +1,5 @@
 ' Stand-in for the CDZipNET zip component (third-party, served by no registry), with only the
-' members ExportDB (FrmMain.11.vb) uses. The zip work, password included, is SharpZipLib's.
+' members ExportDB (FrmMain.ViewEnumsAndExport.vb) uses. The zip work, password included, is SharpZipLib's.
 Imports System.IO
 Imports ICSharpCode.SharpZipLib.Zip
 

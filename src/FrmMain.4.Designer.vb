@@ -1,4 +1,0 @@
-Partial Class FrmMain
-    Inherits System.Windows.Forms.Form
-
-End Class
