@@ -28,7 +28,7 @@ Module ModGen
 
     ' Colonne in Tabella PIANI
     Public Const glcID_TIPO_BADGE As Integer = 1
-    Public Const glcIF_FUNCTION_BADGE As Integer = 2
+    Public Const glcID_FUNCTION_BADGE As Integer = 2
 
     ' Variabili globali
 
@@ -69,12 +69,12 @@ Module ModGen
     Public Sub MakeVistaPath(ByVal InfoTitle As String)
 
         Dim NameDir As String
-        Dim NAmeApp As String
+        Dim NameApp As String
         ' An empty title falls back to the assembly title.
         If InfoTitle = "" Then
-            NAmeApp = My.Application.Info.Title
+            NameApp = My.Application.Info.Title
         Else
-            NAmeApp = InfoTitle
+            NameApp = InfoTitle
         End If
 
         ' Esegi la GetFolderPath passando CommonApplicationData (funzione windows)  
@@ -86,7 +86,7 @@ Module ModGen
 
         ' The folder name is the title plus two-digit major and minor version, so title "App" at
         ' version 1.2 gives "App_0102". Each version then gets its own data folder.
-        NameDir = NAmeApp & "_" & Format(My.Application.Info.Version.Major, "00") & Format(My.Application.Info.Version.Minor, "00")
+        NameDir = NameApp & "_" & Format(My.Application.Info.Version.Major, "00") & Format(My.Application.Info.Version.Minor, "00")
 
         ' Se la cartella non esiste la Creo.
         If Directory.Exists(glPathCommonApplicationData & "\" & NameDir) = False Then Directory.CreateDirectory(glPathCommonApplicationData & "\" & NameDir)
@@ -102,8 +102,6 @@ Module ModGen
         ' Se la cartella non esiste la Creo.
         If Directory.Exists(glPathMyDocument & "\" & "Calravia") = False Then Directory.CreateDirectory(glPathMyDocument & "\" & "Calravia")
         glPathMyDocument = glPathMyDocument & "\" & "Calravia"
-
-        NameDir = NAmeApp & "_" & Format(My.Application.Info.Version.Major, "00") & Format(My.Application.Info.Version.Minor, "00")
 
         ' Se la cartella non esiste la Creo.
         If Directory.Exists(glPathMyDocument & "\" & NameDir) = False Then Directory.CreateDirectory(glPathMyDocument & "\" & NameDir)
@@ -128,8 +126,7 @@ Module ModGen
 
         Dim ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & fileName & _
             ";Jet OLEDB:Database Password=#password#"
-        Dim jroProgId$ = "JRO.JetEngine"
-        Dim jro As Object = CreateObject(jroProgId)
+        Dim jro As Object = CreateObject("JRO.JetEngine")
         Dim compactArgs(0 To 1) As Object
         compactArgs(0) = ConnectionString
         ' The compacted copy goes to fileName plus ".tmp" in Jet 4 format (Engine Type 5), with

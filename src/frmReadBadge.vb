@@ -45,11 +45,11 @@ Public Class frmReadBadge
    Private lcAbort As Boolean
 
    'buffer che contengono quanto letto/scritto nella tessera
-   Private BufferBlockRead(32) As String
    ''' <summary>
    ''' 33 slots, one per card block 0-32. An empty slot is not wanted, and any other value asks
    ''' ReadBadgeMB to read that block. After a read each slot holds 16 characters.
    ''' </summary>
+   Private BufferBlockRead(32) As String
    Private BufferBlockWrite(32) As String
 
 
@@ -70,10 +70,9 @@ Public Class frmReadBadge
 
       Dim TimerStart As Double
       Dim j As Integer
-      Dim STROUT As Integer
+      Dim PosCR As Integer
       Dim lcStr As String
-      Dim STRDAREP As String
-      Dim ch As Char()
+      Dim Frame As String
       Dim FoundAll As Boolean
 
       'Scarto eventuali dati residui
@@ -82,10 +81,10 @@ Public Class frmReadBadge
       ' The leftover bytes are thrown away above so they cannot be taken as the reply to this
       ' command.
       lcStr = ""
-      STRDAREP = ""
+      Frame = ""
       FoundAll = False
       j = 0
-      STROUT = 0
+      PosCR = 0
 
       TimerStart = Microsoft.VisualBasic.DateAndTime.Timer
 
@@ -106,19 +105,18 @@ Public Class frmReadBadge
          Loop
 
          System.Windows.Forms.Application.DoEvents()
-         ch = lcStr.ToCharArray
 
          'sincronizzo: aspetto il primo '$' e poi aspetto che arrivi tutto l'array ( come riportato nel datalen)
-         j = InStr(lcStr, "$")
+         j = InStr(lcStr, Chr(bSTX))
 
          ' vado a cercare il CR che segna la line di chiusura della risposta!
-         STROUT = InStr(lcStr, Chr(13))
+         PosCR = InStr(lcStr, Chr(bETX))
 
-         If (STROUT > 0) And (j > 0) Then
+         If (PosCR > 0) And (j > 0) Then
 
             ' A CR that comes before the first '$' closes a fragment with no start. Everything up
             ' to that CR is dropped and the search starts again.
-            If STROUT > j Then
+            If PosCR > j Then
                'calcolo se ci sono tutti i bytes della risposta da cui ricavo la lunghezza in datalen
 
                Dim datalen As Integer
@@ -133,10 +131,10 @@ Public Class frmReadBadge
 
                'se ci sono tutti allora so qual'è la lunghezza del datalen
 
-               STRDAREP = Mid(lcStr, j, datalen + 4 + 3)
+               Frame = Mid(lcStr, j, datalen + 4 + 3)
                ' A shorter cut means the rest of the frame has not arrived yet, so reading goes on
                ' until the timeout.
-               If Len(STRDAREP) <> (datalen + 4 + 3) Then
+               If Len(Frame) <> (datalen + 4 + 3) Then
                   'NON CI SONO TUTTI I BYTES riprovo.. !
 
                Else
@@ -145,11 +143,11 @@ Public Class frmReadBadge
                   ' dropped.
                   BufferCOMMOut = Mid(lcStr, j + datalen + 4 + 3)
 
-                  BufferOut = STRDAREP
+                  BufferOut = Frame
 
                   FoundAll = True
 
-                  Ins2Log(STRDAREP, "RX", True)
+                  Ins2Log(Frame, "RX", True)
                   WriteCOMM = FoundAll
                   Exit Function
                End If
@@ -158,7 +156,7 @@ Public Class frmReadBadge
 
                'non valido: rimuovo dalla stringa tutto quello che è da j alla prima occorrenza di CR
                '...che così sarà eliminata
-               lcStr = Mid(lcStr, STROUT + 1)
+               lcStr = Mid(lcStr, PosCR + 1)
 
                Ins2Log(lcStr, "RX Data invalid", True)
 
@@ -208,7 +206,7 @@ Public Class frmReadBadge
       Dim LCStatus As Integer
 
       Dim LCSTR As String
-      Dim LC As Integer
+      Dim ReaderStatus As Integer
       Dim StartVal As Integer
       Dim EndVal As Integer
 
@@ -263,7 +261,7 @@ Public Class frmReadBadge
          If LCStatus Then
 
             'Reply $0x03 0x03 NumLettore Errore
-            LCStatus = GestFrame(LCRESP, &H90, LC)
+            LCStatus = GestFrame(LCRESP, &H90, ReaderStatus)
 
             If LCStatus Then
                'HO trovato il mio lettore alla porta i
@@ -364,12 +362,10 @@ Public Class frmReadBadge
       Dim FINDCOMOK As Boolean
 
       Dim LCERROR As String
-      Dim TOTPortFound As String
-      Dim OldPortNum As Integer
       Dim FTDIRegEntry As RegistryKey
       Dim PortNum As String
       Dim key As String
-      Dim LCReturn As String
+      Dim RegKey As String
       Dim LCStatus As Integer
 
       FINDCOMOK = False
@@ -381,8 +377,6 @@ Public Class frmReadBadge
       glAbortFindCom = False
 
       Call Ins2Log(" - - - - Ricerca programmatore - - - - ", "", False)
-
-      OldPortNum = glComPort
 
       Call Ins2Log("ricerca programmatore con parametri di default COM=" & glComPort, "", False)
 
@@ -449,10 +443,10 @@ Public Class frmReadBadge
 
       If FINDCOMOK Then
          'scrivo il parametro in registro.. per poi recuperarlo in runtime x le flash!
-         LCReturn = "HKEY_LOCAL_MACHINE\SOFTWARE\CALRAVIA\" & glRegRootEntry
+         RegKey = "HKEY_LOCAL_MACHINE\SOFTWARE\CALRAVIA\" & glRegRootEntry
          ' The port found is saved where MakeLettura reads it on the next start. Under On Error
          ' Resume Next, a failed write passes silently.
-         Registry.SetValue(LCReturn, "COM", CStr(glComPort))
+         Registry.SetValue(RegKey, "COM", CStr(glComPort))
          Call Ins2Log("Programmatore trovato in COM=" & glComPort, "", False)
       End If
 
@@ -465,7 +459,6 @@ Public Class frmReadBadge
       Dim i As Integer
       Dim LenStr As Integer
       Dim SingleCHR As Integer
-      Dim lcStrOut As String
       Dim LCSUM As Integer
       Dim lsb As Integer
       Dim msb As Integer
@@ -481,9 +474,7 @@ Public Class frmReadBadge
 
       msb = LCSUM \ 256
 
-      lcStrOut = BufferIn & Chr(msb) & Chr(lsb)
-
-      BuildCHK = lcStrOut
+      BuildCHK = BufferIn & Chr(msb) & Chr(lsb)
 
    End Function
 
@@ -594,14 +585,10 @@ Public Class frmReadBadge
       Dim lcResp As String
       Dim i As Integer
       Dim LCSTatus As Integer
-      Dim lcStr As String
       Dim InReadOK As Boolean
       Dim NumFLagReadOK As Integer
       Dim RowData As String
       Dim TimerStart As Double
-      Dim MBReadOK As Boolean
-
-      MBReadOK = False
 
       If lcNumLett >= 0 Then
 
@@ -613,7 +600,6 @@ Public Class frmReadBadge
 
             COMM1.DiscardInBuffer()
 
-            lcStr = ""
             lcComm = BuildFindLettore(lcNumLett)
 
             LCSTatus = WriteCOMM(lcComm, lcResp)
@@ -786,37 +772,27 @@ Public Class frmReadBadge
    Private Function FindBadge(ByRef ERROUT As String, _
                               ByRef ERRNUMBER As enErrorReadBadge) As Boolean
 
-      Dim InitDone As Boolean
-      Dim lcStr As String
       Dim SNTAG As String
-      Dim LCNum As Integer
+      Dim ReadOK As Integer
       Dim ActRead As Integer
       Dim LCCOLORE As Integer
       Dim LCTIPOBadge As Integer
-
-      Dim lcBloccoCardEND As String
-      Dim lcBloccoCardBlockLEngth As String
 
       On Error GoTo CATCHERROR
 
       ' lcNumLett is -1 when no reader answered InitLettore.
       If lcNumLett < 0 Then
          'Qui entro solo se destroycomport e' vera..
-         Err.Raise(10101, , Replace(My.Resources.NOREADER, "%1", glComPort))
+         Err.Raise(enErrorReadBadge.errBadgeRead, , Replace(My.Resources.NOREADER, "%1", glComPort))
       End If
 
 
       Dim lcReadBadgeLOG As String
 
-      lcBloccoCardEND = ""
-
       ActRead = 0
-
-      lcStr = ""
 
       lcReadBadgeLOG = ""
       SNTAG = ""
-      InitDone = False
 
       LCCOLORE = 0
 
@@ -844,17 +820,16 @@ Public Class frmReadBadge
       BufferBlockRead(4) = "GO"
       BufferBlockRead(5) = "GO"
 
-      LCNum = ReadBadgeMB(ERROUT)
+      ReadOK = ReadBadgeMB(ERROUT)
 
-      If LCNum Then
+      If ReadOK Then
 
          'Ottengo il tipo di carta
          FindBadge = True
 
 
          Dim BufCardKind As String
-         Dim ColoreCarta As String
-         Dim VldCarta As Integer
+         Dim HexByte As String
 
          ' In block 4, characters 1-14 hold the signature, compared upper-case with nulls removed,
          ' and character 15 is the colour. Character 9 of block 5 is the card type.
@@ -868,20 +843,20 @@ Public Class frmReadBadge
          ' The serial is the first four bytes of block 0 written as eight zero-padded hex digits:
          ' bytes 0x0A 0x1B 0x2C 0x3D give "0A1B2C3D".
          For ActRead = 1 To 4
-            ColoreCarta = Hex(Asc(Mid(BufferBlockRead(0), ActRead, 1)))
-            If Len(ColoreCarta) = 1 Then
-               ColoreCarta = "0" & ColoreCarta
+            HexByte = Hex(Asc(Mid(BufferBlockRead(0), ActRead, 1)))
+            If Len(HexByte) = 1 Then
+               HexByte = "0" & HexByte
             End If
-            SNTAG = SNTAG & ColoreCarta
+            SNTAG = SNTAG & HexByte
          Next
 
 
          For ActRead = 1 To 8
-            ColoreCarta = Hex(Asc(Mid(BufferBlockRead(5), ActRead, 1)))
-            If Len(ColoreCarta) = 1 Then
-               ColoreCarta = "0" & ColoreCarta
+            HexByte = Hex(Asc(Mid(BufferBlockRead(5), ActRead, 1)))
+            If Len(HexByte) = 1 Then
+               HexByte = "0" & HexByte
             End If
-            lcReadBadgeLOG = lcReadBadgeLOG & ColoreCarta
+            lcReadBadgeLOG = lcReadBadgeLOG & HexByte
          Next
 
 
@@ -936,7 +911,7 @@ Public Class frmReadBadge
 
       Else
          'quindi non ho trovato nulla...
-         Err.Raise(10101, , My.Resources.IMPOSSIBLEREAD)
+         Err.Raise(enErrorReadBadge.errBadgeRead, , My.Resources.IMPOSSIBLEREAD)
 
       End If
 
@@ -949,7 +924,7 @@ CATCHERROR:
       Else
          ' 10101 (errBadgeRead) means nothing was read. MakeLettura then reads again, and this
          ' pause spaces those repeats.
-         If Err.Number = 10101 Then
+         If Err.Number = enErrorReadBadge.errBadgeRead Then
             ERROUT = Err.Description
             Sleep(300)
 
@@ -1039,7 +1014,6 @@ CATCHERROR:
    End Function
 
    Public Sub Ins2Log(ByVal StringaIn As String, ByVal Direction As String, ByVal DecodHEX As Boolean)
-      Dim tmpc As String
       Dim tmpStr As String
       Dim HEXSTR As String
       Dim i As Integer
@@ -1062,7 +1036,6 @@ CATCHERROR:
 
          If DecodHEX Then
             tmpStr = (Now()) & vbTab & Direction
-            tmpc = tmpStr
 
             For i = 1 To Len(StringaIn)
                t = Asc(Mid(StringaIn, i, 1))
@@ -1089,9 +1062,6 @@ CATCHERROR:
 
       Dim LCCOLOREField As Integer
       Dim SN As String
-      Dim FindBadgeResult As Boolean
-
-      Dim CR As Integer
 
       Dim lcERROR As String
       Dim NumTessStanza As Integer
@@ -1106,11 +1076,7 @@ CATCHERROR:
 
       Dim UUID_MEMBER As Guid
 
-      Dim rowMember As Guid = Nothing
       Dim dtTessStanza As DataTable
-
-      Dim BADGEROW() As System.Data.DataRow
-      Dim FOUND As Boolean
 
       lblOpe.Text = My.Resources.FINDREADR
       lblTipoBadge.Visible = False
@@ -1209,8 +1175,8 @@ CATCHERROR:
 
                   ' The badge row is inserted before the function and member rows, which take the
                   ' same serial.
-                  frmMain.AnA_BADGE4INSERTTableAdapter.Insert(SN, "", LCCOLOREField, 1)
-                  frmMain.AsS_BADGE_FUNCTIONTableAdapter.Insert(SN, 2)
+                  frmMain.AnA_BADGE4INSERTTableAdapter.Insert(SN, "", LCCOLOREField, glcID_TIPO_BADGE)
+                  frmMain.AsS_BADGE_FUNCTIONTableAdapter.Insert(SN, glcID_FUNCTION_BADGE)
                   frmMain.AsS_MEMBER_BADGETableAdapter.Insert(UUID_MEMBER, SN)
 
                   salvaDB = True

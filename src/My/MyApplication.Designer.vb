@@ -7,28 +7,23 @@ Namespace My
         Public Shared glLogging As Boolean
 
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
-            Dim strCommandLine As String = e.CommandLine.ToString()
             Dim strArg As String, strCulture As String
-            Dim intExists As Integer
             Dim strRegKey As String
             If e.CommandLine.Count > 0 Then
                 For Each strArg In e.CommandLine
-                    If strArg.ToString() = "/LOG" Then
+                    If strArg = "/LOG" Then
                         glLogging = True
                     Else
-                        intExists = CInt(System.IO.File.Exists(strArg.ToString()))
-                        If intExists = -1 Then
-                            glDBLaunch = strArg.ToString()
-                            glDBLaunch = Replace(glDBLaunch, """", "")
+                        If System.IO.File.Exists(strArg) Then
+                            glDBLaunch = Replace(strArg, """", "")
                         End If
                     End If
                 Next
             End If
             strRegKey = CStr("HKEY_LOCAL_MACHINE\SOFTWARE\CALRAVIA\" & ModGen.glRegRootEntry)
-            strCulture = ""
             strCulture = CStr(Microsoft.Win32.Registry.GetValue(strRegKey, "UICULTURE", ""))
             Try
-                My.Application.ChangeUICulture(strCulture.ToString())
+                My.Application.ChangeUICulture(strCulture)
             Catch ex As Exception
                 My.Application.ChangeUICulture("EN")
             End Try
