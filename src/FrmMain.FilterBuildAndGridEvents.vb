@@ -119,7 +119,6 @@ Partial Public Class FrmMain
                             FBPI.Visible = Janus.Windows.UI.InheritableBoolean.False
                     End Select
                     FSysAddr.Visible = Janus.Windows.UI.InheritableBoolean.False
-                    FSysAddr.Visible = Janus.Windows.UI.InheritableBoolean.False
                     FBadge.Visible = Janus.Windows.UI.InheritableBoolean.False
 
                 Case CurView.vBADGE_LOGIC_ADDR, CurView.vBADGE_SYS_ADDR
@@ -191,7 +190,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub NewBadge_Click(ByVal sender As System.Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles NewBadge.Click
-        Dim lcBadge As Guid
+        Dim lcRowKey As Guid
 
         ' lcNoInsert must be False before the dialog opens, or the read-badge form is not allowed
         ' to insert.
@@ -204,9 +203,9 @@ Partial Public Class FrmMain
         ' shows the current data. Cells(0) of the list grid is expected to hold the row's Guid
         ' key.
         If Not (grdView.CurrentRow Is Nothing) Then
-            lcBadge = grdView.CurrentRow.Cells(0).Value
-            If lcBadge.ToString <> "" Then
-                LoadDetail(lcBadge)
+            lcRowKey = grdView.CurrentRow.Cells(0).Value
+            If lcRowKey.ToString <> "" Then
+                LoadDetail(lcRowKey)
             End If
         End If
     End Sub
@@ -223,20 +222,20 @@ Partial Public Class FrmMain
     ''' one already checked does nothing, so the detail is not reloaded.
     ''' </summary>
     Private Sub cmdAllMembers_Click(ByVal sender As System.Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles cmdAllMembers.Click
-        Dim lcBadge As Guid
+        Dim lcRowKey As Guid
         If cmdAllMembers.Checked = Janus.Windows.UI.InheritableBoolean.False Then
             ' From here on, a failing statement is skipped and the next one runs. For example, if
             ' Cells(0) does not convert to a Guid, the assignment is skipped and LoadDetail still
-            ' runs with the previous lcBadge value.
+            ' runs with the previous lcRowKey value.
             On Error Resume Next
 
             cmdAllMembers.Checked = Janus.Windows.UI.InheritableBoolean.True
             cmdMemberAss1.Checked = Janus.Windows.UI.InheritableBoolean.False
             ' The detail is loaded only when there is a current row with a non-negative RowIndex.
             If Not (grdView.CurrentRow Is Nothing) AndAlso grdView.CurrentRow.RowIndex >= 0 Then
-                lcBadge = grdView.CurrentRow.Cells(0).Value
-                If lcBadge.ToString <> "" Then
-                    LoadDetail(lcBadge)
+                lcRowKey = grdView.CurrentRow.Cells(0).Value
+                If lcRowKey.ToString <> "" Then
+                    LoadDetail(lcRowKey)
                 End If
             End If
         End If
@@ -247,7 +246,7 @@ Partial Public Class FrmMain
     ''' cmdMemberAss1. That is the command kept opposite to cmdAllMembers.
     ''' </summary>
     Private Sub cmdMemberAss_Click(ByVal sender As System.Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles cmdMemberAss.Click
-        Dim lcBadge As Guid
+        Dim lcRowKey As Guid
         If cmdMemberAss1.Checked = Janus.Windows.UI.InheritableBoolean.False Then
 
             On Error Resume Next
@@ -256,9 +255,9 @@ Partial Public Class FrmMain
             cmdAllMembers.Checked = Janus.Windows.UI.InheritableBoolean.False
 
             If Not (grdView.CurrentRow Is Nothing) AndAlso grdView.CurrentRow.RowIndex >= 0 Then
-                lcBadge = grdView.CurrentRow.Cells(0).Value
-                If lcBadge.ToString <> "" Then
-                    LoadDetail(lcBadge)
+                lcRowKey = grdView.CurrentRow.Cells(0).Value
+                If lcRowKey.ToString <> "" Then
+                    LoadDetail(lcRowKey)
                 End If
             End If
         End If
@@ -330,7 +329,7 @@ Partial Public Class FrmMain
     ''' other views leave it as it is.
     ''' </summary>
     Private Sub grdView_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdView.SelectionChanged
-        Dim lcBadge As Guid
+        Dim lcRowKey As Guid
         If lcFLLoad = False Then
             Try
                 Select Case lcCurView
@@ -348,9 +347,9 @@ Partial Public Class FrmMain
                         grdDetail.Enabled = True
 
                         If Not (grdView.CurrentRow Is Nothing) Then
-                            lcBadge = grdView.CurrentRow.Cells(0).Value
-                            If lcBadge.ToString <> "" Then
-                                LoadDetail(lcBadge)
+                            lcRowKey = grdView.CurrentRow.Cells(0).Value
+                            If lcRowKey.ToString <> "" Then
+                                LoadDetail(lcRowKey)
                             End If
                         End If
                     Case CurView.vCDP_SYSADDRESS
@@ -368,9 +367,7 @@ Partial Public Class FrmMain
     ''' accepts it. Other columns and views are not checked here.
     ''' </summary>
     Private Sub grdView_UpdatingCell(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.UpdatingCellEventArgs) Handles grdView.UpdatingCell
-        Dim glFirstName As Guid = Guid.NewGuid
         Dim lcMax, lcMin As Long
-        Dim lcMsgErr As String = ""
 
         If lcFLLoad = False Then
             ' Set for the length of the check, so cell events raised while the message box is up
@@ -460,7 +457,6 @@ Partial Public Class FrmMain
     ''' validate nor commit here.
     ''' </summary>
     Private Sub grdView_UpdatingRecord(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles grdView.UpdatingRecord
-        Dim glFirstName As Guid = Guid.NewGuid
         Dim lcCol As Integer
         Dim lcMsgErr As String = ""
 

@@ -119,7 +119,7 @@ Partial Public Class FrmMain
         uiSplash.Closed = False
         PresetRes()
         ReloadAllRes()
-        MakeLAngMenu()
+        MakeLangMenu()
         uipContactsTree.Height = 250
         ' Save, Save As and export stay off until a project exists, and cmdSave.Enabled is what
         ' FormClosing and cmdNew_Click test to decide whether to ask about saving.
@@ -137,10 +137,9 @@ Partial Public Class FrmMain
 
     Private Sub DeleteBadges_Click(ByVal sender As System.Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles DeleteBadges.Click
         Dim ID_BADGE As String
-        Dim gridRow, gridRowZero As GridEXRow
         Dim ID_MEMBER As Guid
         Dim j As MsgBoxResult
-        Dim cX As GridEXSelectedItem
+        Dim SelItem As GridEXSelectedItem
 
         If grdDetail.SelectedItems.Count > 0 Then
             j = MsgBox(My.Resources.DELETEBADGE, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.warning)
@@ -148,9 +147,8 @@ Partial Public Class FrmMain
                 ' Each selected detail row is deleted from the same three tables as a single badge
                 ' delete. A failing step stops the deletes and is reported.
                 Try
-                    For Each cX In grdDetail.SelectedItems
-                        gridRow = cX.GetRow()
-                        ID_BADGE = gridRow.Cells("ID_BADGE").Value
+                    For Each SelItem In grdDetail.SelectedItems
+                        ID_BADGE = SelItem.GetRow().Cells("ID_BADGE").Value
                         AnA_BADGE4INSERTTableAdapter.Delete4ID_BADGE(ID_BADGE)
                         AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
                         AsS_MEMBER_BADGETableAdapter.Delete4ID_BADGE(ID_BADGE)
@@ -161,8 +159,7 @@ Partial Public Class FrmMain
 
                 ' The detail grid is reloaded for the member that is still current in the main
                 ' grid, which is taken from its first cell.
-                gridRowZero = grdView.CurrentRow
-                ID_MEMBER = gridRowZero.Cells(0).Value
+                ID_MEMBER = grdView.CurrentRow.Cells(0).Value
                 If ID_MEMBER.ToString <> "" Then
                     LoadDetail(ID_MEMBER)
                 End If
@@ -186,69 +183,69 @@ Partial Public Class FrmMain
         LargeIcons.Images.Add("BLOCKS", My.Resources.IMG_BLOCKS)
         LargeIcons.Images.Add("BLOCKS_FLOORS", My.Resources.IMG_BLOCKS_FLOORS)
 
-        Dim nodeX As System.Windows.Forms.TreeNode
+        Dim RootNode As System.Windows.Forms.TreeNode
 
-        nodeX = TW.Nodes.Add("ROOT")
-        nodeX.Text = My.Resources.Contatti
-        nodeX.Name = "ROOT"
-        nodeX.ImageKey = "ROOT"
-        nodeX.SelectedImageKey = "ROOT"
+        RootNode = TW.Nodes.Add("ROOT")
+        RootNode.Text = My.Resources.Contatti
+        RootNode.Name = "ROOT"
+        RootNode.ImageKey = "ROOT"
+        RootNode.SelectedImageKey = "ROOT"
 
-        Dim NodeA As System.Windows.Forms.TreeNode
+        Dim SectionNode As System.Windows.Forms.TreeNode
 
 
-        NodeA = nodeX.Nodes.Add("CDP")
-        NodeA.Text = My.Resources.Centralini
-        NodeA.Name = "CDP"
-        NodeA.ImageKey = "CDP"
-        NodeA.SelectedImageKey = "CDP"
+        SectionNode = RootNode.Nodes.Add("CDP")
+        SectionNode.Text = My.Resources.Centralini
+        SectionNode.Name = "CDP"
+        SectionNode.ImageKey = "CDP"
+        SectionNode.SelectedImageKey = "CDP"
 
-        NodeA = nodeX.Nodes.Add("PE")
-        NodeA.Text = My.Resources.PI_TLC
-        NodeA.Name = "PE"
-        NodeA.ImageKey = "PE"
-        NodeA.SelectedImageKey = "PE"
+        SectionNode = RootNode.Nodes.Add("PE")
+        SectionNode.Text = My.Resources.PI_TLC
+        SectionNode.Name = "PE"
+        SectionNode.ImageKey = "PE"
+        SectionNode.SelectedImageKey = "PE"
 
         ' The node name "APP" is what SelectNodeTW receives, while its icon key is "APT".
-        NodeA = nodeX.Nodes.Add("APP")
-        NodeA.Name = "APP"
-        NodeA.Text = My.Resources.Appartamenti
-        NodeA.ImageKey = "APT"
-        NodeA.SelectedImageKey = "APT"
+        SectionNode = RootNode.Nodes.Add("APP")
+        SectionNode.Name = "APP"
+        SectionNode.Text = My.Resources.Appartamenti
+        SectionNode.ImageKey = "APT"
+        SectionNode.SelectedImageKey = "APT"
 
-        NodeA = nodeX.Nodes.Add("MEMBER")
-        NodeA.Name = "MEMBER"
-        NodeA.Text = My.Resources.MEMBERS
-        NodeA.ImageKey = "MEMBER"
-        NodeA.SelectedImageKey = "MEMBER"
+        SectionNode = RootNode.Nodes.Add("MEMBER")
+        SectionNode.Name = "MEMBER"
+        SectionNode.Text = My.Resources.MEMBERS
+        SectionNode.ImageKey = "MEMBER"
+        SectionNode.SelectedImageKey = "MEMBER"
 
 
-        NodeA = nodeX.Nodes.Add("BADGES")
-        NodeA.Name = "BADGES"
-        NodeA.Text = My.Resources.BADGES
-        NodeA.ImageKey = "BADGES"
-        NodeA.SelectedImageKey = "BADGES"
+        SectionNode = RootNode.Nodes.Add("BADGES")
+        SectionNode.Name = "BADGES"
+        SectionNode.Text = My.Resources.BADGES
+        SectionNode.ImageKey = "BADGES"
+        SectionNode.SelectedImageKey = "BADGES"
 
         ' Block and block-floor nodes exist only for Complesso projects and are added at the top
         ' level of the tree, not under ROOT.
         If glID_TYPE_PRJ = enTypePRJ.Complesso Then
-            NodeA = TW.Nodes.Add("BLOCKS")
-            NodeA.Name = "BLOCKS"
-            NodeA.Text = My.Resources.BLOCKS
-            NodeA.ImageKey = "BLOCKS"
-            NodeA.SelectedImageKey = "BLOCKS"
-            NodeA = TW.Nodes.Add("BLOCKS_FLOORS")
-            NodeA.Name = "BLOCKS_FLOORS"
-            NodeA.Text = My.Resources.BLOCKS_FLOORS
-            NodeA.ImageKey = "BLOCKS_FLOORS"
-            NodeA.SelectedImageKey = "BLOCKS_FLOORS"
+            SectionNode = TW.Nodes.Add("BLOCKS")
+            SectionNode.Name = "BLOCKS"
+            SectionNode.Text = My.Resources.BLOCKS
+            SectionNode.ImageKey = "BLOCKS"
+            SectionNode.SelectedImageKey = "BLOCKS"
+            SectionNode = TW.Nodes.Add("BLOCKS_FLOORS")
+            SectionNode.Name = "BLOCKS_FLOORS"
+            SectionNode.Text = My.Resources.BLOCKS_FLOORS
+            SectionNode.ImageKey = "BLOCKS_FLOORS"
+            SectionNode.SelectedImageKey = "BLOCKS_FLOORS"
         End If
 
-        nodeX.ExpandAll()
+        RootNode.ExpandAll()
         ' The root is selected and its view is loaded, so the grids always match the selected node
         ' after a rebuild.
-        TW.SelectedNode = nodeX
-        SelectNodeTW(nodeX.Name)
+        TW.SelectedNode = RootNode
+        SelectNodeTW(RootNode.Name)
     End Function
 
     Private Sub TW_NodeMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TW.NodeMouseClick
@@ -318,7 +315,7 @@ Partial Public Class FrmMain
             ModGen.SetRight2Left(frmNewPrj)
             frmNewPrj.ShowDialog()
             If frmNewPrj.DialogResult = Windows.Forms.DialogResult.OK Then
-                j = NewDB(False)
+                NewDB(False)
                 ' ANA_CONFIG keeps a single row: it is emptied and then written from the current
                 ' project type, name and subtype before being read back.
                 AnA_CONFIGTableAdapter.DeleteAll()

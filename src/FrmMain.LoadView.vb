@@ -10,9 +10,7 @@ Partial Public Class FrmMain
 
 
         Dim _ColumnButton As Janus.Windows.GridEX.GridEXColumn
-        Dim FirstColumnName As String = ""
 
-        Dim nAddLevel As Integer = 0
         Dim KeyFieldName As String = ""
 
         'If the call to LoadView function is already started then return!
@@ -83,9 +81,7 @@ Partial Public Class FrmMain
 
                 uipContent.Text = My.Resources.BLOCK_FLOOR_DISP
                 KeyFieldName = "BLOCK"
-                nAddLevel = 1
                 uipContentDetail.Closed = False
-                FirstColumnName = "BLOCKS"
 
                 grdView.View = Janus.Windows.GridEX.View.TableView
                 ' DataMember must be set before RetrieveStructure, which builds the columns from
@@ -146,9 +142,7 @@ Partial Public Class FrmMain
 
                 uipContent.Text = My.Resources.BLOCKS_DISP
                 KeyFieldName = "BLOCK"
-                nAddLevel = 1
                 uipContentDetail.Closed = False
-                FirstColumnName = "BLOCKS"
 
                 grdView.View = Janus.Windows.GridEX.View.TableView
 
@@ -310,11 +304,8 @@ Partial Public Class FrmMain
                 ' This view lists members (ANA_MEMBER) grouped by the first letter of the surname,
                 ' under the apartment caption.
                 KeyFieldName = "SURNAME"
-                nAddLevel = 1
 
                 uipContentDetail.Closed = True
-
-                FirstColumnName = "APT"
 
                 grdView.DataMember = "ANA_MEMBER"
 
@@ -399,10 +390,8 @@ Partial Public Class FrmMain
                 ' Editable apartment list keyed on the system address. Add and delete are allowed,
                 ' subject to the single-dwelling check below.
                 KeyFieldName = "SYSADDR"
-                nAddLevel = 1
 
                 uipContentDetail.Closed = False
-                FirstColumnName = "APT"
                 grdView.View = Janus.Windows.GridEX.View.TableView
 
                 grdView.DataMember = "ANA_APT"
@@ -452,8 +441,8 @@ Partial Public Class FrmMain
 
                     ' Object because the scalar comes back untyped; the comparison below converts
                     ' it late-bound.
-                    Dim ExitNum As Object = ANA_APTTableAdapter.GetNumAPT
-                    If ExitNum >= 1 Then
+                    Dim NumAPT As Object = ANA_APTTableAdapter.GetNumAPT
+                    If NumAPT >= 1 Then
                         grdView.AllowAddNew = Janus.Windows.GridEX.InheritableBoolean.False
                     Else
                         grdView.AllowAddNew = Janus.Windows.GridEX.InheritableBoolean.True
@@ -475,9 +464,7 @@ Partial Public Class FrmMain
                 grdView.GridLines = Janus.Windows.GridEX.GridLines.Both
 
 
-                nAddLevel = 1
                 uipContentDetail.Closed = False
-                FirstColumnName = "APT"
                 grdView.View = Janus.Windows.GridEX.View.CardView
 
                 grdView.DataMember = "ANA_APT"
@@ -529,7 +516,6 @@ Partial Public Class FrmMain
                 ' Switchboard list. No Fill is called, so the grid shows whatever rows
                 ' DataRub.ANA_SWITCHBOARD already holds.
                 uipContent.Text = My.Resources.CDPCONFIGURED
-                nAddLevel = 3
                 KeyFieldName = "SYSADDR"
 
 
@@ -578,7 +564,6 @@ Partial Public Class FrmMain
                 ' already in DataRub.ANA_EXTERNAL_UNIT.
                 uipContent.Text = My.Resources.PECONFIGURED
 
-                nAddLevel = 2
                 KeyFieldName = "SYSADDR"
 
                 uipContentDetail.Closed = True
@@ -629,7 +614,6 @@ Partial Public Class FrmMain
                 KeyFieldName = "SURNAME"
 
                 uipContent.Text = My.Resources.MEMBERCONFIGURD
-                nAddLevel = 1
                 uipContentDetail.Closed = False
                 grdView.View = Janus.Windows.GridEX.View.TableView
                 grdView.DataMember = "ANA_MEMBER"
@@ -704,7 +688,6 @@ Partial Public Class FrmMain
 
                 uipContent.Text = My.Resources.MEMBERCONFIGURD
 
-                nAddLevel = 1
                 uipContentDetail.Closed = False
                 grdView.View = Janus.Windows.GridEX.View.TableView
                 ' Read-only list of member-to-apartment links, sorted by name inside the apartment
@@ -753,37 +736,37 @@ Partial Public Class FrmMain
 
                         'Group By BLOCK
                         '---------------
-                        Dim _GridGroup As New Janus.Windows.GridEX.GridEXGroup
-                        _GridGroup.Column = grdView.RootTable.Columns("BLOCK")
+                        Dim _GridGroupBlock As New Janus.Windows.GridEX.GridEXGroup
+                        _GridGroupBlock.Column = grdView.RootTable.Columns("BLOCK")
 
                         '22722'
-                        _GridGroup.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
-                        _GridGroup.GroupPrefix = ""
-                        _GridGroup.AllowRemove = False
+                        _GridGroupBlock.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
+                        _GridGroupBlock.GroupPrefix = ""
+                        _GridGroupBlock.AllowRemove = False
                         '22722
 
                         grdView.FrozenColumns = 1
 
                         ' Groups are nested in the order they are added: block, then floor, then
                         ' apartment.
-                        grdView.RootTable.Groups.Add(_GridGroup)
+                        grdView.RootTable.Groups.Add(_GridGroupBlock)
 
                         grdView.RootTable.Columns("BLOCK").Visible = False
 
                         'Group By FLOOR
                         '---------------
-                        Dim _GridGroupF As New Janus.Windows.GridEX.GridEXGroup
-                        _GridGroupF.Column = grdView.RootTable.Columns("FLOOR")
+                        Dim _GridGroupFloor As New Janus.Windows.GridEX.GridEXGroup
+                        _GridGroupFloor.Column = grdView.RootTable.Columns("FLOOR")
 
                         '22722'
-                        _GridGroupF.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
-                        _GridGroupF.GroupPrefix = ""
-                        _GridGroupF.AllowRemove = False
+                        _GridGroupFloor.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
+                        _GridGroupFloor.GroupPrefix = ""
+                        _GridGroupFloor.AllowRemove = False
                         '22722
 
                         grdView.FrozenColumns = 1
 
-                        grdView.RootTable.Groups.Add(_GridGroupF)
+                        grdView.RootTable.Groups.Add(_GridGroupFloor)
 
                         grdView.RootTable.Columns("FLOOR").Visible = False
 
@@ -791,20 +774,20 @@ Partial Public Class FrmMain
                 End Select
                 'Group By APT
                 '---------------
-                Dim _GridGroupA As New Janus.Windows.GridEX.GridEXGroup
+                Dim _GridGroupApt As New Janus.Windows.GridEX.GridEXGroup
                 ' The apartment grouping is added last, so it is the innermost level for every
                 ' project type.
-                _GridGroupA.Column = grdView.RootTable.Columns("APT")
+                _GridGroupApt.Column = grdView.RootTable.Columns("APT")
 
                 '22722'
-                _GridGroupA.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
-                _GridGroupA.GroupPrefix = ""
-                _GridGroupA.AllowRemove = False
+                _GridGroupApt.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
+                _GridGroupApt.GroupPrefix = ""
+                _GridGroupApt.AllowRemove = False
                 '22722
 
                 grdView.FrozenColumns = 1
 
-                grdView.RootTable.Groups.Add(_GridGroupA)
+                grdView.RootTable.Groups.Add(_GridGroupApt)
 
                 grdView.RootTable.Columns("APT").Visible = False
 
@@ -818,9 +801,7 @@ Partial Public Class FrmMain
                 KeyFieldName = "ID_BADGE"
 
                 uipContent.Text = My.Resources.BADGECONFIGURD
-                nAddLevel = 1
                 uipContentDetail.Closed = False
-                FirstColumnName = "APT"
                 grdView.View = Janus.Windows.GridEX.View.TableView
                 grdView.DataMember = "ANA_BADGE"
                 AnA_BADGETableAdapter.Fill(DataRub.ANA_BADGE)
@@ -884,11 +865,7 @@ Partial Public Class FrmMain
 
                 uipContent.Text = My.Resources.BADGECONFIGURD
 
-                nAddLevel = 1
-
                 uipContentDetail.Closed = False
-
-                FirstColumnName = "APT"
 
                 grdView.View = Janus.Windows.GridEX.View.TableView
 
@@ -940,20 +917,20 @@ Partial Public Class FrmMain
 
 
                 ' Require Grouping
-                Dim _GridGroupA As New Janus.Windows.GridEX.GridEXGroup
+                Dim _GridGroupSysAddr As New Janus.Windows.GridEX.GridEXGroup
                 ' The key is written "SysAddr"; if no column matches, the failure is skipped and
                 ' the view shows no grouping.
-                _GridGroupA.Column = grdView.RootTable.Columns("SysAddr")
+                _GridGroupSysAddr.Column = grdView.RootTable.Columns("SysAddr")
 
                 '22722'
-                _GridGroupA.GroupInterval = Janus.Windows.GridEX.GroupInterval.Value
-                _GridGroupA.GroupPrefix = ""
-                _GridGroupA.AllowRemove = False
+                _GridGroupSysAddr.GroupInterval = Janus.Windows.GridEX.GroupInterval.Value
+                _GridGroupSysAddr.GroupPrefix = ""
+                _GridGroupSysAddr.AllowRemove = False
                 '22722
 
                 grdView.FrozenColumns = 0
 
-                grdView.RootTable.Groups.Add(_GridGroupA)
+                grdView.RootTable.Groups.Add(_GridGroupSysAddr)
 
                 ' Hidden because each value already appears in its group header.
                 grdView.RootTable.Columns("SysAddr").Visible = False
@@ -968,11 +945,7 @@ Partial Public Class FrmMain
 
                 uipContent.Text = My.Resources.BADGECONFIGURD
 
-                nAddLevel = 1
-
                 uipContentDetail.Closed = False
-
-                FirstColumnName = "APT"
 
                 grdView.View = Janus.Windows.GridEX.View.TableView
 
@@ -1019,20 +992,20 @@ Partial Public Class FrmMain
 
 
                 ' Require Grouping
-                Dim _GridGroupA As New Janus.Windows.GridEX.GridEXGroup
+                Dim _GridGroupFunction As New Janus.Windows.GridEX.GridEXGroup
                 ' Badges are grouped by function. The function column itself is hidden because
                 ' each group header shows it.
-                _GridGroupA.Column = grdView.RootTable.Columns("ID_FUNCTION")
+                _GridGroupFunction.Column = grdView.RootTable.Columns("ID_FUNCTION")
 
                 '22722'
-                _GridGroupA.GroupInterval = Janus.Windows.GridEX.GroupInterval.Value
-                _GridGroupA.GroupPrefix = ""
-                _GridGroupA.AllowRemove = False
+                _GridGroupFunction.GroupInterval = Janus.Windows.GridEX.GroupInterval.Value
+                _GridGroupFunction.GroupPrefix = ""
+                _GridGroupFunction.AllowRemove = False
                 '22722
 
                 grdView.FrozenColumns = 0
 
-                grdView.RootTable.Groups.Add(_GridGroupA)
+                grdView.RootTable.Groups.Add(_GridGroupFunction)
 
                 grdView.RootTable.Columns("ID_FUNCTION").Visible = False
                 'ReBuild filter
@@ -1044,11 +1017,7 @@ Partial Public Class FrmMain
 
                 uipContent.Text = My.Resources.BADGECONFIGURD
 
-                nAddLevel = 1
-
                 uipContentDetail.Closed = False
-
-                FirstColumnName = "APT"
 
                 grdView.View = Janus.Windows.GridEX.View.TableView
 
@@ -1103,35 +1072,35 @@ Partial Public Class FrmMain
 
 
                         ' Require Grouping
-                        Dim _GridGroupA As New Janus.Windows.GridEX.GridEXGroup
-                        _GridGroupA.Column = grdView.RootTable.Columns("BLOCK")
+                        Dim _GridGroupBlock As New Janus.Windows.GridEX.GridEXGroup
+                        _GridGroupBlock.Column = grdView.RootTable.Columns("BLOCK")
 
                         '22722'
-                        _GridGroupA.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
-                        _GridGroupA.GroupPrefix = ""
-                        _GridGroupA.AllowRemove = False
+                        _GridGroupBlock.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
+                        _GridGroupBlock.GroupPrefix = ""
+                        _GridGroupBlock.AllowRemove = False
                         '22722
 
                         grdView.FrozenColumns = 0
 
-                        grdView.RootTable.Groups.Add(_GridGroupA)
+                        grdView.RootTable.Groups.Add(_GridGroupBlock)
 
                         grdView.RootTable.Columns("BLOCK").Visible = False
 
                         ' Require Grouping
 
-                        Dim _GridGroupB As New Janus.Windows.GridEX.GridEXGroup
-                        _GridGroupB.Column = grdView.RootTable.Columns("FLOOR")
+                        Dim _GridGroupFloor As New Janus.Windows.GridEX.GridEXGroup
+                        _GridGroupFloor.Column = grdView.RootTable.Columns("FLOOR")
 
                         '22722'
-                        _GridGroupB.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
-                        _GridGroupB.GroupPrefix = ""
-                        _GridGroupB.AllowRemove = False
+                        _GridGroupFloor.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
+                        _GridGroupFloor.GroupPrefix = ""
+                        _GridGroupFloor.AllowRemove = False
                         '22722
 
                         grdView.FrozenColumns = 0
 
-                        grdView.RootTable.Groups.Add(_GridGroupB)
+                        grdView.RootTable.Groups.Add(_GridGroupFloor)
 
                         grdView.RootTable.Columns("FLOOR").Visible = False
 
@@ -1139,18 +1108,18 @@ Partial Public Class FrmMain
 
 
                 ' Require Grouping
-                Dim _GridGroupF As New Janus.Windows.GridEX.GridEXGroup
-                _GridGroupF.Column = grdView.RootTable.Columns("APT")
+                Dim _GridGroupApt As New Janus.Windows.GridEX.GridEXGroup
+                _GridGroupApt.Column = grdView.RootTable.Columns("APT")
 
                 '22722'
-                _GridGroupF.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
-                _GridGroupF.GroupPrefix = ""
-                _GridGroupF.AllowRemove = False
+                _GridGroupApt.GroupInterval = Janus.Windows.GridEX.GroupInterval.Text
+                _GridGroupApt.GroupPrefix = ""
+                _GridGroupApt.AllowRemove = False
                 '22722
 
                 grdView.FrozenColumns = 0
 
-                grdView.RootTable.Groups.Add(_GridGroupF)
+                grdView.RootTable.Groups.Add(_GridGroupApt)
 
                 grdView.RootTable.Columns("APT").Visible = False
 

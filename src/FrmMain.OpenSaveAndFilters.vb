@@ -10,28 +10,27 @@ Partial Public Class FrmMain
     Private Sub cmdOpen_Click1(ByVal sender As System.Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles cmdOpen.Click
         Dim lcErrMessage As String = ""
         Dim lcNewDB As String
-        Dim loopVar As Integer
+        Dim lcResult As Integer
 
         ' A disabled Save command means no project is loaded, so there is nothing to save and the
-        ' user is not asked. The value 6 matches the "Yes" result, which the code below treats as
-        ' "carry on".
+        ' user is not asked. The result is set to Yes, which the code below treats as "carry on".
         If cmdSave.Enabled = Janus.Windows.UI.InheritableBoolean.False Then
-            loopVar = 6
+            lcResult = MsgBoxResult.Yes
         Else
-            loopVar = MsgBox(My.Resources.SAVEPRJ, MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton1 + MsgBoxStyle.Question, My.Resources.warning)
-            Select Case loopVar
+            lcResult = MsgBox(My.Resources.SAVEPRJ, MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton1 + MsgBoxStyle.Question, My.Resources.warning)
+            Select Case lcResult
 
 
-                ' MsgBox returns 6 for Yes, 7 for No and 2 for Cancel. Yes saves before opening,
-                ' No drops unsaved changes, and Cancel leaves before the file dialog is shown.
-                Case 6 'SI
+                ' Yes saves before opening, No drops unsaved changes, and Cancel leaves before the
+                ' file dialog is shown.
+                Case MsgBoxResult.Yes 'SI
                     ' A save that did not happen (Save As cancelled, or an error) stops the open,
                     ' so the project is not lost.
                     If Not SaveDB() Then Exit Sub
-                    loopVar = 6
-                Case 7 'NO
-                    loopVar = 6
-                Case 2 'ANNULLA
+                    lcResult = MsgBoxResult.Yes
+                Case MsgBoxResult.No 'NO
+                    lcResult = MsgBoxResult.Yes
+                Case MsgBoxResult.Cancel 'ANNULLA
                     Exit Sub
             End Select
         End If
@@ -50,23 +49,21 @@ Partial Public Class FrmMain
             Try
 
 
-                ' IIf returns Object. -1 and 0 are the VB values of True and False, so loopVar is
-                ' compared against them.
-                loopVar = IIf(File.Exists(OpenFileDialog1.FileName), -1, 0)
-                If loopVar = -1 Then
+                If File.Exists(OpenFileDialog1.FileName) Then
 
                     ' A file that fails Validate_SignDB is rejected with the message that function
                     ' returns. This happens before the working copy or the adapters are touched.
-                    loopVar = IIf(Validate_SignDB(OpenFileDialog1.FileName, False, lcErrMessage), -1, 0)
-                    If loopVar = 0 Then
+                    If Not Validate_SignDB(OpenFileDialog1.FileName, False, lcErrMessage) Then
                         ' Err.Raise goes to the Catch below, which shows the message. Nothing
                         ' after this point runs.
                         Err.Raise(10001, , lcErrMessage)
                     End If
 
 
-                    loopVar = IIf(Directory.Exists(glPathCommonApplicationData & "\temp"), -1, 0)
-                    If loopVar = 0 Then
+                    ' IIf returns Object. -1 and 0 are the VB values of True and False, so lcResult is
+                    ' compared against them.
+                    lcResult = IIf(Directory.Exists(glPathCommonApplicationData & "\temp"), -1, 0)
+                    If lcResult = 0 Then
                         Directory.CreateDirectory(glPathCommonApplicationData & "\temp")
                     End If
 
@@ -77,7 +74,7 @@ Partial Public Class FrmMain
                     ' anyway.
                     Try
 
-                        If loopVar = IIf(File.Exists(lcCurPrj), -1, 0) Then
+                        If lcResult = IIf(File.Exists(lcCurPrj), -1, 0) Then
                             File.Delete(lcCurPrj)
                         End If
 
@@ -224,7 +221,6 @@ Partial Public Class FrmMain
             MakeDESCRI_BLOCK()
             System.IO.File.Copy(ANA_APTTableAdapter.Connection.DataSource, glPrjFileName, True)
             Compact(glPrjFileName)
-            glPrjFileName = glPrjFileName
             Return True
         Catch ex As Exception
             MsgBox(My.Resources.ERR_NOTSAVEFILE & vbCr & ex.Message, MsgBoxStyle.Critical, My.Resources.warning)
@@ -295,9 +291,9 @@ Partial Public Class FrmMain
         Try
             grdView.RootTable.FilterCondition = Nothing
             Dim fltContact As Janus.Windows.GridEX.GridEXFilterCondition
-            Dim ColProg As Janus.Windows.GridEX.GridEXColumn
-            ColProg = grdView.RootTable.Columns("ID_BADGE")
-            fltContact = New Janus.Windows.GridEX.GridEXFilterCondition(ColProg, Janus.Windows.GridEX.ConditionOperator.BeginsWith, "")
+            Dim ColBadge As Janus.Windows.GridEX.GridEXColumn
+            ColBadge = grdView.RootTable.Columns("ID_BADGE")
+            fltContact = New Janus.Windows.GridEX.GridEXFilterCondition(ColBadge, Janus.Windows.GridEX.ConditionOperator.BeginsWith, "")
             MakeOperator4Filter(FilterEditor1, "ID_BADGE")
             grdView.RootTable.FilterCondition = fltContact
         Catch ex As Exception
@@ -309,9 +305,9 @@ Partial Public Class FrmMain
         Try
             grdView.RootTable.FilterCondition = Nothing
             Dim fltContact As Janus.Windows.GridEX.GridEXFilterCondition
-            Dim ColProg As Janus.Windows.GridEX.GridEXColumn
-            ColProg = grdView.RootTable.Columns("DESCRI")
-            fltContact = New Janus.Windows.GridEX.GridEXFilterCondition(ColProg, Janus.Windows.GridEX.ConditionOperator.BeginsWith, "")
+            Dim ColDescri As Janus.Windows.GridEX.GridEXColumn
+            ColDescri = grdView.RootTable.Columns("DESCRI")
+            fltContact = New Janus.Windows.GridEX.GridEXFilterCondition(ColDescri, Janus.Windows.GridEX.ConditionOperator.BeginsWith, "")
             MakeOperator4Filter(FilterEditor1, "DESCRI")
             grdView.RootTable.FilterCondition = fltContact
 
