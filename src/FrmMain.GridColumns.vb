@@ -190,7 +190,7 @@ Partial Public Class FrmMain
                     oColumn.TextAlignment = TextAlignment.Far
                     oColumn.HasValueList = True
                     oColumn.EditType = EditType.DropDownList
-                    Dim vCs As String = ""
+                    Dim ResKey As String
                     Dim vcolValueList As GridEXValueListItemCollection
                     vcolValueList = oColumn.ValueList
                     Try
@@ -200,13 +200,12 @@ Partial Public Class FrmMain
                         vcolValueList.PopulateValueList(Me.ANA_MEMBER_TYPETableAdapter.GetData(), "ID_MEMBER_TYPE", "DESCRI")
                         Dim vi As GridEXValueListItem
                         For Each vi In vcolValueList
-                            vCs = ""
                             ' Each drop-down text from the DESCRI column becomes a resource key:
                             ' spaces become underscores and the result is upper-cased, so "Main
                             ' tenant" is looked up as "MAIN_TENANT". If no resource has that key,
                             ' the item keeps its description.
-                            vCs = UCase(Replace(vi.Text.ToString(), " ", "_"))
-                            vi.Text = If(My.Resources.ResourceManager.GetString(vCs), vi.Text)
+                            ResKey = UCase(Replace(vi.Text, " ", "_"))
+                            vi.Text = If(My.Resources.ResourceManager.GetString(ResKey), vi.Text)
                         Next vi
                     Catch ex As System.Exception
                     End Try
@@ -348,7 +347,7 @@ Partial Public Class FrmMain
                     oColumn.TextAlignment = TextAlignment.Far
                     oColumn.HasValueList = True
                     oColumn.EditType = EditType.DropDownList
-                    Dim vCs As String = ""
+                    Dim ResKey As String
                     Dim vcolValueList As GridEXValueListItemCollection
                     vcolValueList = oColumn.ValueList
                     Try
@@ -359,9 +358,8 @@ Partial Public Class FrmMain
                         vcolValueList.PopulateValueList(Me.ANA_APT_TYPETableAdapter.GetData(), "ID_APT_TYPE", "DESCRI")
                         Dim vi As GridEXValueListItem
                         For Each vi In vcolValueList
-                            vCs = ""
-                            vCs = UCase(Replace(vi.Text.ToString(), " ", "_"))
-                            vi.Text = If(My.Resources.ResourceManager.GetString(vCs), vi.Text)
+                            ResKey = UCase(Replace(vi.Text, " ", "_"))
+                            vi.Text = If(My.Resources.ResourceManager.GetString(ResKey), vi.Text)
                         Next vi
                     Catch ex As System.Exception
                     End Try
@@ -524,16 +522,16 @@ Partial Public Class FrmMain
                     oColumn.EditType = EditType.DropDownList
                     Dim vcolValueList As GridEXValueListItemCollection
                     vcolValueList = oColumn.ValueList
-                    Dim vivl As GridEXValueListItem
-                    Dim vIdx As Integer
+                    Dim groupItem As GridEXValueListItem
+                    Dim groupNo As Integer
                     ' The group drop-down gets 21 items, values 0 to 20 inclusive, each captioned
                     ' with the GRUPPO text, a space and the number. For example, value 3 shows the
                     ' GRUPPO text followed by " 3".
-                    For vIdx = 0 To 20 Step 1
-                        vivl = New GridEXValueListItem
-                        vivl.Text = My.Resources.GRUPPO & " " & vIdx
-                        vivl.Value = vIdx
-                        vcolValueList.Add(vivl)
+                    For groupNo = 0 To 20 Step 1
+                        groupItem = New GridEXValueListItem
+                        groupItem.Text = My.Resources.GRUPPO & " " & groupNo
+                        groupItem.Value = groupNo
+                        vcolValueList.Add(groupItem)
                     Next
                     oColumn.Position = 3
                     oColumn.FilterEditType = FilterEditType.NoEdit

@@ -14,7 +14,6 @@ Imports Janus.Windows.FilterEditor
 Imports Janus.Data
 Imports System.Runtime.InteropServices
 Imports Janus.Windows.UI.StatusBar
-Imports AlreRia.MergeMDI
 
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
@@ -51,7 +50,6 @@ Partial Public Class FrmMain
         myFilter.BuiltInTextList(BuiltInText.NotContains) = My.Resources.JNotContains
         myFilter.BuiltInTextList(BuiltInText.NotEqual) = My.Resources.JNotEqual
         myFilter.BuiltInTextList(BuiltInText.NotIn) = My.Resources.JNotIn
-        myFilter.BuiltInTextList(BuiltInText.IsEmpty) = My.Resources.JIsEmpty
         myFilter.BuiltInTextList(BuiltInText.NotIsNull) = My.Resources.JNotIsNull
         myFilter.BuiltInTextList(BuiltInText.OrNotOperator) = My.Resources.JOrNotOperator
         myFilter.BuiltInTextList(BuiltInText.OrOperator) = My.Resources.JOrOperator
@@ -67,14 +65,14 @@ Partial Public Class FrmMain
     ''' Builds one language command per subfolder of the executable's folder that holds a satellite
     ''' assembly "&lt;AssemblyName&gt;.resources.dll". The folder name is taken as the culture name.
     ''' </summary>
-    Private Sub MakeLAngMenu()
+    Private Sub MakeLangMenu()
         ' An error, such as a folder name CultureInfo rejects, moves on to the next statement
         ' instead of stopping the scan of the remaining folders.
         On Error Resume Next
         Dim cmd As Janus.Windows.UI.CommandBars.UICommand
         Dim culture As System.Globalization.CultureInfo
-        Dim ExecutablePath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
-        Dim dirs() As String = System.IO.Directory.GetDirectories(ExecutablePath)
+        Dim ExeDir As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
+        Dim dirs() As String = System.IO.Directory.GetDirectories(ExeDir)
         Dim files() As String
         Dim file As String
         Dim dir As System.IO.DirectoryInfo
@@ -94,7 +92,7 @@ Partial Public Class FrmMain
                     culture = New System.Globalization.CultureInfo(dir.Name, False)
                     ' Shows the culture's own name in proper case, e.g. a NativeName of "italiano"
                     ' becomes "Italiano".
-                    cmd.Text = StrConv(culture.NativeName.ToString, VbStrConv.ProperCase)
+                    cmd.Text = StrConv(culture.NativeName, VbStrConv.ProperCase)
                     cmd.Tag = dir.Name
 
                     ' The folder names the culture or its neutral parent, case ignored: Mono's
@@ -117,30 +115,30 @@ Partial Public Class FrmMain
 
         ' Acts only when the clicked language is not already checked, so choosing the current
         ' language reloads nothing.
-        If cmdLang.Commands.Item(e.Command.Key.ToString).Checked = Janus.Windows.UI.InheritableBoolean.False Then
-            Dim tmp As String
+        If cmdLang.Commands.Item(e.Command.Key).Checked = Janus.Windows.UI.InheritableBoolean.False Then
+            Dim CultureName As String
             Dim ocmd As Janus.Windows.UI.CommandBars.UICommand
 
             ' Errors from here on are not raised, so every later step runs even if the culture
             ' change failed.
             On Error Resume Next
 
-            tmp = e.Command.Tag.ToString
+            CultureName = e.Command.Tag.ToString
             ' Pending edits in both grids are discarded, not saved, before the interface is
             ' rebuilt in the new language.
             Me.grdDetail.CancelCurrentEdit()
             Me.grdView.CancelCurrentEdit()
-            Call My.Application.ChangeUICulture(tmp)
+            Call My.Application.ChangeUICulture(CultureName)
             ' Any error raised since On Error Resume Next, including one from CancelCurrentEdit,
             ' sends the culture back to "EN", and "EN" is also what the menu checks and what gets
             ' stored in the registry below.
             If Err.Number Then
-                tmp = "EN"
-                Call My.Application.ChangeUICulture(tmp)
+                CultureName = "EN"
+                Call My.Application.ChangeUICulture(CultureName)
             End If
 
             For Each ocmd In Me.cmdLang.Commands
-                If UCase(ocmd.Tag) = UCase(tmp) Then
+                If UCase(ocmd.Tag) = UCase(CultureName) Then
                     ocmd.Checked = Janus.Windows.UI.InheritableBoolean.True
                 Else
                     ocmd.Checked = Janus.Windows.UI.InheritableBoolean.False
@@ -151,12 +149,10 @@ Partial Public Class FrmMain
             Call ModGen.SetRight2Left(Me)
 
 
-            Dim tmp2 = ""
-
             ' Writing under HKEY_LOCAL_MACHINE normally needs administrator rights. A failed write
             ' is skipped silently by On Error Resume Next, and the chosen language is then not
             ' remembered.
-            Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\CALRAVIA\ALRERIA_0200", "UICULTURE", tmp)
+            Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\CALRAVIA\ALRERIA_0200", "UICULTURE", CultureName)
 
             ' Resources are reloaded before GetConfigDB, and the contact tree is rebuilt only when
             ' it already has nodes.
@@ -293,8 +289,8 @@ Partial Public Class FrmMain
     ''' member views show badges; any other view closes the detail panel.
     ''' </summary>
     Private Sub LoadDetail(ByVal GuidIN As System.Guid)
-        Dim tmpKey As String = ""
-        Dim SearchTrue As Boolean
+        Dim SortKey As String = ""
+        Dim HasDetail As Boolean
 
         grdDetail.AlternatingColors = True
         grdDetail.HeaderFormatStyle.FontSize = 8
@@ -303,30 +299,30 @@ Partial Public Class FrmMain
 
         Select Case lcCurView
             Case CurView.vAPP_SYSADDRESS
-                tmpKey = "NAME"
+                SortKey = "NAME"
                 grdDetail.View = Janus.Windows.GridEX.View.TableView
                 grdDetail.GridLineStyle = GridLineStyle.Solid
                 grdDetail.GridLines = GridLines.Horizontal
-                SearchTrue = True
+                HasDetail = True
             Case CurView.vAPP_CARD
-                tmpKey = "NAME"
+                SortKey = "NAME"
                 grdDetail.CardInnerSpacing = 4
                 grdDetail.CardViewGridlines = CardViewGridlines.FieldSingleBorder
                 grdDetail.GridLineStyle = Janus.Windows.GridEX.GridLineStyle.Dashed
                 grdDetail.View = Janus.Windows.GridEX.View.CardView
                 grdDetail.AlternatingColors = False
-                SearchTrue = True
+                HasDetail = True
             Case CurView.vMEMBER_ALFABETICO, CurView.vMEMBER_GROUP_APT
-                tmpKey = "NAME"
+                SortKey = "NAME"
                 grdDetail.View = Janus.Windows.GridEX.View.TableView
                 grdDetail.GridLineStyle = GridLineStyle.Solid
                 grdDetail.GridLines = GridLines.Horizontal
-                SearchTrue = True
+                HasDetail = True
             Case Else
-                SearchTrue = False
+                HasDetail = False
         End Select
 
-        If SearchTrue = False Then
+        If HasDetail = False Then
             uipContentDetail.Closed = True
             lcFLLoad = False
             Exit Sub
@@ -345,7 +341,7 @@ Partial Public Class FrmMain
                 ' rows and adds a JOIN button.
                 If cmdAllMembers.Checked = Janus.Windows.UI.InheritableBoolean.False Then
                     Me.ANA_MEMBERTableAdapter.FillBy(Me.DataRub.ANA_MEMBER, GuidIN)
-                    tmpKey = "INDEX"
+                    SortKey = "INDEX"
                     grdDetail.ImageList = Me.LargeIcons
                     grdDetail.GroupByBoxVisible = False
                     grdDetail.DataSource = Me.DataRub
@@ -364,34 +360,34 @@ Partial Public Class FrmMain
                     grdDetail.RowHeaders = Janus.Windows.GridEX.InheritableBoolean.True
                     grdDetail.SelectionMode = Janus.Windows.GridEX.SelectionMode.SingleSelection
 
-                    Dim colBlue As GridEXColumn = grdDetail.RootTable.Columns.Add()
-                    colBlue.BoundMode = Janus.Windows.GridEX.ColumnBoundMode.Bound
-                    colBlue.ColumnType = ColumnType.ImageAndText
+                    Dim GridCol As GridEXColumn = grdDetail.RootTable.Columns.Add()
+                    GridCol.BoundMode = Janus.Windows.GridEX.ColumnBoundMode.Bound
+                    GridCol.ColumnType = ColumnType.ImageAndText
                     ' Bound columns need ICON and SPLIT (or JOIN) columns in ANA_MEMBER.
-                    colBlue.DataMember = "ICON"
-                    colBlue.Position = 1
-                    colBlue.Image = My.Resources.IMG_MEMBER
+                    GridCol.DataMember = "ICON"
+                    GridCol.Position = 1
+                    GridCol.Image = My.Resources.IMG_MEMBER
 
-                    colBlue = grdDetail.RootTable.Columns.Add()
-                    colBlue.BoundMode = Janus.Windows.GridEX.ColumnBoundMode.Bound
-                    colBlue.ColumnType = ColumnType.ImageAndText
-                    colBlue.ButtonStyle = Janus.Windows.GridEX.ButtonStyle.FlatButton
-                    colBlue.ButtonDisplayMode = CellButtonDisplayMode.VisibleOnHover
-                    colBlue.DataMember = "SPLIT"
-                    colBlue.Position = 1
-                    colBlue.Image = My.Resources.delete
-                    colBlue.CellStyle.ImageHorizontalAlignment = Janus.Windows.GridEX.ImageHorizontalAlignment.Far
-                    colBlue.AllowGroup = False
-                    colBlue.Key = "SPLIT"
-                    colBlue.ButtonText = My.Resources.SPLIT
-                    colBlue.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
+                    GridCol = grdDetail.RootTable.Columns.Add()
+                    GridCol.BoundMode = Janus.Windows.GridEX.ColumnBoundMode.Bound
+                    GridCol.ColumnType = ColumnType.ImageAndText
+                    GridCol.ButtonStyle = Janus.Windows.GridEX.ButtonStyle.FlatButton
+                    GridCol.ButtonDisplayMode = CellButtonDisplayMode.VisibleOnHover
+                    GridCol.DataMember = "SPLIT"
+                    GridCol.Position = 1
+                    GridCol.Image = My.Resources.delete
+                    GridCol.CellStyle.ImageHorizontalAlignment = Janus.Windows.GridEX.ImageHorizontalAlignment.Far
+                    GridCol.AllowGroup = False
+                    GridCol.Key = "SPLIT"
+                    GridCol.ButtonText = My.Resources.SPLIT
+                    GridCol.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
 
-                    Call SetColumn4Member(tmpKey, grdDetail.RootTable.Columns, GuidIN, True)
+                    Call SetColumn4Member(SortKey, grdDetail.RootTable.Columns, GuidIN, True)
                     uipContentDetail.Closed = False
                     Call BuildFilterDetail()
                 Else
                     Me.ANA_MEMBERTableAdapter.FillByMemberFree(Me.DataRub.ANA_MEMBER)
-                    tmpKey = "INDEX"
+                    SortKey = "INDEX"
                     grdDetail.ImageList = Me.LargeIcons
                     grdDetail.GroupByBoxVisible = False
                     grdDetail.DataSource = Me.DataRub
@@ -408,30 +404,30 @@ Partial Public Class FrmMain
                     grdDetail.RowHeaders = Janus.Windows.GridEX.InheritableBoolean.True
                     grdDetail.SelectionMode = Janus.Windows.GridEX.SelectionMode.SingleSelection
 
-                    Dim colBlue As GridEXColumn = grdDetail.RootTable.Columns.Add()
-                    colBlue.BoundMode = Janus.Windows.GridEX.ColumnBoundMode.Bound
-                    colBlue.ColumnType = ColumnType.ImageAndText
-                    colBlue.DataMember = "ICON"
-                    colBlue.Position = 1
-                    colBlue.Image = My.Resources.IMG_MEMBER
+                    Dim GridCol As GridEXColumn = grdDetail.RootTable.Columns.Add()
+                    GridCol.BoundMode = Janus.Windows.GridEX.ColumnBoundMode.Bound
+                    GridCol.ColumnType = ColumnType.ImageAndText
+                    GridCol.DataMember = "ICON"
+                    GridCol.Position = 1
+                    GridCol.Image = My.Resources.IMG_MEMBER
 
-                    colBlue = grdDetail.RootTable.Columns.Add()
-                    colBlue.BoundMode = Janus.Windows.GridEX.ColumnBoundMode.Bound
-                    colBlue.ColumnType = ColumnType.ImageAndText
-                    colBlue.ButtonStyle = Janus.Windows.GridEX.ButtonStyle.FlatButton
-                    colBlue.ButtonDisplayMode = CellButtonDisplayMode.VisibleOnHover
-                    colBlue.DataMember = "JOIN"
-                    colBlue.Position = 1
-                    colBlue.Image = My.Resources.IMG_OK
-                    colBlue.CellStyle.ImageHorizontalAlignment = Janus.Windows.GridEX.ImageHorizontalAlignment.Far
-                    colBlue.Key = "JOIN"
-                    colBlue.AllowGroup = False
-                    colBlue.ButtonText = My.Resources.ASSOCIA
-                    colBlue.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
+                    GridCol = grdDetail.RootTable.Columns.Add()
+                    GridCol.BoundMode = Janus.Windows.GridEX.ColumnBoundMode.Bound
+                    GridCol.ColumnType = ColumnType.ImageAndText
+                    GridCol.ButtonStyle = Janus.Windows.GridEX.ButtonStyle.FlatButton
+                    GridCol.ButtonDisplayMode = CellButtonDisplayMode.VisibleOnHover
+                    GridCol.DataMember = "JOIN"
+                    GridCol.Position = 1
+                    GridCol.Image = My.Resources.IMG_OK
+                    GridCol.CellStyle.ImageHorizontalAlignment = Janus.Windows.GridEX.ImageHorizontalAlignment.Far
+                    GridCol.Key = "JOIN"
+                    GridCol.AllowGroup = False
+                    GridCol.ButtonText = My.Resources.ASSOCIA
+                    GridCol.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
 
 
                     ' A freshly generated Guid is passed, so it matches no existing contact.
-                    Call SetColumn4Member(tmpKey, grdDetail.RootTable.Columns, Guid.NewGuid, False)
+                    Call SetColumn4Member(SortKey, grdDetail.RootTable.Columns, Guid.NewGuid, False)
                     uipContentDetail.Closed = False
                     Call BuildFilterDetail()
                 End If
@@ -446,7 +442,7 @@ Partial Public Class FrmMain
 
                 ' Badges are filtered by the member id GuidIN.
                 Me.AnA_BADGETableAdapter.FillByID_MEMBER(Me.DataRub.ANA_BADGE, GuidIN) 'require GuidIn
-                tmpKey = "ID_BADGE"
+                SortKey = "ID_BADGE"
                 grdDetail.ImageList = Me.LargeIcons
                 grdDetail.GroupByBoxVisible = False
                 grdDetail.DataSource = Me.DataRub
@@ -464,21 +460,21 @@ Partial Public Class FrmMain
                 ' Several badges can be selected at once in this view.
                 grdDetail.SelectionMode = Janus.Windows.GridEX.SelectionMode.MultipleSelectionSameTable
 
-                Dim colBlue As GridEXColumn = grdDetail.RootTable.Columns.Add()
+                Dim GridCol As GridEXColumn = grdDetail.RootTable.Columns.Add()
                 ' DELETE is unbound and only shows a button, with no data column behind it.
-                colBlue.BoundMode = Janus.Windows.GridEX.ColumnBoundMode.UnBound
-                colBlue.ButtonText = ""
-                colBlue.ButtonDisplayMode = CellButtonDisplayMode.VisibleOnHover
-                colBlue.ButtonImage = My.Resources.delete
-                colBlue.ButtonStyle = Janus.Windows.GridEX.ButtonStyle.FlatButton
-                colBlue.ColumnType = ColumnType.ImageAndText
-                colBlue.DataMember = "DELETE"
-                colBlue.Image = My.Resources.delete
-                colBlue.Key = "DELETE"
-                colBlue.AllowGroup = False
-                colBlue.CellStyle.ImageHorizontalAlignment = Janus.Windows.GridEX.ImageHorizontalAlignment.Near
+                GridCol.BoundMode = Janus.Windows.GridEX.ColumnBoundMode.UnBound
+                GridCol.ButtonText = ""
+                GridCol.ButtonDisplayMode = CellButtonDisplayMode.VisibleOnHover
+                GridCol.ButtonImage = My.Resources.delete
+                GridCol.ButtonStyle = Janus.Windows.GridEX.ButtonStyle.FlatButton
+                GridCol.ColumnType = ColumnType.ImageAndText
+                GridCol.DataMember = "DELETE"
+                GridCol.Image = My.Resources.delete
+                GridCol.Key = "DELETE"
+                GridCol.AllowGroup = False
+                GridCol.CellStyle.ImageHorizontalAlignment = Janus.Windows.GridEX.ImageHorizontalAlignment.Near
 
-                Call SetColumn4Badge(tmpKey, grdDetail.RootTable.Columns)
+                Call SetColumn4Badge(SortKey, grdDetail.RootTable.Columns)
                 uipContentDetail.Closed = False
 
                 ' Clears conditions left on the table before the colour set is added again.
@@ -487,12 +483,12 @@ Partial Public Class FrmMain
 
                 ' Only ID_FUNCTION stays editable, as a combo. Every other column, including
                 ' DELETE, is set to NoEdit, so AllowEdit True applies to that one column.
-                For Each colBlue In grdDetail.RootTable.Columns
-                    Select Case UCase(colBlue.DataMember)
+                For Each GridCol In grdDetail.RootTable.Columns
+                    Select Case UCase(GridCol.DataMember)
                         Case "ID_FUNCTION"
-                            colBlue.EditType = EditType.Combo
+                            GridCol.EditType = EditType.Combo
                         Case Else
-                            colBlue.EditType = EditType.NoEdit
+                            GridCol.EditType = EditType.NoEdit
                     End Select
                 Next
 
@@ -508,14 +504,14 @@ Partial Public Class FrmMain
     ''' 4 arancione, 5 grigio, 6 giallo. Any other value gets no image.
     ''' </summary>
     Private Sub SetFormat4ColorBadge(ByVal GrdIn As Janus.Windows.GridEX.GridEX)
-        Dim colBlue As Janus.Windows.GridEX.GridEXColumn
+        Dim ColorColumn As Janus.Windows.GridEX.GridEXColumn
         Dim fCond As Janus.Windows.GridEX.GridEXFormatCondition
 
         ' The grid must already have a COLORE column, so this runs after the badge columns are set
         ' up.
-        colBlue = GrdIn.RootTable.Columns("COLORE")
+        ColorColumn = GrdIn.RootTable.Columns("COLORE")
 
-        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(colBlue, Janus.Windows.GridEX.ConditionOperator.Equal, 4)
+        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(ColorColumn, Janus.Windows.GridEX.ConditionOperator.Equal, CInt(enBadgeColor.TPbadge_arancione))
         With fCond.FormatStyle
             .BackgroundImage = My.Resources.arancione
             .BackgroundImageDrawMode = Janus.Windows.GridEX.BackgroundImageDrawMode.Fit
@@ -524,42 +520,42 @@ Partial Public Class FrmMain
         fCond.TargetColumn = GrdIn.RootTable.Columns("COLORE")
         GrdIn.RootTable.FormatConditions.Add(fCond)
 
-        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(colBlue, Janus.Windows.GridEX.ConditionOperator.Equal, 3)
+        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(ColorColumn, Janus.Windows.GridEX.ConditionOperator.Equal, CInt(enBadgeColor.TPbadge_blu))
         With fCond.FormatStyle
             .BackgroundImage = My.Resources.blu
             .BackgroundImageDrawMode = Janus.Windows.GridEX.BackgroundImageDrawMode.Fit
         End With
         fCond.TargetColumn = GrdIn.RootTable.Columns("COLORE")
         GrdIn.RootTable.FormatConditions.Add(fCond)
-        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(colBlue, Janus.Windows.GridEX.ConditionOperator.Equal, 6)
+        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(ColorColumn, Janus.Windows.GridEX.ConditionOperator.Equal, CInt(enBadgeColor.TPbadge_giallo))
         With fCond.FormatStyle
             .BackgroundImage = My.Resources.giallo
             .BackgroundImageDrawMode = Janus.Windows.GridEX.BackgroundImageDrawMode.Fit
         End With
         fCond.TargetColumn = GrdIn.RootTable.Columns("COLORE")
         GrdIn.RootTable.FormatConditions.Add(fCond)
-        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(colBlue, Janus.Windows.GridEX.ConditionOperator.Equal, 5)
+        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(ColorColumn, Janus.Windows.GridEX.ConditionOperator.Equal, CInt(enBadgeColor.TPbadge_grigio))
         With fCond.FormatStyle
             .BackgroundImage = My.Resources.grigio
             .BackgroundImageDrawMode = Janus.Windows.GridEX.BackgroundImageDrawMode.Fit
         End With
         fCond.TargetColumn = GrdIn.RootTable.Columns("COLORE")
         GrdIn.RootTable.FormatConditions.Add(fCond)
-        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(colBlue, Janus.Windows.GridEX.ConditionOperator.Equal, 0)
+        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(ColorColumn, Janus.Windows.GridEX.ConditionOperator.Equal, CInt(enBadgeColor.TPbadge_nero))
         With fCond.FormatStyle
             .BackgroundImage = My.Resources.nero
             .BackgroundImageDrawMode = Janus.Windows.GridEX.BackgroundImageDrawMode.Fit
         End With
         fCond.TargetColumn = GrdIn.RootTable.Columns("COLORE")
         GrdIn.RootTable.FormatConditions.Add(fCond)
-        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(colBlue, Janus.Windows.GridEX.ConditionOperator.Equal, 1)
+        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(ColorColumn, Janus.Windows.GridEX.ConditionOperator.Equal, CInt(enBadgeColor.TPbadge_rosso))
         With fCond.FormatStyle
             .BackgroundImage = My.Resources.rosso
             .BackgroundImageDrawMode = Janus.Windows.GridEX.BackgroundImageDrawMode.Fit
         End With
         fCond.TargetColumn = GrdIn.RootTable.Columns("COLORE")
         GrdIn.RootTable.FormatConditions.Add(fCond)
-        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(colBlue, Janus.Windows.GridEX.ConditionOperator.Equal, 2)
+        fCond = New Janus.Windows.GridEX.GridEXFormatCondition(ColorColumn, Janus.Windows.GridEX.ConditionOperator.Equal, CInt(enBadgeColor.TPbadge_verde))
         With fCond.FormatStyle
             .BackgroundImage = My.Resources.verde
             .BackgroundImageDrawMode = Janus.Windows.GridEX.BackgroundImageDrawMode.Fit

@@ -1,7 +1,4 @@
-Imports AlreRia.TiGlobals
 Imports AlreRia.ModGen
-Imports TiNewTables
-Imports AlreRia.ModConstant
 Imports Janus.Windows.GridEX.EditControls
 Imports System.Deployment.Application
 Imports Janus.Windows.GridEX
@@ -45,12 +42,12 @@ Partial Public Class FrmMain
             AsS_MEMBER_APTTableAdapter.Delete4ID_MEMBER(ID_MEMBER)
 
             'GetBadge
-            Dim InsBadgeDT As DataRub.ASS_MEMBER_BADGEDataTable = AsS_MEMBER_BADGETableAdapter.GetDataByID_MEMBER(ID_MEMBER)
+            Dim memberBadges As DataRub.ASS_MEMBER_BADGEDataTable = AsS_MEMBER_BADGETableAdapter.GetDataByID_MEMBER(ID_MEMBER)
 
-            If InsBadgeDT.Rows.Count > 0 Then
-                For Each InsBadgerow As DataRow In InsBadgeDT.Rows
+            If memberBadges.Rows.Count > 0 Then
+                For Each badgeRow As DataRow In memberBadges.Rows
                     'Update Current Badge
-                    ID_BADGE = CStr(InsBadgerow("ID_BADGE"))
+                    ID_BADGE = CStr(badgeRow("ID_BADGE"))
                     'Cancella accessi
 
                     AsS_BADGE_FUNCTIONTableAdapter.Delete4ID_BADGE(ID_BADGE)
@@ -118,9 +115,6 @@ Partial Public Class FrmMain
 #Region "Badge Reader"
 
     Public Sub GetConfigDB()
-        Dim ID_TYPE As Integer = 0
-        Dim ID_SUBTYPE As Integer = 0
-        Dim NAME As String = ""
         Dim DESCRI As String = ""
 
         Dim configDT As DataTable = AnA_CONFIGTableAdapter.GetData()
@@ -169,8 +163,6 @@ Partial Public Class FrmMain
         ' The output serial is cleared on every call, so a failed lookup leaves it empty.
         glSN_OUT = ""
 
-        Dim ID_BADGE As String = SN
-
 
         ' BUG 289 non può cercare senza RemoveFilter
         If Not IsNothing(grdView.RootTable) AndAlso Not IsNothing(grdView.RootTable.FilterCondition) Then grdView.RootTable.FilterCondition = Nothing
@@ -182,13 +174,12 @@ Partial Public Class FrmMain
                 Case CurView.vAPP_SYSADDRESS, CurView.vAPP_CARD, CurView.vAPP_BLOCCO
                     ' The badge is resolved to its apartment address, and the grid is then
                     ' narrowed to that address. A badge of no apartment's member is not found.
-                    Dim AptSysAddr As Object = ANA_APTTableAdapter.GetSysAddrFromID_BADGE(ID_BADGE)
+                    Dim AptSysAddr As Object = ANA_APTTableAdapter.GetSysAddrFromID_BADGE(SN)
                     If IsNothing(AptSysAddr) OrElse IsDBNull(AptSysAddr) Then Return False
                     sysaddr = AptSysAddr
                     grdView.RootTable.FilterCondition = Nothing
                     Dim column As GridEXColumn = grdView.RootTable.Columns("SYSADDR")
                     Dim condition As GridEXFilterCondition = New GridEXFilterCondition(column, ConditionOperator.Equal, sysaddr)
-                    MakeOperator4Filter(FilterEditor1, "SYSADDR")
                     MakeOperator4Filter(FilterEditor1, "SYSADDR")
 
                     grdView.Find(column, ConditionOperator.Equal, sysaddr)
@@ -199,7 +190,7 @@ Partial Public Class FrmMain
                 Case CurView.vMEMBER_ALFABETICO, CurView.vMEMBER_GROUP_APT
                     ' The badge is resolved to its member, and only that member's rows remain
                     ' visible. A badge of no member is not found.
-                    MemberID = AsS_MEMBER_BADGETableAdapter.GetMemberFromBadge(ID_BADGE)
+                    MemberID = AsS_MEMBER_BADGETableAdapter.GetMemberFromBadge(SN)
                     If MemberID = Guid.Empty Then Return False
 
 
@@ -217,7 +208,7 @@ Partial Public Class FrmMain
                     Return True
 
                 Case CurView.vAPP_ALFABETICO
-                    MemberID = AsS_MEMBER_BADGETableAdapter.GetMemberFromBadge(ID_BADGE)
+                    MemberID = AsS_MEMBER_BADGETableAdapter.GetMemberFromBadge(SN)
                     If MemberID = Guid.Empty Then Return False
 
                     Dim CurColumnMember As GridEXColumn = grdView.RootTable.Columns("ID_MEMBER")
@@ -316,7 +307,7 @@ Partial Public Class FrmMain
                     GcolCurr.EditType = EditType.Combo
 
                     Dim gvlItems As GridEXValueListItemCollection = GcolCurr.ValueList
-                    Dim CurDataMember As String
+                    Dim ResKey As String
 
                     Try
 
@@ -326,9 +317,8 @@ Partial Public Class FrmMain
                         ' not know, the item keeps its description.
                         gvlItems.PopulateValueList(ANA_MEMBER_TYPETableAdapter.GetData, "ID_MEMBER_TYPE", "DESCRI")
                         For Each itmCbo As GridEXValueListItem In gvlItems
-                            CurDataMember = ""
-                            CurDataMember = UCase(Replace(itmCbo.Text.ToString, " ", "_"))
-                            itmCbo.Text = If(My.Resources.ResourceManager.GetString(CurDataMember), itmCbo.Text)
+                            ResKey = UCase(Replace(itmCbo.Text, " ", "_"))
+                            itmCbo.Text = If(My.Resources.ResourceManager.GetString(ResKey), itmCbo.Text)
                         Next
                     Catch ex As Exception
 
@@ -459,15 +449,14 @@ Partial Public Class FrmMain
                     GcolCurr.EditType = EditType.Combo
 
                     Dim gvlItems As GridEXValueListItemCollection = GcolCurr.ValueList
-                    Dim CurDataMember As String
+                    Dim ResKey As String
 
                     Try
 
                         gvlItems.PopulateValueList(ANA_MEMBER_TYPETableAdapter.GetData, "ID_MEMBER_TYPE", "DESCRI")
                         For Each itmCbo As GridEXValueListItem In gvlItems
-                            CurDataMember = ""
-                            CurDataMember = UCase(Replace(itmCbo.Text.ToString, " ", "_"))
-                            itmCbo.Text = If(My.Resources.ResourceManager.GetString(CurDataMember), itmCbo.Text)
+                            ResKey = UCase(Replace(itmCbo.Text, " ", "_"))
+                            itmCbo.Text = If(My.Resources.ResourceManager.GetString(ResKey), itmCbo.Text)
                         Next
                     Catch ex As Exception
 

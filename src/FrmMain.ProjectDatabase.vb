@@ -16,10 +16,9 @@ Partial Public Class FrmMain
 #Region " Private function "
 
     Private Function MakeView4APP(ByVal ForceClear As Boolean, ByVal ButtonTop As Integer) As Integer
-        Dim MArker As String
+        Dim txtGruppo As String
         Dim myoption As UIRadioButton
-        Dim curpanel As UIPanel = Nothing
-        curpanel = uipContactFolderView
+        Dim curpanel As UIPanel = uipContactFolderView
         If curpanel Is Nothing Then
             curpanel.Closed = True
         Else
@@ -34,13 +33,13 @@ Partial Public Class FrmMain
                 ' after the existing ones, each label prefixed with the APP resource and " - ".
                 If ForceClear Then
                     .Controls.Clear()
-                    MArker = ""
+                    txtGruppo = ""
                 Else
-                    MArker = My.Resources.APP & " - "
+                    txtGruppo = My.Resources.APP & " - "
                 End If
                 .AutoScroll = True
                 myoption = New UIRadioButton
-                myoption.Text = MArker & My.Resources.Apt_Address
+                myoption.Text = txtGruppo & My.Resources.Apt_Address
                 myoption.Tag = CurView.vAPP_SYSADDRESS
                 myoption.BackColor = Color.Transparent
                 myoption.VisualStyle = VisualStyle.Office2003
@@ -62,7 +61,7 @@ Partial Public Class FrmMain
                 Select Case glID_TYPE_PRJ
                     Case enTypePRJ.Complesso
                         myoption = New UIRadioButton
-                        myoption.Text = MArker & My.Resources.Blocco
+                        myoption.Text = txtGruppo & My.Resources.Blocco
                         myoption.Tag = CurView.vAPP_BLOCCO
                         myoption.BackColor = Color.Transparent
                         myoption.VisualStyle = VisualStyle.Office2003
@@ -78,7 +77,7 @@ Partial Public Class FrmMain
 
                 End Select
                 myoption = New UIRadioButton
-                myoption.Text = MArker & My.Resources.Alfabetico
+                myoption.Text = txtGruppo & My.Resources.Alfabetico
                 myoption.Tag = CurView.vAPP_ALFABETICO
                 myoption.BackColor = Color.Transparent
                 myoption.VisualStyle = VisualStyle.Office2003
@@ -93,7 +92,7 @@ Partial Public Class FrmMain
                 .Controls.Add(myoption)
 
                 myoption = New UIRadioButton
-                myoption.Text = MArker & My.Resources.Card
+                myoption.Text = txtGruppo & My.Resources.Card
                 myoption.Tag = CurView.vAPP_CARD
                 myoption.BackColor = Color.Transparent
                 myoption.VisualStyle = VisualStyle.Office2003
@@ -126,10 +125,9 @@ Partial Public Class FrmMain
         Try
             AnA_DBTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & File2Sign & ";Jet OLEDB:Database Password=<DB_PASSWORD>"
             Me.AnA_DBTableAdapter.Fill(Me.DataRub.ANA_DB)
-            RsData = New DataRub.ANA_DBDataTable
             RsData = Me.AnA_DBTableAdapter.GetData()
             For Each MyRsrow In RsData.Rows
-                If UCase(MyRsrow.KEY) = UCase(System.Reflection.Assembly.GetExecutingAssembly.GetName.Name.ToString) Then
+                If UCase(MyRsrow.KEY) = UCase(System.Reflection.Assembly.GetExecutingAssembly.GetName.Name) Then
                     ValidDB = True
                 End If
                 ' This is checked for every row, even when ForceSign is set, so any row whose
@@ -144,7 +142,7 @@ Partial Public Class FrmMain
             ' its major, minor and revision numbers. Later checks then find a matching KEY.
             If ValidDB Or ForceSign Then
                 Me.AnA_DBTableAdapter.DeleteAll()
-                AnA_DBTableAdapter.Insert(System.Reflection.Assembly.GetExecutingAssembly.GetName.Name.ToString, _
+                AnA_DBTableAdapter.Insert(System.Reflection.Assembly.GetExecutingAssembly.GetName.Name, _
                                             System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Major, _
                                             System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Minor, _
                                             System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Revision)
@@ -348,23 +346,22 @@ Partial Public Class FrmMain
     Private Sub MakeDESCRI_BLOCK()
         AnA_DESCRI_BLOCKTableAdapter.UpdateIs_Valid(False)
         Dim NewDescri As String
-        Dim dtd As DataTable
-        Dim DescriRow As DataRow
-        Dim dtind As Integer
-        dtd = AnA_APTALL_BLOCKTableAdapter.GetData
-        For Each DescriRow In dtd.Rows
+        Dim aptBlocks As DataTable
+        Dim aptRow As DataRow
+        Dim presentCount As Integer
+        aptBlocks = AnA_APTALL_BLOCKTableAdapter.GetData
+        For Each aptRow In aptBlocks.Rows
             Try
                 ' Per-row errors are swallowed. An existing block whose update fails stays invalid
                 ' and is removed by the DeleteIs_Valid sweep.
-                dtind = AnA_DESCRI_BLOCKTableAdapter.BlockIsPresent(DescriRow("BLOCK"))
-                If dtind = 0 Then
-                    NewDescri = ""
+                presentCount = AnA_DESCRI_BLOCKTableAdapter.BlockIsPresent(aptRow("BLOCK"))
+                If presentCount = 0 Then
                     ' %1 takes the block value, so a template of "Block %1" with block A gives
                     ' "Block A".
-                    NewDescri = Replace(My.Resources.BLOCK_VIEW, "%1", DescriRow("BLOCK"))
-                    AnA_DESCRI_BLOCKTableAdapter.Insert(DescriRow("BLOCK"), NewDescri, True)
+                    NewDescri = Replace(My.Resources.BLOCK_VIEW, "%1", aptRow("BLOCK"))
+                    AnA_DESCRI_BLOCKTableAdapter.Insert(aptRow("BLOCK"), NewDescri, True)
                 Else
-                    AnA_DESCRI_BLOCKTableAdapter.UpdateIs_ValidByBlock(True, DescriRow("BLOCK"))
+                    AnA_DESCRI_BLOCKTableAdapter.UpdateIs_ValidByBlock(True, aptRow("BLOCK"))
                 End If
             Catch ex As Exception
             End Try
@@ -379,22 +376,21 @@ Partial Public Class FrmMain
         AnA_DESCRI_BLOCK_FLOORTableAdapter.UpdateIs_Valid(False)
         Dim NewDescri As String
 
-        Dim dtd As DataTable
-        Dim DescriRow As DataRow
-        Dim dtind As Integer
-        dtd = AnA_APTALL_BLOCK_FLOORTableAdapter.GetData
-        For Each DescriRow In dtd.Rows
+        Dim aptBlockFloors As DataTable
+        Dim aptRow As DataRow
+        Dim presentCount As Integer
+        aptBlockFloors = AnA_APTALL_BLOCK_FLOORTableAdapter.GetData
+        For Each aptRow In aptBlockFloors.Rows
             Try
                 ' This works like MakeDESCRI_BLOCK, keyed on the block and floor pair. A failed
                 ' update here also leaves that pair to be deleted by the sweep.
-                dtind = AnA_DESCRI_BLOCK_FLOORTableAdapter.BlockFloorIsPresent(DescriRow("BLOCK"), DescriRow("FLOOR"))
-                If dtind = 0 Then
-                    NewDescri = ""
-                    NewDescri = Replace(My.Resources.BLOCK_FLOOR_VIEW, "%1", DescriRow("BLOCK"))
-                    NewDescri = Replace(NewDescri, "%2", DescriRow("FLOOR"))
-                    AnA_DESCRI_BLOCK_FLOORTableAdapter.Insert(DescriRow("BLOCK"), DescriRow("FLOOR"), NewDescri, True)
+                presentCount = AnA_DESCRI_BLOCK_FLOORTableAdapter.BlockFloorIsPresent(aptRow("BLOCK"), aptRow("FLOOR"))
+                If presentCount = 0 Then
+                    NewDescri = Replace(My.Resources.BLOCK_FLOOR_VIEW, "%1", aptRow("BLOCK"))
+                    NewDescri = Replace(NewDescri, "%2", aptRow("FLOOR"))
+                    AnA_DESCRI_BLOCK_FLOORTableAdapter.Insert(aptRow("BLOCK"), aptRow("FLOOR"), NewDescri, True)
                 Else
-                    AnA_DESCRI_BLOCK_FLOORTableAdapter.UpdateIs_ValidByBlockFloor(True, DescriRow("BLOCK"), DescriRow("FLOOR"))
+                    AnA_DESCRI_BLOCK_FLOORTableAdapter.UpdateIs_ValidByBlockFloor(True, aptRow("BLOCK"), aptRow("FLOOR"))
                 End If
             Catch ex As Exception
             End Try
@@ -411,20 +407,19 @@ Partial Public Class FrmMain
     ''' combination is free.
     ''' </summary>
     Private Function ValidateBPA(ByVal Block As String, ByVal Floor As String, ByVal Apt As String, ByVal ID_APT As Object) As Integer
-        Dim myON As Object = New OleDbCommand
-        Dim SqlCommand As String
+        Dim Cmd As Object = New OleDbCommand
+        Dim SqlSelect As String
         Dim oldstate As ConnectionState
         Dim riscontro
         Dim sqlWhere As String
 
-        With myON
+        With Cmd
             .Connection = ANA_APTTableAdapter.Connection
             .CommandType = System.Data.CommandType.Text
             sqlWhere = ""
             ' Example: Block "A", Floor "", Apt "3" and no ID_APT give WHERE (Block=?) AND (Floor
             ' IS NULL) AND (Apt=?) with the parameters A and 3.
-            SqlCommand = "SELECT  COUNT(*) AS NUMROW FROM(ANA_APT) "
-            sqlWhere = ""
+            SqlSelect = "SELECT  COUNT(*) AS NUMROW FROM(ANA_APT) "
 
             .Parameters.Clear()
             ' sqlWhere starts empty, so only the first condition opens with WHERE and all later
@@ -475,7 +470,7 @@ Partial Public Class FrmMain
                 End If
                 sqlWhere &= " (ID_APT<>'{" & ID_APT.ToString & "} ') "
             End If
-            oldstate = CType(.Connection.State, ConnectionState)
+            oldstate = .Connection.State
             ' The connection is opened only if it is closed, and the Finally below closes it only
             ' if it was closed on entry, so a caller that already holds the shared adapter
             ' connection open keeps it open.
@@ -483,7 +478,7 @@ Partial Public Class FrmMain
                 .Connection.Open()
             End If
             Try
-                .CommandText = SqlCommand & sqlWhere
+                .CommandText = SqlSelect & sqlWhere
 
                 riscontro = .ExecuteScalar()
             Finally
@@ -491,9 +486,9 @@ Partial Public Class FrmMain
                     .Connection.Close()
                 End If
             End Try
-            ' Returning Nothing from an Integer function yields 0, the same as "no match".
+            ' A missing or NULL result returns 0, the same as "no match".
             If riscontro Is Nothing OrElse riscontro.GetType Is GetType(System.DBNull) Then
-                Return Nothing
+                Return 0
             Else
                 Return CType(riscontro, Integer)
             End If

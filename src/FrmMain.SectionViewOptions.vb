@@ -1,7 +1,5 @@
 Imports AlreRia.ModGen
-Imports AlreRia.ModApplicationSettings
 Imports Janus.Windows.GridEX
-Imports AlreRia.clsCntUtility
 Imports Janus.Data
 Imports Janus.Windows.GridEX.EditControls
 Partial Public Class FrmMain
@@ -196,67 +194,67 @@ Partial Public Class FrmMain
                     ' and every later button sits one row higher.
                     Select Case glID_TYPE_PRJ
                         Case ModGen.enTypePRJ.Condominiale, ModGen.enTypePRJ.Complesso
-                            Dim ucrb As New Janus.Windows.EditControls.UIRadioButton
-                            ucrb.Text = txtGruppo & My.Resources.BADGELOGICALADDR
-                            ucrb.Tag = CurView.vBADGE_LOGIC_ADDR
-                            ucrb.BackColor = Color.Transparent
-                            ucrb.VisualStyle = Janus.Windows.UI.VisualStyle.Office2003
-                            ucrb.WordWrap = False
-                            ucrb.UseThemes = True
-                            ucrb.Size = New Size(.Width - 15, Me.Font.Height + 4)
-                            ucrb.Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
-                            ucrb.Location = New Point(8, ButtonTop)
-                            ButtonTop += ucrb.Height
-                            AddHandler ucrb.CheckedChanged, AddressOf ViewOption_CheckedChanged
-                            .Controls.Add(ucrb)
+                            Dim ucrbLogicAddr As New Janus.Windows.EditControls.UIRadioButton
+                            ucrbLogicAddr.Text = txtGruppo & My.Resources.BADGELOGICALADDR
+                            ucrbLogicAddr.Tag = CurView.vBADGE_LOGIC_ADDR
+                            ucrbLogicAddr.BackColor = Color.Transparent
+                            ucrbLogicAddr.VisualStyle = Janus.Windows.UI.VisualStyle.Office2003
+                            ucrbLogicAddr.WordWrap = False
+                            ucrbLogicAddr.UseThemes = True
+                            ucrbLogicAddr.Size = New Size(.Width - 15, Me.Font.Height + 4)
+                            ucrbLogicAddr.Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
+                            ucrbLogicAddr.Location = New Point(8, ButtonTop)
+                            ButtonTop += ucrbLogicAddr.Height
+                            AddHandler ucrbLogicAddr.CheckedChanged, AddressOf ViewOption_CheckedChanged
+                            .Controls.Add(ucrbLogicAddr)
                     End Select
 
-                    Dim ucrb2 As New Janus.Windows.EditControls.UIRadioButton
-                    ucrb2.Text = txtGruppo & My.Resources.BADGEFUNCTION
-                    ucrb2.Tag = CurView.vBADGE_FUNCTION
-                    ucrb2.BackColor = Color.Transparent
-                    ucrb2.VisualStyle = Janus.Windows.UI.VisualStyle.Office2003
-                    ucrb2.WordWrap = False
-                    ucrb2.UseThemes = True
-                    ucrb2.Size = New Size(.Width - 15, Me.Font.Height + 4)
-                    ucrb2.Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
-                    ucrb2.Location = New Point(8, ButtonTop)
-                    ButtonTop += ucrb2.Height
-                    AddHandler ucrb2.CheckedChanged, AddressOf ViewOption_CheckedChanged
-                    .Controls.Add(ucrb2)
+                    Dim ucrbFunction As New Janus.Windows.EditControls.UIRadioButton
+                    ucrbFunction.Text = txtGruppo & My.Resources.BADGEFUNCTION
+                    ucrbFunction.Tag = CurView.vBADGE_FUNCTION
+                    ucrbFunction.BackColor = Color.Transparent
+                    ucrbFunction.VisualStyle = Janus.Windows.UI.VisualStyle.Office2003
+                    ucrbFunction.WordWrap = False
+                    ucrbFunction.UseThemes = True
+                    ucrbFunction.Size = New Size(.Width - 15, Me.Font.Height + 4)
+                    ucrbFunction.Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
+                    ucrbFunction.Location = New Point(8, ButtonTop)
+                    ButtonTop += ucrbFunction.Height
+                    AddHandler ucrbFunction.CheckedChanged, AddressOf ViewOption_CheckedChanged
+                    .Controls.Add(ucrbFunction)
 
-                    Dim ucrb4 As New Janus.Windows.EditControls.UIRadioButton
-                    ucrb4.Text = txtGruppo & My.Resources.Apt_Address
-                    ucrb4.Tag = CurView.vBADGE_SYS_ADDR
-                    ucrb4.BackColor = Color.Transparent
-                    ucrb4.VisualStyle = Janus.Windows.UI.VisualStyle.Office2003
-                    ucrb4.WordWrap = False
-                    ucrb4.UseThemes = True
-                    ucrb4.Size = New Size(.Width - 15, Me.Font.Height + 4)
-                    ucrb4.Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
-                    ucrb4.Location = New Point(8, ButtonTop)
-                    ButtonTop += ucrb4.Height
-                    AddHandler ucrb4.CheckedChanged, AddressOf ViewOption_CheckedChanged
-                    .Controls.Add(ucrb4)
+                    Dim ucrbSysAddr As New Janus.Windows.EditControls.UIRadioButton
+                    ucrbSysAddr.Text = txtGruppo & My.Resources.Apt_Address
+                    ucrbSysAddr.Tag = CurView.vBADGE_SYS_ADDR
+                    ucrbSysAddr.BackColor = Color.Transparent
+                    ucrbSysAddr.VisualStyle = Janus.Windows.UI.VisualStyle.Office2003
+                    ucrbSysAddr.WordWrap = False
+                    ucrbSysAddr.UseThemes = True
+                    ucrbSysAddr.Size = New Size(.Width - 15, Me.Font.Height + 4)
+                    ucrbSysAddr.Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
+                    ucrbSysAddr.Location = New Point(8, ButtonTop)
+                    ButtonTop += ucrbSysAddr.Height
+                    AddHandler ucrbSysAddr.CheckedChanged, AddressOf ViewOption_CheckedChanged
+                    .Controls.Add(ucrbSysAddr)
 
 
-                    Dim ucrb3 As New Janus.Windows.EditControls.UIRadioButton
-                    ucrb3.Text = txtGruppo & My.Resources.BADGESERIALNUMBER
-                    ucrb3.Tag = CurView.vBADGE_SERIAL_NUMBER
-                    ucrb3.BackColor = Color.Transparent
-                    ucrb3.VisualStyle = Janus.Windows.UI.VisualStyle.Office2003
-                    ucrb3.WordWrap = False
-                    ucrb3.UseThemes = True
-                    ucrb3.Checked = True
-                    ucrb3.Size = New Size(.Width - 15, Me.Font.Height + 4)
-                    ucrb3.Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
-                    ucrb3.Location = New Point(8, ButtonTop)
-                    ButtonTop += ucrb3.Height
+                    Dim ucrbSerial As New Janus.Windows.EditControls.UIRadioButton
+                    ucrbSerial.Text = txtGruppo & My.Resources.BADGESERIALNUMBER
+                    ucrbSerial.Tag = CurView.vBADGE_SERIAL_NUMBER
+                    ucrbSerial.BackColor = Color.Transparent
+                    ucrbSerial.VisualStyle = Janus.Windows.UI.VisualStyle.Office2003
+                    ucrbSerial.WordWrap = False
+                    ucrbSerial.UseThemes = True
+                    ucrbSerial.Checked = True
+                    ucrbSerial.Size = New Size(.Width - 15, Me.Font.Height + 4)
+                    ucrbSerial.Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
+                    ucrbSerial.Location = New Point(8, ButtonTop)
+                    ButtonTop += ucrbSerial.Height
                     ' This runs after Checked is set but before the handler is attached, so the
                     ' serial number view is loaded once, here.
                     LoadView(CurView.vBADGE_SERIAL_NUMBER)
-                    AddHandler ucrb3.CheckedChanged, AddressOf ViewOption_CheckedChanged
-                    .Controls.Add(ucrb3)
+                    AddHandler ucrbSerial.CheckedChanged, AddressOf ViewOption_CheckedChanged
+                    .Controls.Add(ucrbSerial)
 
                 End With
                 .Closed = False

@@ -88,15 +88,13 @@ Partial Public Class FrmMain
     '----------------------------------------------------------------
     Private Function ExportDB(ByVal File2Save As String) As Boolean
         Dim DA As OleDbDataAdapter
-        Dim ConVB As OleDbConnection
-        Dim DSS As New DataSet
+        Dim Conn As OleDbConnection
+        Dim DSS As DataSet
         Dim Z As CDZipNET
         Dim ZName As String
         Dim DirTemp As String
         Dim FName As String
-        Dim ConText As String
         Dim TableName As String
-        Dim Val As Long
         Dim DT_Table As DataTable
         Dim schemaTable As DataTable
         Dim i As Integer
@@ -117,32 +115,25 @@ Partial Public Class FrmMain
             FName = Path.GetFileName(File2Save)
 
             ' Creazione cartella temporanea per export DB
-            Val = 0
-            If Directory.Exists(glPathCommonApplicationData & "\temp") Then Val = -1
-            If Val = 0 Then Directory.CreateDirectory(glPathCommonApplicationData & "\temp")
+            If Not Directory.Exists(glPathCommonApplicationData & "\temp") Then Directory.CreateDirectory(glPathCommonApplicationData & "\temp")
 
             ' Creazione directory di appoggio per file XML
             DirTemp = glPathCommonApplicationData & "\temp\EXPXML"
-            Val = 0
-            If Directory.Exists(DirTemp) Then Val = -1
-            If Val = 0 Then Directory.CreateDirectory(DirTemp)
+            If Not Directory.Exists(DirTemp) Then Directory.CreateDirectory(DirTemp)
 
             ' Eventuale cancellazione di zip temporaneo su directory definitiva
             ZName = glPathCommonApplicationData & "\temp\Export.zip"
-            Val = 0
-            If System.IO.File.Exists(ZName) Then Val = -1
             ' Removes an Export.zip left at the same path by an earlier run before the new archive
             ' is built.
-            If Val = -1 Then System.IO.File.Delete(ZName)
+            If System.IO.File.Exists(ZName) Then System.IO.File.Delete(ZName)
 
-            ConText = ANA_APTTableAdapter.Connection.ConnectionString
-            ConVB = New OleDbConnection(ConText)
+            Conn = New OleDbConnection(ANA_APTTableAdapter.Connection.ConnectionString)
             ' The connection string comes from the grid's adapter, so the export reads the same
             ' database the form shows.
-            ConVB.Open()
+            Conn.Open()
 
             ' Recupera elenco tabelle
-            schemaTable = ConVB.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
+            schemaTable = Conn.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
 
             ' Ciclo su tabella
             For i = 0 To schemaTable.Rows.Count - 1
@@ -150,7 +141,7 @@ Partial Public Class FrmMain
                 ' restriction leaves out views and system tables.
                 TableName = schemaTable.Rows(i).Item(2)
                 ' Brackets let table names with spaces or reserved words work in the query.
-                DA = New OleDbDataAdapter("select * from [" & TableName & "]", ConVB)
+                DA = New OleDbDataAdapter("select * from [" & TableName & "]", Conn)
 
                 ' A fresh DataSet per table keeps Tables(0) pointing at the table just filled.
                 DSS = New DataSet
@@ -173,7 +164,7 @@ Partial Public Class FrmMain
                 DA = Nothing
                 DSS = Nothing
             Next
-            ConVB.Close()
+            Conn.Close()
 
             ' Creazione del Zip
             Z.ZIPFile = ZName
@@ -218,7 +209,7 @@ Partial Public Class FrmMain
 
         Catch Exp As Exception
             ' The connection opened above is closed on a failure too.
-            If Not IsNothing(ConVB) Then ConVB.Close()
+            If Not IsNothing(Conn) Then Conn.Close()
             MsgBox(My.Resources.ERREXPORT & vbCr & Exp.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, My.Resources.warning)
             Return False
         End Try

@@ -84,11 +84,11 @@ Public Class LanguageTests
     End Sub
 
     <Fact>
-    Public Sub MakeLAngMenu_ChecksTheLanguageTheProgramStartedIn()
+    Public Sub MakeLangMenu_ChecksTheLanguageTheProgramStartedIn()
         Keeping(Sub()
                     AlreRia.My.MyProject.Application.ChangeUICulture("it")
                     Using f As New FrmMain
-                        CallPrivate(f, "MakeLAngMenu")
+                        CallPrivate(f, "MakeLangMenu")
                         Assert.Equal(Janus.Windows.UI.InheritableBoolean.True, f.cmdLang.Commands("LANG_it").Checked)
                     End Using
                 End Sub)
