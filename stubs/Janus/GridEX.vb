@@ -505,6 +505,20 @@ Namespace Janus.Windows.GridEX
             End Try
         End Function
 
+        ''' <summary>Leaving the grid ends the edit of the current cell; a row of accepted edits then
+        ''' raises UpdatingRecord, as leaving the row does: it is written unless Cancel refuses it.</summary>
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            If IsCurrentCellInEditMode AndAlso EditParses() Then MyBase.EndEdit()
+            If CurrentCell IsNot Nothing AndAlso _editedRow = CurrentCell.RowIndex Then
+                _refused = Not RecordAccepted()
+                If Not _refused Then
+                    _editedRow = -1
+                    EndRowEdit(True)
+                End If
+            End If
+            MyBase.OnLeave(e)
+        End Sub
+
         ''' <summary>Rebinding for a filter or an order passes through rows that are not the user's: the
         ''' grid reports the record it ends on instead.</summary>
         Protected Overrides Sub OnSelectionChanged(ByVal e As EventArgs)

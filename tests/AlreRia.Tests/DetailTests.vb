@@ -140,6 +140,19 @@ Public Class DetailTests
     End Sub
 
     <Fact>
+    Public Sub EditInAMembersOnlyRow_ThenTheFocusToTheMainGrid_IsWritten()
+        Seed(False, "Rossi")
+        Show("APP")
+        OnUi(Sub()
+                 Type(0, "TITLE", "Dott")
+                 Key(Keys.Tab)
+                 Main.grdView.Focus()
+             End Sub)
+
+        Assert.Equal("Dott", Main.ANA_MEMBERTableAdapter.GetDataByIndex(0, Apt)(0).Title)
+    End Sub
+
+    <Fact>
     Public Sub ChangeIndex_OfTheThirdMemberTo1_MovesTheOthersDown()
         Seed(False, "Rossi", "Bianchi", "Verdi")
         Show("APP")
