@@ -344,7 +344,9 @@ Namespace Janus.Windows.GridEX
             Return Nothing
         End Function
 
-        Private Function RecordAccepted() As Boolean
+        ''' <summary>Raises UpdatingRecord for the row of accepted edits and writes it to the data,
+        ''' unless Cancel refuses it: then the row keeps its edits and the result is False.</summary>
+        Private Function RecordWritten() As Boolean
             Dim a As New CancelEventArgs
             _inRecord = True
             Try
@@ -352,7 +354,11 @@ Namespace Janus.Windows.GridEX
             Finally
                 _inRecord = False
             End Try
-            Return Not a.Cancel
+            _refused = a.Cancel
+            If _refused Then Return False
+            _editedRow = -1
+            EndRowEdit(True)
+            Return True
         End Function
 
         Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
@@ -466,10 +472,7 @@ Namespace Janus.Windows.GridEX
                         Dim added As Boolean = r < RowCount AndAlso _dv(r).IsNew
                         If _editedRow = r AndAlso (rowIndex <> r OrElse Not (added OrElse _refused)) Then
                             Dim target As Object = If(rowIndex >= 0 AndAlso rowIndex < RowCount, _dv(rowIndex), Nothing)
-                            _refused = Not RecordAccepted()
-                            If _refused Then Return False
-                            _editedRow = -1
-                            EndRowEdit(True)
+                            If Not RecordWritten() Then Return False
                             ' The written row may have moved in the order: the user goes to the row he chose.
                             Dim i As Integer = CType(_dv, IList).IndexOf(target)
                             If i >= 0 AndAlso i <> rowIndex Then
@@ -509,13 +512,7 @@ Namespace Janus.Windows.GridEX
         ''' raises UpdatingRecord, as leaving the row does: it is written unless Cancel refuses it.</summary>
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
             If IsCurrentCellInEditMode AndAlso EditParses() Then MyBase.EndEdit()
-            If CurrentCell IsNot Nothing AndAlso _editedRow = CurrentCell.RowIndex Then
-                _refused = Not RecordAccepted()
-                If Not _refused Then
-                    _editedRow = -1
-                    EndRowEdit(True)
-                End If
-            End If
+            If CurrentCell IsNot Nothing AndAlso _editedRow = CurrentCell.RowIndex Then RecordWritten()
             MyBase.OnLeave(e)
         End Sub
 
