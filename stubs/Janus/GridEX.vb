@@ -509,11 +509,36 @@ Namespace Janus.Windows.GridEX
         End Function
 
         ''' <summary>Leaving the grid ends the edit of the current cell; a row of accepted edits then
-        ''' raises UpdatingRecord, as leaving the row does: it is written unless Cancel refuses it.</summary>
+        ''' raises UpdatingRecord, as leaving the row does: it is written unless Cancel refuses it.
+        ''' Mono raises Leave before the control chosen has the focus and the press of the click: see
+        ''' AfterLeave for what is mended once they are handled.</summary>
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
-            If IsCurrentCellInEditMode AndAlso EditParses() Then MyBase.EndEdit()
+            ' Unlike the plain EndEdit, this one gives the focus back to no grid.
+            If IsCurrentCellInEditMode AndAlso EditParses() Then MyBase.EndEdit(DataGridViewDataErrorContexts.LeaveControl)
             If CurrentCell IsNot Nothing AndAlso _editedRow = CurrentCell.RowIndex Then RecordWritten()
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() AfterLeave(FindForm())))
             MyBase.OnLeave(e)
+        End Sub
+
+        ''' <summary>A refused row's message took the release of the click that left the grid, and
+        ''' Mono lets the control clicked hold the mouse (it would take the user's next click, wherever
+        ''' that lands): with no button down, no control holds it. The editing control that had the
+        ''' focus went with the ended edit, so Mono gave it to no control: the active one takes it.</summary>
+        Private Shared Sub AfterLeave(ByVal owner As Form)
+            If owner Is Nothing Then Return
+            If MouseButtons = MouseButtons.None Then ReleaseMouse(owner)
+            Dim active As Control = owner
+            While TypeOf active Is ContainerControl AndAlso CType(active, ContainerControl).ActiveControl IsNot Nothing
+                active = CType(active, ContainerControl).ActiveControl
+            End While
+            If Form.ActiveForm Is owner AndAlso Not owner.ContainsFocus Then active.Focus()
+        End Sub
+
+        Private Shared Sub ReleaseMouse(ByVal parent As Control)
+            For Each c As Control In parent.Controls
+                c.Capture = False
+                ReleaseMouse(c)
+            Next
         End Sub
 
         ''' <summary>Rebinding for a filter or an order passes through rows that are not the user's: the
